@@ -1,0 +1,4 @@
+Partial Class weekappt
+    Inherits System.Windows.Forms.Form
+
+End Class

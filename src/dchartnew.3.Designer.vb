@@ -1,0 +1,52 @@
+Partial Class dchartnew
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button031 As System.Windows.Forms.Button
+    Friend WithEvents Button032 As System.Windows.Forms.Button
+    Friend WithEvents Button042 As System.Windows.Forms.Button
+    Friend WithEvents Button041 As System.Windows.Forms.Button
+    Friend WithEvents Button026 As System.Windows.Forms.Button
+    Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents Button027 As System.Windows.Forms.Button
+    Friend WithEvents Button028 As System.Windows.Forms.Button
+    Friend WithEvents Button018 As System.Windows.Forms.Button
+    Friend WithEvents Button017 As System.Windows.Forms.Button
+    Friend WithEvents Button016 As System.Windows.Forms.Button
+    Friend WithEvents Button025 As System.Windows.Forms.Button
+    Friend WithEvents Button024 As System.Windows.Forms.Button
+    Friend WithEvents Button015 As System.Windows.Forms.Button
+    Friend WithEvents Button014 As System.Windows.Forms.Button
+    Friend WithEvents Button023 As System.Windows.Forms.Button
+    Friend WithEvents Button013 As System.Windows.Forms.Button
+    Friend WithEvents Button012 As System.Windows.Forms.Button
+    Friend WithEvents Button022 As System.Windows.Forms.Button
+    Friend WithEvents Button011 As System.Windows.Forms.Button
+    Friend WithEvents Button021 As System.Windows.Forms.Button
+    Friend WithEvents Button37 As System.Windows.Forms.Button
+    Friend WithEvents Button36 As System.Windows.Forms.Button
+    Friend WithEvents Button38 As System.Windows.Forms.Button
+    Friend WithEvents Button47 As System.Windows.Forms.Button
+    Friend WithEvents Button48 As System.Windows.Forms.Button
+    Friend WithEvents Button46 As System.Windows.Forms.Button
+    Friend WithEvents Button34 As System.Windows.Forms.Button
+    Friend WithEvents Button35 As System.Windows.Forms.Button
+    Friend WithEvents Button45 As System.Windows.Forms.Button
+    Friend WithEvents Button44 As System.Windows.Forms.Button
+    Friend WithEvents Button33 As System.Windows.Forms.Button
+    Friend WithEvents Button43 As System.Windows.Forms.Button
+    Friend WithEvents Button32 As System.Windows.Forms.Button
+    Friend WithEvents Button31 As System.Windows.Forms.Button
+    Friend WithEvents Button42 As System.Windows.Forms.Button
+    Friend WithEvents Button41 As System.Windows.Forms.Button
+    Friend WithEvents Button26 As System.Windows.Forms.Button
+    Friend WithEvents Button27 As System.Windows.Forms.Button
+    Friend WithEvents Button28 As System.Windows.Forms.Button
+    Friend WithEvents Button18 As System.Windows.Forms.Button
+    Friend WithEvents Button17 As System.Windows.Forms.Button
+    Friend WithEvents Button16 As System.Windows.Forms.Button
+    Friend WithEvents Button25 As System.Windows.Forms.Button
+    Friend WithEvents Button24 As System.Windows.Forms.Button
+    Friend WithEvents Button15 As System.Windows.Forms.Button
+    Friend WithEvents Button14 As System.Windows.Forms.Button
+    Friend WithEvents Button23 As System.Windows.Forms.Button
+End Class
