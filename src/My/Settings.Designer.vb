@@ -46,19 +46,19 @@ Namespace My
         
         Public WriteOnly Property runtimeconnectionstring() As String
             Set
-                My.Settings("dentalrecords2012connectionstring") = value
+                My.Settings("dentalrecords2012ConnectionString") = value
             End Set
         End Property
         
         Public WriteOnly Property runtimeconnectionstring1() As String
             Set
-                My.Settings("denapptconnectionstring") = value
+                My.Settings("denapptConnectionString") = value
             End Set
         End Property
         
         Public WriteOnly Property runtimeconnectionstring2() As String
             Set
-                My.Settings("dentalrecordsconnectionstring") = value
+                My.Settings("DentalRecordsConnectionString") = value
             End Set
         End Property
         
