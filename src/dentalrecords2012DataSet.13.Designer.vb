@@ -8,7 +8,6 @@ Option Explicit On
 Partial Public Class dentalrecords2012DataSet
     Inherits Global.System.Data.DataSet
     
-    
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
