@@ -1,0 +1,74 @@
+Imports Mono.Data.Sqlite
+
+' Test helpers: a fresh database from the shipped schema in a temp folder, with the program's
+' runtime connection strings pointed at it, and a closer for the message boxes the screens show.
+Public Module TestDb
+
+    Public ReadOnly SrcDir As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "src"))
+
+    ' Makes <temp>\dentalrecords2012.mdb and denappt.mdb from the schema files and points the
+    ' program at them, as dpopen does for the folder the user picks. Returns the folder.
+    Public Function NewDataFolder() As String
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "dental-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        MakeDb(Path.Combine(folder, "dentalrecords2012.mdb"), "dentalrecords2012.sql")
+        MakeDb(Path.Combine(folder, "denappt.mdb"), "denappt.sql")
+        Global.WindowsApplication1.My.MySettings.Default.runtimeconnectionstring = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & folder & "\dentalrecords2012.mdb"
+        Global.WindowsApplication1.My.MySettings.Default.runtimeconnectionstring1 = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & folder & "\denappt.mdb"
+        Return folder
+    End Function
+
+    Public Sub MakeDb(ByVal file As String, ByVal schema As String)
+        SqliteConnection.CreateFile(file)
+        Using cn As New SqliteConnection("Data Source=" & file)
+            cn.Open()
+            Using cmd As SqliteCommand = cn.CreateCommand()
+                cmd.CommandText = IO.File.ReadAllText(Path.Combine(SrcDir, schema))
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    ' Runs SQL with ? parameters on a database file of the folder; returns the first value.
+    Public Function Sql(ByVal folder As String, ByVal db As String, ByVal text As String, ByVal ParamArray values() As Object) As Object
+        Using cn As New SqliteConnection("Data Source=" & Path.Combine(folder, db))
+            cn.Open()
+            Using cmd As SqliteCommand = cn.CreateCommand()
+                cmd.CommandText = text
+                For Each v In values
+                    If TypeOf v Is Date Then v = CDate(v).ToString("yyyy-MM-dd HH:mm:ss")
+                    cmd.Parameters.Add(New SqliteParameter() With {.Value = v})
+                Next
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    ' Every message box text that Closer closed, oldest first.
+    Public ReadOnly Messages As New List(Of String)
+
+    ' Closes each modal message box or dialog as it opens (answering with the button named in
+    ' Answer, default the first), keeping its text in Messages.
+    Public Answer As DialogResult = DialogResult.None
+    Private WithEvents Closer As New Timer With {.Interval = 50}
+
+    Public Sub StartCloser()
+        Closer.Start()
+    End Sub
+
+    Private Sub Closer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Closer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.Modal Then
+                Messages.Add(String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)) & " " & f.Text)
+                f.DialogResult = If(Answer = DialogResult.None, DialogResult.OK, Answer)
+            End If
+        Next
+    End Sub
+
+    ' Lets the form's queued events run.
+    Public Sub Pump()
+        For i As Integer = 1 To 5
+            Application.DoEvents()
+        Next
+    End Sub
+End Module

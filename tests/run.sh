@@ -1,0 +1,11 @@
+#!/bin/bash
+# Builds the program and the tests, then runs the tests under Mono inside Xvfb.
+set -euo pipefail
+cd "$(dirname "$0")/.."
+log=$(mktemp)
+if ! dotnet build tests/WindowsApplication1.Tests/WindowsApplication1.Tests.vbproj -nologo > "$log" 2>&1; then
+  grep -E "error|Build FAILED" "$log" | sort -u; exit 1
+fi
+runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48 | head -1)
+export MONO_IOMAP=all
+xvfb-run -a mono "$runner/xunit.console.exe" tests/WindowsApplication1.Tests/bin/Debug/net48/WindowsApplication1.Tests.dll -noappdomain -parallel none "$@"
