@@ -4,5 +4,6 @@ Public Class dailyworkrep
         Me.DpatientTableAdapter.Fill(Me.Dentalrecords2012DataSet.dpatient)
         ' Reads both dates from the reports form's pickers, with the time of day dropped.
         Me.DworkTableAdapter.FillByfrtodate(Me.Dentalrecords2012DataSet.dwork, reports.DateTimePicker1.Value.Date, reports.DateTimePicker2.Value.Date)
+        Me.ReportViewer1.RefreshReport()
     End Sub
 End Class
