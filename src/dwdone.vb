@@ -44,10 +44,8 @@ Public Class dwdone
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         If Me.DworkBindingSource.Count = 0 Then Exit Sub
-        If MsgBox("Delete this work entry?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-            Me.DworkBindingSource.RemoveCurrent()
-            Me.TableAdapterManager.UpdateAll(Me.Dentalrecords2012DataSet)
-        End If
+        Me.DworkBindingSource.RemoveCurrent()
+        Me.TableAdapterManager.UpdateAll(Me.Dentalrecords2012DataSet)
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click

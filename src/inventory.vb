@@ -161,4 +161,8 @@ Public Class inventory
         InventoryTableAdapter.FillByfilter(Me.Dentalrecords2012DataSet.inventory, "%" & Trim(TextBox1.Text) & "%", "%" & Trim(TextBox2.Text) & "%", "%" & Trim(TextBox4.Text) & "%", DateTimePicker1.Value, DateTimePicker2.Value)
 
     End Sub
+
+    Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
+        labwork.Show()
+    End Sub
 End Class
