@@ -409,9 +409,9 @@ Public Class Form4
     End Sub
     
     Private Sub PnameTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PnameTextBox.TextChanged
-        ' The photo path is <mdpath>\face\face<ID>.jpg, so ID 7 gives "...\face\face7.jpg". This
+        ' The photo path is <mdpath>/face/face<ID>.jpg, so ID 7 gives ".../face/face7.jpg". This
         ' runs whenever the bound name changes, including on navigation.
-        Dim dirname As String = mdpath + "\face\face" + Trim(pidtextbox.Text) + ".jpg"
+        Dim dirname As String = mdpath + "/face/face" + Trim(pidtextbox.Text) + ".jpg"
         If My.Computer.FileSystem.FileExists(dirname) Then
             PictureBox1.Image = Image.FromFile(dirname)
         Else
@@ -427,7 +427,7 @@ Public Class Form4
     End Sub
     
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-        Dim dirname As String = mdpath + "\face\face" + Trim(pidtextbox.Text) + ".jpg"
+        Dim dirname As String = mdpath + "/face/face" + Trim(pidtextbox.Text) + ".jpg"
         If My.Computer.FileSystem.FileExists(dirname) Then
             If PictureBox1.Image IsNot Nothing Then
                 ' Image.FromFile keeps the file open until the image is disposed, so the image is
