@@ -24,12 +24,12 @@ Namespace Global.System.Data.OleDb
             End Get
         End Property
 
-        ' The Data Source value of the Jet connection string, with \ read as /.
+        ' The Data Source value of the Jet connection string.
         Public Overrides ReadOnly Property DataSource() As String
             Get
                 Dim builder As New Global.System.Data.Common.DbConnectionStringBuilder()
                 builder.ConnectionString = Me._connectionString
-                Return CStr(builder("Data Source")).Replace("\", "/")
+                Return CStr(builder("Data Source"))
             End Get
         End Property
 
@@ -47,7 +47,7 @@ Namespace Global.System.Data.OleDb
         End Property
 
         Public Overrides Sub Open()
-            Dim path As String = Me.DataSource
+            Dim path As String = Me.DataSource.Replace("\", "/")
             If Not Global.System.IO.File.Exists(path) Then
                 Throw New Global.System.IO.FileNotFoundException("Could not find file '" & path & "'.", path)
             End If
