@@ -1,3 +1,6 @@
+-- DentalRecords.mdb, the previous version's database (read by importdata and importdatagok).
+-- depat follows the column order of DentalRecordsDataSet; defamily, dework and desystem are inferred from importdata.vb.
+
 CREATE TABLE depat (
     FAMILYNO SMALLINT,
     SRNO SMALLINT,
