@@ -1,5 +1,5 @@
 ' Stand-in for Microsoft.Reporting.WinForms.ReportParameter (part of the Microsoft report viewer stand-in):
-' a report parameter's name, value and visibility.
+' a report parameter's name and value (the stand-in has no parameter prompt area, so visibility is not kept).
 Namespace Global.Microsoft.Reporting.WinForms
 
     Public NotInheritable Class ReportParameter
@@ -9,7 +9,6 @@ Namespace Global.Microsoft.Reporting.WinForms
         Public Sub New(ByVal name As String, ByVal value As String, ByVal visible As Boolean)
             Me.Name = name
             _values.Add(value)
-            Me.Visible = visible
         End Sub
 
         Public Property Name() As String
@@ -19,8 +18,6 @@ Namespace Global.Microsoft.Reporting.WinForms
                 Return _values
             End Get
         End Property
-
-        Public Property Visible() As Boolean
 
     End Class
 
