@@ -1,0 +1,30 @@
+CREATE TABLE dappoint (
+    ID INTEGER PRIMARY KEY AUTOINCREMENT,
+    adate DATETIME,
+    chair VARCHAR(5),
+    timeslot VARCHAR(5),
+    pdetails VARCHAR(255),
+    mobile VARCHAR(15),
+    pemail VARCHAR(100),
+    opname VARCHAR(30)
+);
+
+CREATE TABLE holidays (
+    ID INTEGER PRIMARY KEY AUTOINCREMENT,
+    hdate DATETIME,
+    hdesc VARCHAR(100)
+);
+
+CREATE TABLE opname (
+    ID INTEGER PRIMARY KEY AUTOINCREMENT,
+    opname VARCHAR(30),
+    mobile VARCHAR(15),
+    oemail VARCHAR(100),
+    sendemail BIT,
+    sendtomaster BIT
+);
+
+CREATE TABLE slotmaster (
+    ID INTEGER PRIMARY KEY AUTOINCREMENT,
+    timeslot VARCHAR(50)
+);
