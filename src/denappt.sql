@@ -1,3 +1,5 @@
+-- Schema of denappt.mdb (a SQLite file opened through the stubs/OleDb stand-in):
+-- tables and columns as in the typed denapptDataSet, in its column order.
 CREATE TABLE dappoint (
     ID INTEGER PRIMARY KEY AUTOINCREMENT,
     adate DATETIME,
