@@ -1,4 +1,4 @@
-Partial Public Class dayappt
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Partial Public Class dayappt
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents Button1 As System.Windows.Forms.Button
@@ -68,12 +68,14 @@ Partial Public Class dayappt
     Friend WithEvents Button9 As System.Windows.Forms.Button
     Friend WithEvents SMSdataBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents SMSdataTableAdapter As WindowsApplication1.dentalrecords2012DataSetTableAdapters.SMSdataTableAdapter
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents Label7, Label8, Label9, Label10, Label11, Label12, Label13 As System.Windows.Forms.Label, Button53, Button54, Button55, Button57, Button58 As System.Windows.Forms.Button, TextBox4, TextBox25, TextBox26, TextBox27, TextBox28, TextBox29, TextBox30, TextBox31, TextBox32, TextBox33, TextBox34, TextBox35, TextBox36, TextBox37, TextBox38, TextBox39, TextBox40, TextBox41, TextBox42, TextBox43, TextBox44, TextBox58, TextBox59, TextBox60, TextBox61, TextBox62, TextBox63, TextBox65 As System.Windows.Forms.TextBox, Chair2 As System.Windows.Forms.GroupBox
 
     ''' <summary>
     ''' Fills every table before the date is set and the loops run, because the loops read the
     ''' binding sources and popaptable runs off the date.
     ''' </summary>
-    Private Sub frmappoint_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmappoint_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.SMSdataTableAdapter.Fill(Me.Dentalrecords2012DataSet.SMSdata)
         Me.HolidaysTableAdapter.Fill(Me.DenapptDataSet.holidays)
         Me.SlotmasterTableAdapter.Fill(Me.DenapptDataSet.slotmaster)

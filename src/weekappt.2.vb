@@ -5,7 +5,7 @@ Partial Public Class weekappt
     ''' Fills all five tables before the date is set and the grid is built, so the populate calls
     ''' run against loaded data.
     ''' </summary>
-    Private Sub weekappt_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub weekappt_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.DpatientTableAdapter.Fill(Me.Dentalrecords2012DataSet.dpatient)
         Me.SlotmasterTableAdapter.Fill(Me.DenapptDataSet.slotmaster)
         Me.OpnameTableAdapter.Fill(Me.DenapptDataSet.opname)

@@ -37,7 +37,7 @@ Partial Class weekappt
         '
         Me.DD6C206.BackColor = System.Drawing.Color.White
         Me.DD6C206.Location = New System.Drawing.Point(54, 166)
-        Me.DD6C206.Name = "DD6C206"
+        Me.DD6C206.Name = "D6C206"
         Me.DD6C206.Size = New System.Drawing.Size(40, 28)
         Me.DD6C206.TabIndex = 95
         Me.DD6C206.Text = "Label6"
