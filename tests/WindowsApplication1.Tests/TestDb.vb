@@ -4,7 +4,7 @@ Imports Mono.Data.Sqlite
 ' runtime connection strings pointed at it, and a closer for the message boxes the screens show.
 Public Module TestDb
 
-    Public ReadOnly SrcDir As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "src"))
+    Public ReadOnly SrcDir As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(GetType(TestDb).Assembly.Location), "..", "..", "..", "..", "..", "src"))
 
     ' Makes <temp>\dentalrecords2012.mdb and denappt.mdb from the schema files and points the
     ' program at them, as dpopen does for the folder the user picks. Returns the folder.
