@@ -8,4 +8,12 @@ if ! dotnet build tests/WindowsApplication1.Tests/WindowsApplication1.Tests.vbpr
 fi
 runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48 | head -1)
 export MONO_IOMAP=all
-xvfb-run -a mono "$runner/xunit.console.exe" tests/WindowsApplication1.Tests/bin/Debug/net48/WindowsApplication1.Tests.dll -noappdomain -parallel none "$@"
+xml=$(mktemp)
+status=0
+xvfb-run -a mono "$runner/xunit.console.exe" tests/WindowsApplication1.Tests/bin/Debug/net48/WindowsApplication1.Tests.dll -noappdomain -parallel none -xml "$xml" "$@" || status=$?
+python3 - "$xml" <<'PY'
+import sys, xml.etree.ElementTree as E
+a = E.parse(sys.argv[1]).getroot().find("assembly")
+print("%s passed, %s failed, %s skipped" % (a.get("passed"), int(a.get("failed")) + int(a.get("errors")), a.get("skipped")))
+PY
+exit $status

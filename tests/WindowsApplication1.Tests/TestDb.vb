@@ -59,7 +59,9 @@ Public Module TestDb
     Private Sub Closer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Closer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If f.Modal Then
-                Messages.Add(String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)) & " " & f.Text)
+                ' Mono's message box draws its text from a private field.
+                Dim field As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Messages.Add(If(field IsNot Nothing, CStr(field.GetValue(f)), f.Text))
                 f.DialogResult = If(Answer = DialogResult.None, DialogResult.OK, Answer)
             End If
         Next
