@@ -12,8 +12,8 @@ Public Class StartTests
         Global.WindowsApplication1.My.MySettings.Default.runtimeconnectionstring = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=/nonexistent/x.mdb"
         Dim f As dpopen = Global.WindowsApplication1.My.MyProject.Forms.dpopen
         f.FolderBrowserDialog1.SelectedPath = folder
-        Answer = DialogResult.Cancel
         StartCloser()
+        Answer = DialogResult.Cancel
         f.Show()
         Pump()
         Assert.Contains("ASHA RAO,", f.Label2.Text)

@@ -50,13 +50,20 @@ Public Module TestDb
     ' Closes each modal message box or dialog as it opens (answering with the button named in
     ' Answer, default the first), keeping its text in Messages.
     Public Answer As DialogResult = DialogResult.None
-    Private WithEvents Closer As New Timer With {.Interval = 50}
+    Private Closer As Timer
 
+    ' Call on the test's own thread before the screen opens: the timer ticks on that thread's
+    ' message loop, including a modal dialog's. Clears Messages and sets Answer back to OK.
     Public Sub StartCloser()
+        If Closer IsNot Nothing Then Closer.Dispose()
+        Messages.Clear()
+        Answer = DialogResult.None
+        Closer = New Timer With {.Interval = 50}
+        AddHandler Closer.Tick, AddressOf Closer_Tick
         Closer.Start()
     End Sub
 
-    Private Sub Closer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Closer.Tick
+    Private Sub Closer_Tick(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If f.Modal Then
                 ' Mono's message box draws its text from a private field.
