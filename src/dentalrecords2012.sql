@@ -77,7 +77,7 @@ CREATE TABLE Labwork (
     ID INTEGER PRIMARY KEY AUTOINCREMENT,
     wdate DATETIME,
     lname VARCHAR(30),
-    status VARCHAR(10),
+    status VARCHAR(10) COLLATE NOCASE, -- Jet compares text without regard to case: labpending's <> 'DELIVERED'
     wdesc LONGTEXT,
     [operator] VARCHAR(30),
     cdate DATETIME,
