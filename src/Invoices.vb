@@ -146,6 +146,7 @@ Public Class Invoices
         ' pnumber is taken from the patient selected in ListBox1 at save time, not when the
         ' invoice was started.
         PnumberTextBox.Text = ListBox1.SelectedValue
+        PnumberTextBox.DataBindings("Text").WriteValue() ' Mono's Validate and EndEdit leave a value set in code unwritten.
         ' Validate pushes the active control's edit to its binding before EndEdit commits the row.
         Me.Validate()
         Me.InvoiceBindingSource.EndEdit()
@@ -386,7 +387,7 @@ Public Class Invoices
             Dim three_digits As Int32 = num - int_part * 1000
 
             ' Convert this group into words.
-            result = GroupToWords(three_digits) & " " & groups(group) & _
+            If three_digits > 0 Then result = GroupToWords(three_digits) & " " & groups(group) & _
                 ", " & result
 
             ' Get the next group of digits.

@@ -12,7 +12,7 @@ Public Class acquirefile
         ' destination paths start from.
         mdpath = Me.Dentalrecords2012DataSet.dmaster.Rows(0).Item("mname")
         ' Matches RadioButton1, which starts checked, so the default category is pictures.
-        mfolder = "\dpics\"
+        mfolder = "/dpics/"
         ' The patient subfolder name comes from the addfiles form's label, so that form must have
         ' set it before this one opens.
         Label1.Text = addfiles.Label1.Text
@@ -21,19 +21,19 @@ Public Class acquirefile
 
     Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
         If RadioButton2.Checked = True Then
-            mfolder = "\rvg\"
+            mfolder = "/rvg/"
         End If
     End Sub
 
     Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
         If RadioButton3.Checked = True Then
-            mfolder = "\opg\"
+            mfolder = "/opg/"
         End If
     End Sub
 
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
         If RadioButton1.Checked = True Then
-            mfolder = "\dpics\"
+            mfolder = "/dpics/"
         End If
     End Sub
 

@@ -23,7 +23,7 @@ Public Class addfiles
             geninfo.Show()
         Else
             mdpath = Me.Dentalrecords2012DataSet.dmaster.Rows(0).Item("mname")
-            mfolder = "\dpics\"
+            mfolder = "/dpics/"
             ' Label1 is bound to the patient name, which also serves as the name of the patient's
             ' folder.
             Dim pfolder As String = Trim(Me.Label1.Text)
@@ -257,31 +257,31 @@ Public Class addfiles
                     ' Only a file that exists on disk takes a slot. A missing one still advances
                     ' reccount, so it counts toward the page offset, and the next row overwrites
                     ' its name in fnames.
-                    If My.Computer.FileSystem.FileExists(directory & msubfolder & "\" & fnames(fileid)) Then
-                        If fileid = 1 Then PictureBox1.Image = Image.FromFile(directory & msubfolder & "\" & fnames(fileid))
-                        If fileid = 2 Then PictureBox2.Image = Image.FromFile(directory & msubfolder & "\" & fnames(fileid))
-                        If fileid = 3 Then PictureBox3.Image = Image.FromFile(directory & msubfolder & "\" & fnames(fileid))
-                        If fileid = 4 Then PictureBox4.Image = Image.FromFile(directory & msubfolder & "\" & fnames(fileid))
-                        If fileid = 5 Then PictureBox5.Image = Image.FromFile(directory & msubfolder & "\" & fnames(fileid))
-                        If fileid = 6 Then PictureBox6.Image = Image.FromFile(directory & msubfolder & "\" & fnames(fileid))
-                        If fileid = 7 Then PictureBox7.Image = Image.FromFile(directory & msubfolder & "\" & fnames(fileid))
-                        If fileid = 8 Then PictureBox8.Image = Image.FromFile(directory & msubfolder & "\" & fnames(fileid))
-                        If fileid = 9 Then PictureBox9.Image = Image.FromFile(directory & msubfolder & "\" & fnames(fileid))
-                        If fileid = 10 Then PictureBox10.Image = Image.FromFile(directory & msubfolder & "\" & fnames(fileid))
-                        If fileid = 11 Then PictureBox11.Image = Image.FromFile(directory & msubfolder & "\" & fnames(fileid))
-                        If fileid = 12 Then PictureBox12.Image = Image.FromFile(directory & msubfolder & "\" & fnames(fileid))
-                        If fileid = 13 Then PictureBox13.Image = Image.FromFile(directory & msubfolder & "\" & fnames(fileid))
-                        If fileid = 14 Then PictureBox14.Image = Image.FromFile(directory & msubfolder & "\" & fnames(fileid))
-                        If fileid = 15 Then PictureBox15.Image = Image.FromFile(directory & msubfolder & "\" & fnames(fileid))
-                        If fileid = 16 Then PictureBox16.Image = Image.FromFile(directory & msubfolder & "\" & fnames(fileid))
-                        If fileid = 17 Then PictureBox17.Image = Image.FromFile(directory & msubfolder & "\" & fnames(fileid))
-                        If fileid = 18 Then PictureBox18.Image = Image.FromFile(directory & msubfolder & "\" & fnames(fileid))
-                        If fileid = 19 Then PictureBox19.Image = Image.FromFile(directory & msubfolder & "\" & fnames(fileid))
-                        If fileid = 20 Then PictureBox20.Image = Image.FromFile(directory & msubfolder & "\" & fnames(fileid))
-                        If fileid = 21 Then PictureBox21.Image = Image.FromFile(directory & msubfolder & "\" & fnames(fileid))
-                        If fileid = 22 Then PictureBox22.Image = Image.FromFile(directory & msubfolder & "\" & fnames(fileid))
-                        If fileid = 23 Then PictureBox23.Image = Image.FromFile(directory & msubfolder & "\" & fnames(fileid))
-                        If fileid = 24 Then PictureBox24.Image = Image.FromFile(directory & msubfolder & "\" & fnames(fileid))
+                    If My.Computer.FileSystem.FileExists(directory & msubfolder & "/" & fnames(fileid)) Then
+                        If fileid = 1 Then PictureBox1.Image = Image.FromFile(directory & msubfolder & "/" & fnames(fileid))
+                        If fileid = 2 Then PictureBox2.Image = Image.FromFile(directory & msubfolder & "/" & fnames(fileid))
+                        If fileid = 3 Then PictureBox3.Image = Image.FromFile(directory & msubfolder & "/" & fnames(fileid))
+                        If fileid = 4 Then PictureBox4.Image = Image.FromFile(directory & msubfolder & "/" & fnames(fileid))
+                        If fileid = 5 Then PictureBox5.Image = Image.FromFile(directory & msubfolder & "/" & fnames(fileid))
+                        If fileid = 6 Then PictureBox6.Image = Image.FromFile(directory & msubfolder & "/" & fnames(fileid))
+                        If fileid = 7 Then PictureBox7.Image = Image.FromFile(directory & msubfolder & "/" & fnames(fileid))
+                        If fileid = 8 Then PictureBox8.Image = Image.FromFile(directory & msubfolder & "/" & fnames(fileid))
+                        If fileid = 9 Then PictureBox9.Image = Image.FromFile(directory & msubfolder & "/" & fnames(fileid))
+                        If fileid = 10 Then PictureBox10.Image = Image.FromFile(directory & msubfolder & "/" & fnames(fileid))
+                        If fileid = 11 Then PictureBox11.Image = Image.FromFile(directory & msubfolder & "/" & fnames(fileid))
+                        If fileid = 12 Then PictureBox12.Image = Image.FromFile(directory & msubfolder & "/" & fnames(fileid))
+                        If fileid = 13 Then PictureBox13.Image = Image.FromFile(directory & msubfolder & "/" & fnames(fileid))
+                        If fileid = 14 Then PictureBox14.Image = Image.FromFile(directory & msubfolder & "/" & fnames(fileid))
+                        If fileid = 15 Then PictureBox15.Image = Image.FromFile(directory & msubfolder & "/" & fnames(fileid))
+                        If fileid = 16 Then PictureBox16.Image = Image.FromFile(directory & msubfolder & "/" & fnames(fileid))
+                        If fileid = 17 Then PictureBox17.Image = Image.FromFile(directory & msubfolder & "/" & fnames(fileid))
+                        If fileid = 18 Then PictureBox18.Image = Image.FromFile(directory & msubfolder & "/" & fnames(fileid))
+                        If fileid = 19 Then PictureBox19.Image = Image.FromFile(directory & msubfolder & "/" & fnames(fileid))
+                        If fileid = 20 Then PictureBox20.Image = Image.FromFile(directory & msubfolder & "/" & fnames(fileid))
+                        If fileid = 21 Then PictureBox21.Image = Image.FromFile(directory & msubfolder & "/" & fnames(fileid))
+                        If fileid = 22 Then PictureBox22.Image = Image.FromFile(directory & msubfolder & "/" & fnames(fileid))
+                        If fileid = 23 Then PictureBox23.Image = Image.FromFile(directory & msubfolder & "/" & fnames(fileid))
+                        If fileid = 24 Then PictureBox24.Image = Image.FromFile(directory & msubfolder & "/" & fnames(fileid))
                         fileid += 1
                         ' A page holds 24 thumbnails, so the loop stops once slot 24 is filled.
                         If fileid > 24 Then Exit For
@@ -391,7 +391,7 @@ Public Class addfiles
         ' CheckedChanged also fires on the button being cleared, so only the newly checked button
         ' reloads.
         If RadioButton2.Checked Then
-            mfolder = "\rvg\"
+            mfolder = "/rvg/"
             ' Clearing the search boxes, TextBox3 in particular, makes picload list the folder for
             ' the new image type.
             TextBox2.Text = ""
@@ -411,7 +411,7 @@ Public Class addfiles
 
     Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
         If RadioButton3.Checked Then
-            mfolder = "\opg\"
+            mfolder = "/opg/"
             TextBox2.Text = ""
             TextBox3.Text = ""
             TextBox4.Text = ""
@@ -429,7 +429,7 @@ Public Class addfiles
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
 
         If RadioButton1.Checked Then
-            mfolder = "\dpics\"
+            mfolder = "/dpics/"
             TextBox2.Text = ""
             TextBox3.Text = ""
             TextBox4.Text = ""

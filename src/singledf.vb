@@ -115,6 +115,7 @@ Public Class singledf
 
         ' EndEdit must come before UpdateAll, or the changed keyword text stays pending and is not
         ' saved.
+        TextBox1.DataBindings("Text").WriteValue() ' Mono's Validate and EndEdit leave a value set in code unwritten.
         Me.Validate()
         Me.DdigitalBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Dentalrecords2012DataSet)
@@ -159,6 +160,7 @@ Public Class singledf
             End If
 
         End If
+        TextBox1.DataBindings("Text").WriteValue() ' Mono's Validate and EndEdit leave a value set in code unwritten.
         Me.Validate()
         Me.DdigitalBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Dentalrecords2012DataSet)

@@ -8,6 +8,7 @@ Public Class trplan
         ' The selected patient's ID goes into the bound pnumber before Validate and EndEdit commit
         ' the row, so a new plan is saved against that patient.
         PnumberTextBox.Text = ListBox1.SelectedValue
+        RichTextBox1.DataBindings("Text").WriteValue() ' Mono's Validate leaves the focused box's edit unwritten.
         Me.Validate()
         Me.TrplanBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Dentalrecords2012DataSet)

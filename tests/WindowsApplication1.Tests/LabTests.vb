@@ -1,0 +1,64 @@
+Imports WindowsApplication1
+
+' Laboratory Work (dpopen's tile) with the lab master and the pending jobs it opens.
+Public Class LabTests
+
+    Private Function LabFolder() As String
+        Dim folder As String = NewDataFolder()
+        Sql(folder, "dentalrecords2012.mdb", "INSERT INTO dpatient (pname) VALUES ('ASHA RAO')")
+        Sql(folder, "dentalrecords2012.mdb", "INSERT INTO dmaster (mname, mtype) VALUES ('CROWN', 'LWORK')")
+        Return folder
+    End Function
+
+    <Fact>
+    Public Sub LabJobIsRecordedForThePickedPatient()
+        StartCloser()
+        Dim folder As String = LabFolder()
+        Sql(folder, "dentalrecords2012.mdb", "INSERT INTO labmaster (lname) VALUES ('CERA LAB')")
+        Dim f As labwork = Global.WindowsApplication1.My.MyProject.Forms.labwork
+        f.Show()
+        Pump()
+        f.ListBox1.SelectedIndex = 0
+        f.Button1.PerformClick()
+        f.ComboBox1.Select()
+        f.ComboBox1.Text = "CERA LAB"
+        f.ComboBox2.Select()
+        f.ComboBox2.Text = "CROWN"
+        f.WdescTextBox.Select()
+        f.WdescTextBox.Text = "PFM crown 36"
+        f.StatusTextBox.Select()
+        f.StatusTextBox.Text = "SENT"
+        f.Button2.Select()
+        f.Button2.PerformClick()
+        Assert.Equal("CERA LAB|CROWN|PFM crown 36|SENT", Sql(folder, "dentalrecords2012.mdb", "SELECT lname||'|'||lwtype||'|'||wdesc||'|'||status FROM Labwork WHERE pnumber = 1"))
+        Assert.Equal(1, f.LabworkBindingSource.Count)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub LabMasterAddsALaboratoryAndPendingListLeavesDeliveredJobsOut()
+        StartCloser()
+        Dim folder As String = LabFolder()
+        Sql(folder, "dentalrecords2012.mdb", "INSERT INTO Labwork (lname, status, pnumber) VALUES ('CERA LAB', 'DELIVERED', 1)")
+        Sql(folder, "dentalrecords2012.mdb", "INSERT INTO Labwork (lname, status, pnumber) VALUES ('CERA LAB', 'SENT', 1)")
+        Dim f As labwork = Global.WindowsApplication1.My.MyProject.Forms.labwork
+        f.Show()
+        Pump()
+        f.Button3.PerformClick()
+        Dim a As addlab = Global.WindowsApplication1.My.MyProject.Forms.addlab
+        a.Button3.PerformClick()
+        a.LnameTextBox.Select()
+        a.LnameTextBox.Text = "SMILE DENTAL LAB"
+        a.Button1.Select()
+        a.Button1.PerformClick()
+        Assert.Equal(1L, Sql(folder, "dentalrecords2012.mdb", "SELECT COUNT(*) FROM labmaster WHERE lname = 'SMILE DENTAL LAB'"))
+        Assert.Contains("The Lab Master entry has been saved", Messages)
+        f.Button4.PerformClick()
+        Dim p As labpending = Global.WindowsApplication1.My.MyProject.Forms.labpending
+        Assert.Equal(1, p.LabworkBindingSource.Count)
+        Assert.Equal("SENT", p.Dentalrecords2012DataSet.Labwork(0).status)
+        a.Close()
+        p.Close()
+        f.Close()
+    End Sub
+End Class
