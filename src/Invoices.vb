@@ -128,6 +128,7 @@ Public Class Invoices
             BindingNavigatorAddNewItem.Enabled = True
             BindingNavigatorAddNewItem.Select()
             BindingNavigatorAddNewItem.PerformClick()
+            InvoiceBindingSource.MoveLast() ' Mono's AddNew leaves the position on the old row.
         Else
             BindingNavigatorMoveFirstItem.Available = True
             BindingNavigatorMoveLastItem.Available = True
@@ -170,6 +171,12 @@ Public Class Invoices
         ' Closing makes the next opening reread the counter and compute a fresh minno.
         Me.Close()
         Exit Sub
+    End Sub
+
+    Private Sub Invoices_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Mono refuses to close while an amount or unit box is empty: it can't parse "" into the
+        ' Integer column, so its validation on closing fails.
+        e.Cancel = False
     End Sub
 
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click

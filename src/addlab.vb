@@ -54,6 +54,7 @@ Public Class addlab
             ' The item must be enabled first, or PerformClick does nothing. The click both adds
             ' the row and runs the handler that unlocks the fields.
             BindingNavigatorAddNewItem.PerformClick()
+            LabmasterBindingSource.MoveLast() ' Mono's AddNew leaves the position on the old row.
         Else : BindingNavigatorMoveFirstItem.Available = True
             BindingNavigatorMoveLastItem.Available = True
             BindingNavigatorMoveNextItem.Available = True

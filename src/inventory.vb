@@ -84,6 +84,7 @@ Public Class inventory
         ' Disabling add again keeps to one pending new row at a time.
         BindingNavigatorAddNewItem.Enabled = False
         Me.Dentalrecords2012DataSet.inventory.pdateColumn.DefaultValue = Today.Date
+        Me.Dentalrecords2012DataSet.inventory.ldateColumn.DefaultValue = Today.Date ' Mono can't show a null date in LdateDateTimePicker.
         Me.Dentalrecords2012DataSet.inventory.categoryColumn.DefaultValue = "EQUIPMENT"
         Me.Dentalrecords2012DataSet.inventory.statusColumn.DefaultValue = "IN STOCK"
         BindingNavigatorMoveFirstItem.Available = False
@@ -120,6 +121,7 @@ Public Class inventory
             ' PerformClick does nothing on a disabled item, so the navigator's add button is
             ' enabled just before the click that makes the new row.
             BindingNavigatorAddNewItem.PerformClick()
+            InventoryBindingSource.MoveLast() ' Mono's AddNew leaves the position on the old row.
         Else
             BindingNavigatorMoveFirstItem.Available = True
             BindingNavigatorMoveLastItem.Available = True

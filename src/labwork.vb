@@ -33,6 +33,7 @@ Public Class labwork
         Dentalrecords2012DataSet.Labwork.wdateColumn.DefaultValue = Today.Date
         Dentalrecords2012DataSet.Labwork.cdateColumn.DefaultValue = Today.Date
         Me.LabworkBindingSource.AddNew()
+        Me.LabworkBindingSource.MoveLast()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

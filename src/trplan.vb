@@ -52,6 +52,7 @@ Public Class trplan
         Me.Dentalrecords2012DataSet.trplan.tdateColumn.DefaultValue = Today.Date
         PnumberTextBox.Text = IDTextBox.Text
         Me.Dentalrecords2012DataSet.trplan.pnumberColumn.DefaultValue = ListBox1.SelectedValue
+        BeginInvoke(New MethodInvoker(AddressOf TrplanBindingSource.MoveLast)) ' After the navigator's AddNew, which Mono leaves off the new row.
 
     End Sub
 

@@ -41,14 +41,17 @@ Public Class BillingTests
     Public Sub InvoiceIsSavedWithTheNextNumberOfTheSeriesAndBumpsTheCounter()
         StartCloser()
         Dim folder As String = BillFolder()
+        Sql(folder, "dentalrecords2012.mdb", "INSERT INTO Invoice (pnumber, inumber, amt01) VALUES (1, 'A\00041', 900)")
         Dim f As Invoices = NewInvoice()
         Assert.Equal("A\00042", f.InumberTextBox.Text)
         f.Button1.Select()
         f.Button1.PerformClick()
         Pump()
         Assert.Equal("A\00042", Sql(folder, "dentalrecords2012.mdb", "SELECT inumber FROM Invoice WHERE pnumber = 1 AND ihead01 = 'SCALING' AND amt02 = 250"))
+        Assert.Equal(900L, Sql(folder, "dentalrecords2012.mdb", "SELECT amt01 FROM Invoice WHERE inumber = 'A\00041'"))
         Assert.Equal(42L, Sql(folder, "dentalrecords2012.mdb", "SELECT inumber FROM SMSdata"))
         Assert.Contains("Will Now Update Bill Counter", Messages)
+        Assert.True(f.IsDisposed) ' closed, so the next opening rereads the counter
     End Sub
 
     <Fact>
@@ -96,6 +99,7 @@ Public Class BillingTests
     Public Sub InventoryEntryIsSavedAndFilteredByVendor()
         StartCloser()
         Dim folder As String = NewDataFolder()
+        Sql(folder, "dentalrecords2012.mdb", "INSERT INTO inventory (iname, vendor, pdate, ldate, units, status, category) VALUES ('BURS', 'ACME', ?, ?, 5, 'IN STOCK', 'EQUIPMENT')", Today, Today)
         Dim f As inventory = Global.WindowsApplication1.My.MyProject.Forms.inventory
         f.Show()
         Pump()
@@ -107,9 +111,11 @@ Public Class BillingTests
         f.Button1.Select()
         f.Button1.PerformClick()
         Assert.Equal(1L, Sql(folder, "dentalrecords2012.mdb", "SELECT COUNT(*) FROM inventory WHERE iname = 'GLOVES' AND vendor = 'DENTO SUPPLIES' AND units = 12 AND category = 'EQUIPMENT'"))
+        Assert.Equal("BURS", Sql(folder, "dentalrecords2012.mdb", "SELECT iname FROM inventory WHERE vendor = 'ACME'"))
         f.TextBox1.Text = "DENTO"
         Assert.Equal(1, f.InventoryBindingSource.Count)
-        f.TextBox1.Text = "ACME"
+        Assert.Equal("GLOVES", f.Dentalrecords2012DataSet.inventory(0).iname)
+        f.TextBox1.Text = "XYZ"
         Assert.Equal(0, f.InventoryBindingSource.Count)
         f.Close()
     End Sub
@@ -119,14 +125,17 @@ Public Class BillingTests
         StartCloser()
         Dim folder As String = BillFolder()
         Sql(folder, "dentalrecords2012.mdb", "INSERT INTO dpatient (pname) VALUES ('VIJAY K')")
+        Sql(folder, "dentalrecords2012.mdb", "INSERT INTO trplan (tdate, pnumber, [plan]) VALUES (?, 2, 'Scaling')", Today.AddDays(-7))
         Dim f As trplan = Global.WindowsApplication1.My.MyProject.Forms.trplan
         f.Show()
         Pump()
         f.ListBox1.SelectedIndex = 1
         f.BindingNavigatorAddNewItem.PerformClick()
+        Pump()
         Type(f.RichTextBox1, "RCT 36, crown")
         f.TrplanBindingNavigatorSaveItem.PerformClick()
         Assert.Equal(2L, Sql(folder, "dentalrecords2012.mdb", "SELECT pnumber FROM trplan WHERE [plan] = 'RCT 36, crown'"))
+        Assert.Equal(2L, Sql(folder, "dentalrecords2012.mdb", "SELECT COUNT(*) FROM trplan WHERE pnumber = 2"))
         f.Close()
     End Sub
 

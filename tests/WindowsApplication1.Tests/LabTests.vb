@@ -6,7 +6,9 @@ Public Class LabTests
     Private Function LabFolder() As String
         Dim folder As String = NewDataFolder()
         Sql(folder, "dentalrecords2012.mdb", "INSERT INTO dpatient (pname) VALUES ('ASHA RAO')")
+        Sql(folder, "dentalrecords2012.mdb", "INSERT INTO labmaster (lname) VALUES ('CERA LAB')")
         Sql(folder, "dentalrecords2012.mdb", "INSERT INTO dmaster (mname, mtype) VALUES ('CROWN', 'LWORK')")
+        Sql(folder, "dentalrecords2012.mdb", "INSERT INTO Labwork (lname, status, pnumber) VALUES ('CERA LAB', 'DELIVERED', 1)")
         Return folder
     End Function
 
@@ -14,7 +16,6 @@ Public Class LabTests
     Public Sub LabJobIsRecordedForThePickedPatient()
         StartCloser()
         Dim folder As String = LabFolder()
-        Sql(folder, "dentalrecords2012.mdb", "INSERT INTO labmaster (lname) VALUES ('CERA LAB')")
         Dim f As labwork = Global.WindowsApplication1.My.MyProject.Forms.labwork
         f.Show()
         Pump()
@@ -30,8 +31,8 @@ Public Class LabTests
         f.StatusTextBox.Text = "SENT"
         f.Button2.Select()
         f.Button2.PerformClick()
-        Assert.Equal("CERA LAB|CROWN|PFM crown 36|SENT", Sql(folder, "dentalrecords2012.mdb", "SELECT lname||'|'||lwtype||'|'||wdesc||'|'||status FROM Labwork WHERE pnumber = 1"))
-        Assert.Equal(1, f.LabworkBindingSource.Count)
+        Assert.Equal("CERA LAB|CROWN|PFM crown 36|SENT", Sql(folder, "dentalrecords2012.mdb", "SELECT lname||'|'||lwtype||'|'||wdesc||'|'||status FROM Labwork WHERE status = 'SENT'"))
+        Assert.Equal(2, f.LabworkBindingSource.Count)
         f.Close()
     End Sub
 
@@ -39,7 +40,6 @@ Public Class LabTests
     Public Sub LabMasterAddsALaboratoryAndPendingListLeavesDeliveredJobsOut()
         StartCloser()
         Dim folder As String = LabFolder()
-        Sql(folder, "dentalrecords2012.mdb", "INSERT INTO Labwork (lname, status, pnumber) VALUES ('CERA LAB', 'DELIVERED', 1)")
         Sql(folder, "dentalrecords2012.mdb", "INSERT INTO Labwork (lname, status, pnumber) VALUES ('CERA LAB', 'SENT', 1)")
         Dim f As labwork = Global.WindowsApplication1.My.MyProject.Forms.labwork
         f.Show()
@@ -51,7 +51,7 @@ Public Class LabTests
         a.LnameTextBox.Text = "SMILE DENTAL LAB"
         a.Button1.Select()
         a.Button1.PerformClick()
-        Assert.Equal(1L, Sql(folder, "dentalrecords2012.mdb", "SELECT COUNT(*) FROM labmaster WHERE lname = 'SMILE DENTAL LAB'"))
+        Assert.Equal("CERA LAB,SMILE DENTAL LAB", Sql(folder, "dentalrecords2012.mdb", "SELECT group_concat(lname) FROM labmaster"))
         Assert.Contains("The Lab Master entry has been saved", Messages)
         f.Button4.PerformClick()
         Dim p As labpending = Global.WindowsApplication1.My.MyProject.Forms.labpending
