@@ -213,6 +213,7 @@ Public Class addfiles
         ' A non-empty TextBox3 switches from listing the folder to a keyword search of the
         ' ddigital records.
         If Trim(TextBox3.Text) <> "" Then
+            msubfolder = Trim(msubfolder) ' The blank subfolder callers pass here is no folder under Mono.
             ' The bound patient ID is converted implicitly, so an empty box with no patient
             ' selected raises an error here, even when searching all patients.
             Dim mid As Integer = PnumberTextBox.Text

@@ -40,6 +40,8 @@ Public Class labwork
         Me.Validate()
         Me.LabworkBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Dentalrecords2012DataSet)
+        ' Reloaded so a job just added carries its database ID when it is saved again.
+        Me.LabworkTableAdapter.Fill(Me.Dentalrecords2012DataSet.Labwork)
         MsgBox("Lab work saved")
     End Sub
 

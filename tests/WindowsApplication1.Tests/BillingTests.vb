@@ -177,6 +177,9 @@ Public Class BillingTests
         Assert.Equal("CARIES", Sql(folder, "dentalrecords2012.mdb", "SELECT keyword FROM ddigital WHERE pnumber = 1"))
         Assert.Contains(CObj("CARIES"), s.ListBox1.Items.Cast(Of Object)())
         s.Close()
+        f.TextBox3.Text = "CARIES"
+        f.Button3.PerformClick()
+        Assert.NotNull(f.PictureBox1.Image)
         f.Close()
     End Sub
 End Class

@@ -33,6 +33,12 @@ Public Class LabTests
         f.Button2.PerformClick()
         Assert.Equal("CERA LAB|CROWN|PFM crown 36|SENT", Sql(folder, "dentalrecords2012.mdb", "SELECT lname||'|'||lwtype||'|'||wdesc||'|'||status FROM Labwork WHERE status = 'SENT'"))
         Assert.Equal(2, f.LabworkBindingSource.Count)
+        f.LabworkBindingSource.Position = f.LabworkBindingSource.Find("status", "SENT")
+        f.StatusTextBox.Select()
+        f.StatusTextBox.Text = "DELIVERED"
+        f.Button2.Select()
+        f.Button2.PerformClick()
+        Assert.Equal(2L, Sql(folder, "dentalrecords2012.mdb", "SELECT COUNT(*) FROM Labwork WHERE status = 'DELIVERED'"))
         f.Close()
     End Sub
 
