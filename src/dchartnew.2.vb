@@ -1,16 +1,16 @@
 Partial Public Class dchartnew
     Inherits System.Windows.Forms.Form
 
-    Private Sub dchart_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub dchart_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         Me.DmasterTableAdapter.FillBymtype(Me.DentalRecords2012DataSet.dmaster, "DPATH")
 
 
         ' Drops the first 22 characters of dpopen.Label1.Text and keeps the rest as the data
         ' folder. For example, a 30-character label gives Mid(text, 23, 8), and the folder becomes
-        ' those last 8 characters plus "\dch\". A label of exactly 22 characters gives "\dch\"
+        ' those last 8 characters plus "/dch/". A label of exactly 22 characters gives "/dch/"
         ' alone. A shorter one gives a negative length, and Mid throws ArgumentException.
-        mpath = Mid(dpopen.Label1.Text, 23, Len(dpopen.Label1.Text) - 22) & "\dch\"
+        mpath = Mid(dpopen.Label1.Text, 23, Len(dpopen.Label1.Text) - 22) & "/dch/"
         ' Only NO11.bmp is checked. If any other symbol file below is missing, Image.FromFile
         ' throws FileNotFoundException partway through the load.
         If My.Computer.FileSystem.FileExists(mpath & "NO11.bmp") = False Then

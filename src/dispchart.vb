@@ -9,7 +9,7 @@ Public Class dispchart
         ' the "DPATH" rows. Rows(0) then fails if there are none.
         Me.DmasterTableAdapter.FillBymtype(Me.Dentalrecords2012DataSet.dmaster, "DPATH")
         mpath = Me.Dentalrecords2012DataSet.dmaster.Rows(0).Item("mname")
-        mpath = Trim(mpath) + "\dch\"
+        mpath = Trim(mpath) + "/dch/"
         ' The patient number comes from dwdone, which must be open with a numeric ID, or CInt
         ' throws.
         mpnumber = CInt(dwdone.IDTextBox.Text)
