@@ -149,7 +149,7 @@ Public Class ChartTests
     End Sub
 
     <Fact>
-    Public Sub WorkDoneShowsThePatientsChart()
+    Public Sub WorkDoneShowsThePatientsChartAndPlans()
         StartCloser()
         Dim folder As String = PatientsFolder("ASHA RAO", "VIJAY K")
         Dim dpath As String = Path.Combine(Path.GetTempPath(), "dc" & Guid.NewGuid().ToString("N").Substring(0, 8))
@@ -157,6 +157,7 @@ Public Class ChartTests
         Sql(folder, Db, "INSERT INTO dmaster (mname, mtype) VALUES (?, 'DPATH')", dpath)
         Charted(folder, 2, "14", "EX", -3)
         Charted(folder, 1, "15", "EX", -3)
+        Sql(folder, Db, "INSERT INTO trplan (pnumber, [plan]) VALUES (2, 'RCT 36 then crown')")
         Dim f As dwdone = Global.WindowsApplication1.My.MyProject.Forms.dwdone
         f.Show()
         Pump()
@@ -170,6 +171,11 @@ Public Class ChartTests
         Assert.Equal(2, d.Button014.BackgroundImage.Width)
         Assert.NotEqual(2, If(d.Button15.BackgroundImage Is Nothing, 0, d.Button15.BackgroundImage.Width))
         d.Close()
+        f.Button5.PerformClick()
+        Dim v As vtrplan = Global.WindowsApplication1.My.MyProject.Forms.vtrplan
+        Assert.Equal("VIJAY K", v.Button5.Text)
+        Assert.Equal("RCT 36 then crown", v.Dentalrecords2012DataSet.trplan(0).plan)
+        v.Close()
         f.Close()
     End Sub
 End Class
