@@ -25,7 +25,7 @@ Public Class birthday
         For Each rowIDkaf In Me.SMSdataBindingSource.List 'reads the first row of SMS settings 
             email = rowIDkaf("username")
             email1 = rowIDkaf("password")
-            email2 = rowIDkaf("clinicname")
+            email2 = rowIDkaf("clinicname").ToString()
             Exit For
 
         Next
@@ -38,7 +38,7 @@ Public Class birthday
         Dim rowID As System.Data.DataRowView 'creates the object datarowview 
 
         For Each rowID In Me.DpatientBindingSource.List 'sends the greeting to each listed patient 
-            email3 = rowID("mobile")
+            email3 = rowID("mobile").ToString()
             ' Prepends "91" to the first 15 characters of the mobile number, so "9876543210"
             ' becomes "919876543210". Each send result shows in its own message box.
             MsgBox(SMS.SendSMS("91" & Mid(email3, 1, 15), TextBox1.Text, "SMSDNT")) 'TextBox.Text = message box 
