@@ -6,10 +6,10 @@ Public Class Analysis
         Me.DpatientTableAdapter.Fill(Me.Dentalrecords2012DataSet.dpatient)
         Me.AnalysisTableAdapter.Fill(Me.Dentalrecords2012DataSet.Analysis)
 
-        ' Both pickers start at the current date and time, so stepping From back one year makes
-        ' the default range the last twelve months. Opened on 15 March, From shows 15 March of the
-        ' previous year.
-        Me.DateTimePicker1.Value = DateAdd(DateInterval.Year, -1, Me.DateTimePicker1.Value)
+        ' Both pickers start at the current date and time; From steps back one year from the start
+        ' of today, so the default range is the last twelve months with both end days whole. Opened
+        ' on 15 March, From shows 15 March of the previous year.
+        Me.DateTimePicker1.Value = DateAdd(DateInterval.Year, -1, Me.DateTimePicker1.Value.Date)
 
     End Sub
 

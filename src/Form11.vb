@@ -3,7 +3,7 @@ Public Class Form11
     Private Sub Form11_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' The trimmed text is wrapped in % wildcards, so a blank box becomes %% and does not
         ' narrow the rows.
-        dfamilyTableAdapter.FillBydfilter(Me.dentalrecords2012DataSet.dfamily, reports.DateTimePicker1.Value, reports.DateTimePicker2.Value, "%" & Trim(reports.TextBox6.Text) & "%")
+        dfamilyTableAdapter.FillBydfilter(Me.dentalrecords2012DataSet.dfamily, reports.DateTimePicker1.Value.Date, reports.DateTimePicker2.Value, "%" & Trim(reports.TextBox6.Text) & "%")
         Dim sp(1) As Microsoft.Reporting.WinForms.ReportParameter
         ' Trim turns each date to text in the current culture's short-date form, with the time
         ' part dropped.

@@ -7,7 +7,7 @@ Public Class opwrep
     Private Sub opwrep_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Patients are loaded in full because the report's DataSet2 is bound to them.
         Me.DpatientTableAdapter.Fill(Me.Dentalrecords2012DataSet.dpatient)
-        Me.DworkTableAdapter.FillByopdate(Me.Dentalrecords2012DataSet.dwork, My.Forms.reports.ComboBox1.Text, My.Forms.reports.DateTimePicker1.Value, My.Forms.reports.DateTimePicker2.Value)
+        Me.DworkTableAdapter.FillByopdate(Me.Dentalrecords2012DataSet.dwork, My.Forms.reports.ComboBox1.Text, My.Forms.reports.DateTimePicker1.Value.Date, My.Forms.reports.DateTimePicker2.Value)
 
         Dim r1 As String
         ' Dates join in the current culture's date and time format, so the heading varies by
