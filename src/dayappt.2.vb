@@ -421,6 +421,7 @@ Partial Class dayappt
             Dim mrows As DataRowView
             ' This matches on chair and slot only, not date. It relies on the list holding just
             ' the rows loaded for the displayed date.
+            Me.DappointTableAdapter.FillBydate(Me.DenapptDataSet.dappoint, DateTimePicker1.Value)
             For Each mrows In Me.DappointBindingSource.List
                 If mrows("timeslot") = mtimeslot And mrows("chair") = mchair Then
                     mrows.Delete()
