@@ -23,6 +23,8 @@ Partial Class aslots
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
+        Dim IDLabel As System.Windows.Forms.Label
+        Dim TimeslotLabel As System.Windows.Forms.Label
         Me.Button5 = New System.Windows.Forms.Button()
         Me.SlotmasterBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.BindingNavigatorAddNewItem = New System.Windows.Forms.ToolStripButton()
@@ -37,20 +39,39 @@ Partial Class aslots
         Me.BindingNavigatorMoveLastItem = New System.Windows.Forms.ToolStripButton()
         Me.BindingNavigatorSeparator2 = New System.Windows.Forms.ToolStripSeparator()
         Me.SlotmasterBindingNavigatorSaveItem = New System.Windows.Forms.ToolStripButton()
-        Me.SlotmasterDataGridView = New System.Windows.Forms.DataGridView()
-        Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ListBox1 = New System.Windows.Forms.ListBox()
+        Me.IDTextBox = New System.Windows.Forms.TextBox()
+        Me.TimeslotTextBox = New System.Windows.Forms.TextBox()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.SlotmasterBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.DenapptDataSet = New WindowsApplication1.denapptDataSet()
         Me.SlotmasterTableAdapter = New WindowsApplication1.denapptDataSetTableAdapters.slotmasterTableAdapter()
         Me.TableAdapterManager = New WindowsApplication1.denapptDataSetTableAdapters.TableAdapterManager()
+        IDLabel = New System.Windows.Forms.Label()
+        TimeslotLabel = New System.Windows.Forms.Label()
         CType(Me.SlotmasterBindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SlotmasterBindingNavigator.SuspendLayout()
-        CType(Me.SlotmasterDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SlotmasterBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DenapptDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
+        '
+        'IDLabel
+        '
+        IDLabel.AutoSize = True
+        IDLabel.Location = New System.Drawing.Point(230, 83)
+        IDLabel.Name = "IDLabel"
+        IDLabel.Size = New System.Drawing.Size(18, 13)
+        IDLabel.TabIndex = 2
+        IDLabel.Text = "ID"
+        '
+        'TimeslotLabel
+        '
+        TimeslotLabel.AutoSize = True
+        TimeslotLabel.Location = New System.Drawing.Point(230, 110)
+        TimeslotLabel.Name = "TimeslotLabel"
+        TimeslotLabel.Size = New System.Drawing.Size(51, 13)
+        TimeslotLabel.TabIndex = 4
+        TimeslotLabel.Text = "Time Slot"
         '
         'Button5
         '
@@ -159,40 +180,43 @@ Partial Class aslots
         Me.SlotmasterBindingNavigatorSaveItem.Name = "SlotmasterBindingNavigatorSaveItem"
         Me.SlotmasterBindingNavigatorSaveItem.Text = "Save Data"
         '
-        'SlotmasterDataGridView
+        'ListBox1
         '
-        Me.SlotmasterDataGridView.AutoGenerateColumns = False
-        Me.SlotmasterDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.SlotmasterDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2})
-        Me.SlotmasterDataGridView.DataSource = Me.SlotmasterBindingSource
-        Me.SlotmasterDataGridView.Location = New System.Drawing.Point(12, 80)
-        Me.SlotmasterDataGridView.Name = "SlotmasterDataGridView"
-        Me.SlotmasterDataGridView.Size = New System.Drawing.Size(300, 520)
-        Me.SlotmasterDataGridView.TabIndex = 1
+        Me.ListBox1.DataSource = Me.SlotmasterBindingSource
+        Me.ListBox1.DisplayMember = "timeslot"
+        Me.ListBox1.FormattingEnabled = True
+        Me.ListBox1.Location = New System.Drawing.Point(12, 80)
+        Me.ListBox1.Name = "ListBox1"
+        Me.ListBox1.Size = New System.Drawing.Size(200, 420)
+        Me.ListBox1.TabIndex = 1
+        Me.ListBox1.ValueMember = "ID"
         '
-        'DataGridViewTextBoxColumn1
+        'IDTextBox
         '
-        Me.DataGridViewTextBoxColumn1.DataPropertyName = "ID"
-        Me.DataGridViewTextBoxColumn1.HeaderText = "ID"
-        Me.DataGridViewTextBoxColumn1.Name = "DataGridViewTextBoxColumn1"
-        Me.DataGridViewTextBoxColumn1.ReadOnly = True
-        Me.DataGridViewTextBoxColumn1.Width = 60
+        Me.IDTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SlotmasterBindingSource, "ID", True))
+        Me.IDTextBox.Enabled = False
+        Me.IDTextBox.Location = New System.Drawing.Point(290, 80)
+        Me.IDTextBox.Name = "IDTextBox"
+        Me.IDTextBox.Size = New System.Drawing.Size(49, 20)
+        Me.IDTextBox.TabIndex = 3
         '
-        'DataGridViewTextBoxColumn2
+        'TimeslotTextBox
         '
-        Me.DataGridViewTextBoxColumn2.DataPropertyName = "timeslot"
-        Me.DataGridViewTextBoxColumn2.HeaderText = "Time Slot"
-        Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
-        Me.DataGridViewTextBoxColumn2.Width = 180
+        Me.TimeslotTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SlotmasterBindingSource, "timeslot", True))
+        Me.TimeslotTextBox.Location = New System.Drawing.Point(290, 107)
+        Me.TimeslotTextBox.MaxLength = 50
+        Me.TimeslotTextBox.Name = "TimeslotTextBox"
+        Me.TimeslotTextBox.Size = New System.Drawing.Size(198, 20)
+        Me.TimeslotTextBox.TabIndex = 5
         '
         'Button1
         '
         Me.Button1.BackColor = System.Drawing.Color.Khaki
         Me.Button1.Enabled = False
         Me.Button1.Font = New System.Drawing.Font("Segoe Marker", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.Location = New System.Drawing.Point(330, 80)
+        Me.Button1.Location = New System.Drawing.Point(230, 145)
         Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(158, 145)
+        Me.Button1.Size = New System.Drawing.Size(258, 100)
         Me.Button1.TabIndex = 61
         Me.Button1.Text = "Only the first 20 time slots, in ID order, are shown in the appointment diary. The time slot text is the time shown and sent by SMS"
         Me.Button1.UseVisualStyleBackColor = False
@@ -224,9 +248,13 @@ Partial Class aslots
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(500, 612)
+        Me.ClientSize = New System.Drawing.Size(500, 512)
         Me.Controls.Add(Me.Button1)
-        Me.Controls.Add(Me.SlotmasterDataGridView)
+        Me.Controls.Add(TimeslotLabel)
+        Me.Controls.Add(Me.TimeslotTextBox)
+        Me.Controls.Add(IDLabel)
+        Me.Controls.Add(Me.IDTextBox)
+        Me.Controls.Add(Me.ListBox1)
         Me.Controls.Add(Me.Button5)
         Me.Controls.Add(Me.SlotmasterBindingNavigator)
         Me.Name = "aslots"
@@ -235,7 +263,6 @@ Partial Class aslots
         CType(Me.SlotmasterBindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()
         Me.SlotmasterBindingNavigator.ResumeLayout(False)
         Me.SlotmasterBindingNavigator.PerformLayout()
-        CType(Me.SlotmasterDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SlotmasterBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DenapptDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
@@ -256,9 +283,9 @@ Partial Class aslots
     Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
     Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SlotmasterBindingNavigatorSaveItem As System.Windows.Forms.ToolStripButton
-    Friend WithEvents SlotmasterDataGridView As System.Windows.Forms.DataGridView
-    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
+    Friend WithEvents IDTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TimeslotTextBox As System.Windows.Forms.TextBox
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents SlotmasterBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents DenapptDataSet As WindowsApplication1.denapptDataSet

@@ -1,11 +1,13 @@
 Public Class aslots
 
     Private Sub SlotmasterBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SlotmasterBindingNavigatorSaveItem.Click
-        ' Validate and EndEdit commit the grid's pending cell edit first, or UpdateAll would skip
+        ' Validate and EndEdit commit the pending box edit first, or UpdateAll would skip
         ' it.
         Me.Validate()
         Me.SlotmasterBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.DenapptDataSet)
+        ' Reloads so that rows added here carry the IDs the database gave them.
+        Me.SlotmasterTableAdapter.Fill(Me.DenapptDataSet.slotmaster)
         MsgBox("Time Slots Saved")
     End Sub
 
