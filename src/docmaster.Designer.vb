@@ -283,7 +283,7 @@ Partial Class docmaster
         '
         'SendemailCheckBox
         '
-        Me.SendemailCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.OpnameBindingSource, "sendemail", True))
+        Me.SendemailCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.OpnameBindingSource, "sendemail", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Indeterminate))
         Me.SendemailCheckBox.Location = New System.Drawing.Point(121, 162)
         Me.SendemailCheckBox.Name = "SendemailCheckBox"
         Me.SendemailCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -293,7 +293,7 @@ Partial Class docmaster
         '
         'SendtomasterCheckBox
         '
-        Me.SendtomasterCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.OpnameBindingSource, "sendtomaster", True))
+        Me.SendtomasterCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.OpnameBindingSource, "sendtomaster", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Indeterminate))
         Me.SendtomasterCheckBox.Location = New System.Drawing.Point(121, 192)
         Me.SendtomasterCheckBox.Name = "SendtomasterCheckBox"
         Me.SendtomasterCheckBox.Size = New System.Drawing.Size(104, 24)
