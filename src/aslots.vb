@@ -1,9 +1,9 @@
 Public Class aslots
 
     Private Sub SlotmasterBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SlotmasterBindingNavigatorSaveItem.Click
-        ' Validate and EndEdit commit the pending box edit first, or UpdateAll would skip
-        ' it.
-        Me.Validate()
+        ' ValidateChildren and EndEdit commit the pending box edit first (Validate alone does not
+        ' on Mono), or UpdateAll would skip it.
+        Me.ValidateChildren()
         Me.SlotmasterBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.DenapptDataSet)
         ' Reloads so that rows added here carry the IDs the database gave them.

@@ -3,7 +3,7 @@ Public Class docmaster
     Private Sub OpnameBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpnameBindingNavigatorSaveItem.Click
         ' Validate and EndEdit commit the current row's pending edits first, or UpdateAll would
         ' not save them.
-        Me.Validate()
+        Me.ValidateChildren()
         Me.OpnameBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.DenapptDataSet)
         MsgBox("Doctors Data Saved")
