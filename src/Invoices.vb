@@ -128,6 +128,7 @@ Public Class Invoices
             BindingNavigatorAddNewItem.Enabled = True
             BindingNavigatorAddNewItem.Select()
             BindingNavigatorAddNewItem.PerformClick()
+            InvoiceBindingSource.MoveLast() ' Mono's AddNew leaves the position on the old row.
         Else
             BindingNavigatorMoveFirstItem.Available = True
             BindingNavigatorMoveLastItem.Available = True
@@ -146,6 +147,7 @@ Public Class Invoices
         ' pnumber is taken from the patient selected in ListBox1 at save time, not when the
         ' invoice was started.
         PnumberTextBox.Text = ListBox1.SelectedValue
+        PnumberTextBox.DataBindings("Text").WriteValue() ' Mono's Validate and EndEdit leave a value set in code unwritten.
         ' Validate pushes the active control's edit to its binding before EndEdit commits the row.
         Me.Validate()
         Me.InvoiceBindingSource.EndEdit()
@@ -169,6 +171,12 @@ Public Class Invoices
         ' Closing makes the next opening reread the counter and compute a fresh minno.
         Me.Close()
         Exit Sub
+    End Sub
+
+    Private Sub Invoices_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Mono refuses to close while an amount or unit box is empty: it can't parse "" into the
+        ' Integer column, so its validation on closing fails.
+        e.Cancel = False
     End Sub
 
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
@@ -386,7 +394,7 @@ Public Class Invoices
             Dim three_digits As Int32 = num - int_part * 1000
 
             ' Convert this group into words.
-            result = GroupToWords(three_digits) & " " & groups(group) & _
+            If three_digits > 0 Then result = GroupToWords(three_digits) & " " & groups(group) & _
                 ", " & result
 
             ' Get the next group of digits.

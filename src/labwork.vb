@@ -33,12 +33,15 @@ Public Class labwork
         Dentalrecords2012DataSet.Labwork.wdateColumn.DefaultValue = Today.Date
         Dentalrecords2012DataSet.Labwork.cdateColumn.DefaultValue = Today.Date
         Me.LabworkBindingSource.AddNew()
+        Me.LabworkBindingSource.MoveLast()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Me.Validate()
         Me.LabworkBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Dentalrecords2012DataSet)
+        ' Reloaded so a job just added carries its database ID when it is saved again.
+        Me.LabworkTableAdapter.Fill(Me.Dentalrecords2012DataSet.Labwork)
         MsgBox("Lab work saved")
     End Sub
 

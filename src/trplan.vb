@@ -8,6 +8,7 @@ Public Class trplan
         ' The selected patient's ID goes into the bound pnumber before Validate and EndEdit commit
         ' the row, so a new plan is saved against that patient.
         PnumberTextBox.Text = ListBox1.SelectedValue
+        RichTextBox1.DataBindings("Text").WriteValue() ' Mono's Validate leaves the focused box's edit unwritten.
         Me.Validate()
         Me.TrplanBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Dentalrecords2012DataSet)
@@ -51,6 +52,7 @@ Public Class trplan
         Me.Dentalrecords2012DataSet.trplan.tdateColumn.DefaultValue = Today.Date
         PnumberTextBox.Text = IDTextBox.Text
         Me.Dentalrecords2012DataSet.trplan.pnumberColumn.DefaultValue = ListBox1.SelectedValue
+        BeginInvoke(New MethodInvoker(AddressOf TrplanBindingSource.MoveLast)) ' After the navigator's AddNew, which Mono leaves off the new row.
 
     End Sub
 
