@@ -207,7 +207,7 @@ Namespace dentalrecords2012DataSetTableAdapters
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("fname", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "fname", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(2) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(2).Connection = Me.Connection
-            Me._commandCollection(2).CommandText = "SELECT ID, fname, rdate, address, city, pin, state, country, phone1, phone2, familydue, familiypaid, mail, lvisit, fdetails FROM dfamily WHERE (DateValue(rdate) BETWEEN DateValue(?) AND DateValue(?)) AND (fname LIKE ?)"
+            Me._commandCollection(2).CommandText = "SELECT ID, fname, rdate, address, city, pin, state, country, phone1, phone2, familydue, familiypaid, mail, lvisit, fdetails FROM dfamily WHERE (rdate BETWEEN ? AND ?) AND (fname LIKE ?)"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("rdate", Global.System.Data.OleDb.OleDbType.[Date], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "rdate", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("rdate1", Global.System.Data.OleDb.OleDbType.[Date], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "rdate", Global.System.Data.DataRowVersion.Current, false, Nothing))

@@ -255,7 +255,7 @@ Namespace dentalrecords2012DataSetTableAdapters
             Me._commandCollection(7).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(8) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(8).Connection = Me.Connection
-            Me._commandCollection(8).CommandText = "SELECT ID, familyno, pname, rdate, birthdate, sex, occupation, complaint, health, stat, asa, category, mobile, emailid, referred, recall, lvisit, due, paid, pdetails, rxpland FROM dpatient WHERE (pname LIKE ?) AND (mobile LIKE ?) AND (category LIKE ?) AND (occupation LIKE ?) AND (DateValue(rdate) BETWEEN DateValue(?) AND DateValue(?))"
+            Me._commandCollection(8).CommandText = "SELECT ID, familyno, pname, rdate, birthdate, sex, occupation, complaint, health, stat, asa, category, mobile, emailid, referred, recall, lvisit, due, paid, pdetails, rxpland FROM dpatient WHERE (pname LIKE ?) AND (mobile LIKE ?) AND (category LIKE ?) AND (occupation LIKE ?) AND (rdate BETWEEN ? AND ?)"
             Me._commandCollection(8).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(8).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("pname", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "pname", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(8).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("mobile", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "mobile", Global.System.Data.DataRowVersion.Current, false, Nothing))

@@ -212,7 +212,7 @@ Namespace dentalrecords2012DataSetTableAdapters
             Me._commandCollection(3).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("wdate1", Global.System.Data.OleDb.OleDbType.[Date], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "wdate", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(4) = New Global.System.Data.OleDb.OleDbCommand()
             Me._commandCollection(4).Connection = Me.Connection
-            Me._commandCollection(4).CommandText = "SELECT ID, wdate, pnumber, due, paid, product, wtype, [operator], periods, CB, [units], workdone, rxname FROM dwork WHERE ([operator] = ?) AND (DateValue(wdate) BETWEEN DateValue(?) AND DateValue(?))"
+            Me._commandCollection(4).CommandText = "SELECT ID, wdate, pnumber, due, paid, product, wtype, [operator], periods, CB, [units], workdone, rxname FROM dwork WHERE ([operator] = ?) AND (wdate BETWEEN ? AND ?)"
             Me._commandCollection(4).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(4).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("operator", Global.System.Data.OleDb.OleDbType.VarWChar, 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "operator", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(4).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("wdate", Global.System.Data.OleDb.OleDbType.[Date], 0, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "wdate", Global.System.Data.DataRowVersion.Current, false, Nothing))
