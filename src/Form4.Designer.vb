@@ -542,7 +542,9 @@ Partial Class Form4
         '
         'FamilynoTextBox
         '
-        Me.FamilynoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DpatientBindingSource, "familyno", True))
+        ' Family number, due and paid are set in code and written by WriteValue: under Mono, closing
+        ' validates every box, and an empty number box fails to parse and keeps the form open.
+        Me.FamilynoTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DpatientBindingSource, "familyno", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.FamilynoTextBox.Enabled = False
         Me.FamilynoTextBox.Location = New System.Drawing.Point(929, 2)
         Me.FamilynoTextBox.Name = "FamilynoTextBox"
@@ -562,7 +564,9 @@ Partial Class Form4
         '
         'RdateDateTimePicker
         '
-        Me.RdateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.DpatientBindingSource, "rdate", True))
+        ' A null date shows as today (here and in the three date pickers below): Mono's binding
+        ' throws on a null date instead of leaving the picker as it is.
+        Me.RdateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.DpatientBindingSource, "rdate", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         Me.RdateDateTimePicker.Enabled = False
         Me.RdateDateTimePicker.Location = New System.Drawing.Point(358, 182)
         Me.RdateDateTimePicker.Name = "RdateDateTimePicker"
@@ -571,7 +575,7 @@ Partial Class Form4
         '
         'BirthdateDateTimePicker
         '
-        Me.BirthdateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.DpatientBindingSource, "birthdate", True))
+        Me.BirthdateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.DpatientBindingSource, "birthdate", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         Me.BirthdateDateTimePicker.Enabled = False
         Me.BirthdateDateTimePicker.Location = New System.Drawing.Point(160, 182)
         Me.BirthdateDateTimePicker.Name = "BirthdateDateTimePicker"
@@ -652,7 +656,7 @@ Partial Class Form4
         '
         'RecallDateTimePicker
         '
-        Me.RecallDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.DpatientBindingSource, "recall", True))
+        Me.RecallDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.DpatientBindingSource, "recall", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         Me.RecallDateTimePicker.Enabled = False
         Me.RecallDateTimePicker.Location = New System.Drawing.Point(77, 62)
         Me.RecallDateTimePicker.Name = "RecallDateTimePicker"
@@ -661,7 +665,7 @@ Partial Class Form4
         '
         'LvisitDateTimePicker
         '
-        Me.LvisitDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.DpatientBindingSource, "lvisit", True))
+        Me.LvisitDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.DpatientBindingSource, "lvisit", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         Me.LvisitDateTimePicker.Enabled = False
         Me.LvisitDateTimePicker.Location = New System.Drawing.Point(80, 88)
         Me.LvisitDateTimePicker.Name = "LvisitDateTimePicker"
@@ -671,7 +675,7 @@ Partial Class Form4
         'DueTextBox
         '
         Me.DueTextBox.BackColor = System.Drawing.Color.LightGreen
-        Me.DueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DpatientBindingSource, "due", True))
+        Me.DueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DpatientBindingSource, "due", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.DueTextBox.Enabled = False
         Me.DueTextBox.Location = New System.Drawing.Point(80, 114)
         Me.DueTextBox.Name = "DueTextBox"
@@ -681,7 +685,7 @@ Partial Class Form4
         'PaidTextBox
         '
         Me.PaidTextBox.BackColor = System.Drawing.Color.LightGreen
-        Me.PaidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DpatientBindingSource, "paid", True))
+        Me.PaidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DpatientBindingSource, "paid", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.PaidTextBox.Enabled = False
         Me.PaidTextBox.Location = New System.Drawing.Point(80, 136)
         Me.PaidTextBox.Name = "PaidTextBox"

@@ -134,6 +134,7 @@ Public Class Form4
         End If
         ' The selected dfamily ID becomes the patient's familyno through the text box binding.
         FamilynoTextBox.Text = ComboBox4.SelectedValue.ToString
+        FamilynoTextBox.DataBindings("Text").WriteValue() ' Mono's EndEdit leaves a value set in code unwritten.
         Label1.Text = ComboBox4.Text
         popfammem()
         
@@ -263,6 +264,7 @@ Public Class Form4
             ' it is enabled first.
             BindingNavigatorAddNewItem.Select()
             BindingNavigatorAddNewItem.PerformClick()
+            Me.DpatientBindingSource.MoveLast() ' Mono's AddNew leaves the old row current.
         Else
             BindingNavigatorMoveFirstItem.Available = True
             BindingNavigatorMoveLastItem.Available = True
@@ -404,6 +406,8 @@ Public Class Form4
         ' paid are bound columns, so these totals change the current row and are saved with it.
         DueTextBox.Text = Str(tdue)
         PaidTextBox.Text = Str(tpaid)
+        DueTextBox.DataBindings("Text").WriteValue() ' Mono's EndEdit leaves a value set in code unwritten.
+        PaidTextBox.DataBindings("Text").WriteValue()
         TextBox1.Text = Str(tdue - tpaid)
 
     End Sub

@@ -364,7 +364,9 @@ Partial Class family
         '
         'RdateDateTimePicker
         '
-        Me.RdateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.DfamilyBindingSource, "rdate", True))
+        ' A null date shows as today (and the mail flag below, bound by Checked, as unticked): Mono's
+        ' binding throws on a null value, and on a Boolean pushed to CheckState.
+        Me.RdateDateTimePicker.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.DfamilyBindingSource, "rdate", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today))
         Me.RdateDateTimePicker.Enabled = False
         Me.RdateDateTimePicker.Location = New System.Drawing.Point(96, 109)
         Me.RdateDateTimePicker.Name = "RdateDateTimePicker"
@@ -443,7 +445,9 @@ Partial Class family
         'FamilydueTextBox
         '
         Me.FamilydueTextBox.BackColor = System.Drawing.Color.LightGreen
-        Me.FamilydueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DfamilyBindingSource, "familydue", True))
+        ' Dues and paid are shown only: under Mono, closing validates every box, and an empty
+        ' number box fails to parse and keeps the form open.
+        Me.FamilydueTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DfamilyBindingSource, "familydue", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.FamilydueTextBox.Enabled = False
         Me.FamilydueTextBox.Location = New System.Drawing.Point(86, 30)
         Me.FamilydueTextBox.Name = "FamilydueTextBox"
@@ -453,7 +457,7 @@ Partial Class family
         'FamiliypaidTextBox
         '
         Me.FamiliypaidTextBox.BackColor = System.Drawing.Color.LightGreen
-        Me.FamiliypaidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DfamilyBindingSource, "familiypaid", True))
+        Me.FamiliypaidTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DfamilyBindingSource, "familiypaid", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.FamiliypaidTextBox.Enabled = False
         Me.FamiliypaidTextBox.Location = New System.Drawing.Point(85, 55)
         Me.FamiliypaidTextBox.Name = "FamiliypaidTextBox"
@@ -462,7 +466,7 @@ Partial Class family
         '
         'MailCheckBox
         '
-        Me.MailCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.DfamilyBindingSource, "mail", True))
+        Me.MailCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.DfamilyBindingSource, "mail", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.MailCheckBox.Location = New System.Drawing.Point(779, 235)
         Me.MailCheckBox.Name = "MailCheckBox"
         Me.MailCheckBox.Size = New System.Drawing.Size(40, 24)

@@ -86,6 +86,7 @@ Public Class family
             ' PerformClick has no effect on a disabled item, so the Add button must be enabled
             ' first.
             BindingNavigatorAddNewItem.PerformClick()
+            Me.DfamilyBindingSource.MoveLast() ' Mono's AddNew leaves the old row current.
         Else
             BindingNavigatorMoveFirstItem.Available = True
             BindingNavigatorMoveLastItem.Available = True

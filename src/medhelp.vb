@@ -1,6 +1,7 @@
 Public Class medhelp
 
     Private Sub MedicalhelpBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MedicalhelpBindingNavigatorSaveItem.Click
+        DetailsTextBox.DataBindings("Text").WriteValue() ' Mono's Validate leaves the focused box's edit unwritten.
         Me.Validate()
         ' Commit the pending row edit first; UpdateAll sends only changes already in the dataset.
         Me.MedicalhelpBindingSource.EndEdit()

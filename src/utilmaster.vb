@@ -6,6 +6,10 @@ Public Class utilmaster
     ''' throwing.
     ''' </summary>
     Private Sub DmasterBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DmasterBindingNavigatorSaveItem.Click
+        ' Mono's Validate and EndEdit leave the type set by the buttons and the focused box's edit unwritten.
+        MtypeTextBox.DataBindings("Text").WriteValue()
+        MnameTextBox.DataBindings("Text").WriteValue()
+        MdescTextBox.DataBindings("Text").WriteValue()
         Me.Validate()
         Me.DmasterBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Dentalrecords2012DataSet)
@@ -212,6 +216,13 @@ Public Class utilmaster
     End Sub
 
 
+
+    ''' <summary>
+    ''' Mono's BindingSource.AddNew leaves the old row current, so the navigator's new row is made current here.
+    ''' </summary>
+    Private Sub DmasterBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles DmasterBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(DmasterBindingSource(e.NewIndex), DataRowView).IsNew Then DmasterBindingSource.Position = e.NewIndex
+    End Sub
 
     ''' <summary>
     ''' The new row has no mtype yet, so the description box follows the filter code instead.
