@@ -1,7 +1,7 @@
 Public Class Takepic
 
     ''' <summary>
-    ''' The photo is saved as the Form4 patient's face picture, <data path>\face\face<ID>.jpg,
+    ''' The photo is saved as the Form4 patient's face picture, <data path>/face/face<ID>.jpg,
     ''' with the data path and ID that Form4 shows.
     ''' </summary>
     Private Sub Takepic_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
