@@ -99,6 +99,7 @@ Public Class addlab
             Button1.Enabled = True
             Button2.Text = "EXIT EDIT MODE"
             BackColor = Color.LemonChiffon
+            BindingNavigatorDeleteItem.Enabled = True ' Delete is offered in edit mode, as leaving it disables it again.
         ElseIf Button2.Text = "EXIT EDIT MODE" Then
             fsetfalse()
             BindingNavigatorDeleteItem.Enabled = False

@@ -40,4 +40,10 @@ Public Class geninfo
         Me.Close()
 
     End Sub
+
+    Private Sub geninfo_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Mono refuses to close while a margin box is empty (the blank row above leaves the tp
+        ' margins null): it can't parse "" into the Integer column, so its validation on closing fails.
+        e.Cancel = False
+    End Sub
 End Class
