@@ -13,6 +13,8 @@ Public Class aslots
 
     Private Sub aslots_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.SlotmasterTableAdapter.Fill(Me.DenapptDataSet.slotmaster)
+        ' Mono's AddNew leaves the current row selected: after "+" (whose own handler runs first) move to the new, last row.
+        AddHandler BindingNavigatorAddNewItem.Click, Sub() Me.SlotmasterBindingSource.MoveLast()
 
     End Sub
 End Class

@@ -11,6 +11,8 @@ Public Class docmaster
 
     Private Sub docmaster_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.OpnameTableAdapter.Fill(Me.DenapptDataSet.opname)
+        ' Mono's AddNew leaves the current row selected: after "+" (whose own handler runs first) move to the new, last row.
+        AddHandler BindingNavigatorAddNewItem.Click, Sub() Me.OpnameBindingSource.MoveLast()
 
     End Sub
 
