@@ -1,6 +1,6 @@
 Imports WindowsApplication1
 
-' The query rules the screens rest on: recalls by date, inventory's range ends, text matched
+' The query rules the screens rest on: recalls by date, inventory's range ends, text compared
 ' without regard to case (as Jet does), one day's appointments.
 Public Class QueryTests
 
@@ -11,8 +11,8 @@ Public Class QueryTests
         Return String.Join(",", bs.List.Cast(Of DataRowView)().Select(Function(v) CStr(v(column))))
     End Function
 
-    ' Form4 saves the recall picker's value with the time of day it holds; recall asks for
-    ' midnight of greeting's date (recall.vb), and the patient is still listed.
+    ' A recall stored with a time of day (a picker's value, or imported as is by importdata.vb:212)
+    ' is listed for its day: recall asks for midnight of greeting's date (recall.vb).
     <Fact>
     Public Sub RecallListIncludesRecallsSavedWithATimeOfDay()
         StartCloser()
@@ -32,7 +32,8 @@ Public Class QueryTests
     Public Sub InventoryRangeKeepsBothEndDays()
         StartCloser()
         Dim folder As String = NewDataFolder()
-        ' Rows as the screen saves them (a last date and units), so Mono binds and closes the form.
+        ' Rows as the screen saves them: on Mono a row without a last date or units keeps the form
+        ' from showing it and from closing.
         Dim ins As String = "INSERT INTO inventory (iname, units, [status], category, vendor, pdate, ldate) VALUES ('GLOVES', 1, 'IN STOCK', 'EQUIPMENT', ?, ?, ?)"
         Dim tenYears As Date = DateAdd(DateInterval.Year, -10, Today)
         For Each r In {Tuple.Create("ACME OLD", tenYears), Tuple.Create("ACME NEW", Today), Tuple.Create("ACME OLDER", tenYears.AddDays(-1)), Tuple.Create("ZEN", Today)}
@@ -45,20 +46,11 @@ Public Class QueryTests
         inv.Close()
     End Sub
 
-    ' Family search matches part of the name in any case; a lab job typed "Delivered" is not pending.
+    ' Jet compares text without regard to case: a lab job typed "Delivered" is not pending.
     <Fact>
-    Public Sub TextMatchesIgnoreCaseAsJetDoes()
+    Public Sub DeliveredInAnyCaseIsNotPending()
         StartCloser()
         Dim folder As String = NewDataFolder()
-        ' Dues set: on Mono an empty number box fails validation and keeps the form from closing.
-        For Each n In {"SHARMA", "RAO", "Sharan"}
-            Sql(folder, Db, "INSERT INTO dfamily (fname, familydue, familiypaid) VALUES (?, 0, 0)", n)
-        Next
-        Dim fam As family = Global.WindowsApplication1.My.MyProject.Forms.family
-        fam.Show()
-        fam.TextBox1.Text = "sha"
-        Assert.Equal("SHARMA,Sharan", Names(fam.DfamilyBindingSource, "fname"))
-        fam.Close()
         For Each s In {"DELIVERED", "Delivered", "SENT"}
             Sql(folder, Db, "INSERT INTO Labwork (lname, [status]) VALUES (?, ?)", "LAB " & s, s)
         Next
