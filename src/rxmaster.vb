@@ -12,15 +12,10 @@ Public Class rxmaster
 
     End Sub
 
-    ''' <summary>
-    ''' Mono's BindingSource.AddNew leaves the old row current, so the navigator's new row is made current here.
-    ''' </summary>
-    Private Sub RxtypesBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles RxtypesBindingSource.ListChanged
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(RxtypesBindingSource(e.NewIndex), DataRowView).IsNew Then RxtypesBindingSource.Position = e.NewIndex
-    End Sub
-
     Private Sub rxmaster_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.RxtypesTableAdapter.Fill(Me.Dentalrecords2012DataSet.rxtypes)
+        ' Mono's AddNew leaves the current row selected: after "+" (whose own handler runs first) move to the new, last row.
+        AddHandler BindingNavigatorAddNewItem.Click, Sub() Me.RxtypesBindingSource.MoveLast()
 
     End Sub
 End Class

@@ -23,6 +23,8 @@ Public Class utilmaster
     Private Sub Form6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.DmasterTableAdapter.Fill(Me.Dentalrecords2012DataSet.dmaster)
         mastertype()
+        ' Mono's AddNew leaves the current row selected: after "+" (whose own handler runs first) move to the new, last row.
+        AddHandler BindingNavigatorAddNewItem.Click, Sub() Me.DmasterBindingSource.MoveLast()
     End Sub
 
     ''' <summary>
@@ -216,13 +218,6 @@ Public Class utilmaster
     End Sub
 
 
-
-    ''' <summary>
-    ''' Mono's BindingSource.AddNew leaves the old row current, so the navigator's new row is made current here.
-    ''' </summary>
-    Private Sub DmasterBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles DmasterBindingSource.ListChanged
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(DmasterBindingSource(e.NewIndex), DataRowView).IsNew Then DmasterBindingSource.Position = e.NewIndex
-    End Sub
 
     ''' <summary>
     ''' The new row has no mtype yet, so the description box follows the filter code instead.
