@@ -18,12 +18,7 @@ Public Class ApptTests
         For Each t In {"09:00", "09:30", "10:00", "10:30"}
             Sql(folder, Db, "INSERT INTO slotmaster (timeslot) VALUES (?)", t)
         Next
-        Dim f As dpopen = Global.WindowsApplication1.My.MyProject.Forms.dpopen
-        f.FolderBrowserDialog1.SelectedPath = folder
-        Answer = DialogResult.Cancel
-        f.Show()
-        Pump()
-        Answer = DialogResult.None
+        Dim f As dpopen = MainMenu(folder)
         Messages.Clear()
         Return f
     End Function
@@ -36,10 +31,6 @@ Public Class ApptTests
         Return d
     End Function
 
-    Private Sub DoubleClick(ByVal c As Control)
-        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
-        Pump()
-    End Sub
 
     Private Sub Close(ByVal ParamArray forms() As Form)
         For Each f In forms
@@ -58,9 +49,9 @@ Public Class ApptTests
         Dim d As dayappt = OpenDay(menu)
         d.TextBox85.Text = "RAO"
         d.nameListBox1.SelectedIndex = 0
-        DoubleClick(d.nameListBox1)
+        Raise(d.nameListBox1, "OnDoubleClick", EventArgs.Empty)
         d.TextBox4.Text = "CLEANING"
-        DoubleClick(d.TextBox43)
+        Raise(d.TextBox43, "OnDoubleClick", EventArgs.Empty)
         Assert.Equal("ASHA RAO, CLEANING|9876543210|asha@x.in|DR ASHA|" & Today.ToString("yyyy-MM-dd HH:mm:ss"),
                      Sql(folder, Db, "SELECT pdetails || '|' || mobile || '|' || pemail || '|' || opname || '|' || adate FROM dappoint WHERE chair = 'C1' AND timeslot = 'TS02'"))
         Assert.Equal("ASHA RAO, CLEANING", d.TextBox43.Text)
@@ -78,10 +69,10 @@ Public Class ApptTests
         Dim menu As dpopen = OpenMenu(folder)
         Dim d As dayappt = OpenDay(menu)
         d.TextBox1.Text = "RAVI"
-        DoubleClick(d.TextBox64)
+        Raise(d.TextBox64, "OnDoubleClick", EventArgs.Empty)
         Assert.Equal(1L, Sql(folder, Db, "SELECT COUNT(*) FROM dappoint WHERE chair = 'C2' AND timeslot = 'TS01'"))
         d.TextBox1.Text = ""
-        DoubleClick(d.TextBox64)
+        Raise(d.TextBox64, "OnDoubleClick", EventArgs.Empty)
         Assert.Equal(0L, Sql(folder, Db, "SELECT COUNT(*) FROM dappoint"))
         Assert.Equal("", d.TextBox64.Text)
         Close(d, menu)
@@ -95,11 +86,11 @@ Public Class ApptTests
         Sql(folder, Db, "INSERT INTO dappoint (adate, chair, timeslot, pdetails, opname) VALUES (?, 'NA', 'TS03', 'LUNCH', 'DR ASHA')", Today)
         Dim d As dayappt = OpenDay(menu)
         d.TextBox1.Text = "RAVI"
-        DoubleClick(d.TextBox42)
+        Raise(d.TextBox42, "OnDoubleClick", EventArgs.Empty)
         Assert.Equal({"The doctor is not available for the selected appointment slot !!!"}, Messages.ToArray())
         Assert.Equal(0L, Sql(folder, Db, "SELECT COUNT(*) FROM dappoint WHERE chair = 'C1'"))
         d.Button2.PerformClick()
-        DoubleClick(d.TextBox42)
+        Raise(d.TextBox42, "OnDoubleClick", EventArgs.Empty)
         Assert.Equal("DR BALA", Sql(folder, Db, "SELECT opname FROM dappoint WHERE chair = 'C1' AND timeslot = 'TS03'"))
         Close(d, menu)
     End Sub
@@ -129,15 +120,15 @@ Public Class ApptTests
         Dim folder As String = Nothing
         Dim menu As dpopen = OpenMenu(folder)
         Dim d As dayappt = OpenDay(menu)
-        DoubleClick(d.Label6)
+        Raise(d.Label6, "OnDoubleClick", EventArgs.Empty)
         Dim dd As doctordiary = Global.WindowsApplication1.My.MyProject.Forms.doctordiary
         Assert.Equal("DR ASHA", dd.Label6.Text)
         dd.TextBox41.Text = "MEETING"
-        DoubleClick(dd.TextBox41)
+        Raise(dd.TextBox41, "OnDoubleClick", EventArgs.Empty)
         Assert.Equal("MEETING|DR ASHA|" & Today.ToString("yyyy-MM-dd HH:mm:ss"), Sql(folder, Db, "SELECT pdetails || '|' || opname || '|' || adate FROM dappoint WHERE chair = 'NA' AND timeslot = 'TS04'"))
         Assert.Equal(System.Drawing.Color.LightGray, dd.TextBox41.BackColor)
         dd.TextBox41.Text = ""
-        DoubleClick(dd.TextBox41)
+        Raise(dd.TextBox41, "OnDoubleClick", EventArgs.Empty)
         Assert.Equal(0L, Sql(folder, Db, "SELECT COUNT(*) FROM dappoint"))
         Close(dd, d, menu)
     End Sub

@@ -26,16 +26,8 @@ Public Class BillingTests
 
     ' Types into a box as a user does: focus moves there, and on to the next box or button
     ' validates it, which writes the bound value back.
-    Private Sub Type(ByVal c As Control, ByVal text As String)
-        c.Select()
-        c.Text = text
-    End Sub
 
     ' Raises a control's protected On<Event> as a click or double-click by the user does.
-    Private Sub Raise(ByVal c As Control, ByVal name As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {e})
-        Pump()
-    End Sub
 
     <Fact>
     Public Sub InvoiceIsSavedWithTheNextNumberOfTheSeriesAndBumpsTheCounter()

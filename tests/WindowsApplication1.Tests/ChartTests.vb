@@ -21,15 +21,6 @@ Public Class ChartTests
     End Sub
 
     ' dpopen started on the folder (its dialog answered Cancel keeps the path set beforehand).
-    Private Shared Function MainMenu(ByVal folder As String) As dpopen
-        Dim m As dpopen = Global.WindowsApplication1.My.MyProject.Forms.dpopen
-        m.FolderBrowserDialog1.SelectedPath = folder
-        Answer = DialogResult.Cancel
-        m.Show()
-        Pump()
-        Answer = DialogResult.OK
-        Return m
-    End Function
 
     ' dpopen's "Charting" tile, with the symbols in the folder dpopen is started on.
     Private Shared Function Charting(ByVal folder As String) As dchartnew
@@ -61,10 +52,6 @@ Public Class ChartTests
     End Sub
 
     ' Typed into a box as a user does: focus moves there, and leaving it later writes the value.
-    Private Shared Sub Type(ByVal box As Control, ByVal text As String)
-        box.Focus()
-        box.Text = text
-    End Sub
 
     <Fact>
     Public Sub WorkDoneRecordsWorkForAPatientAndPatientDataTotalsIt()

@@ -26,17 +26,8 @@ Public Class PatientTests
 
     ' Types into a box as a user does: focus moves there, and on to the next box or button
     ' validates it, which writes the bound value back.
-    Private Sub Type(ByVal c As Control, ByVal text As String)
-        c.Select()
-        c.Text = text
-    End Sub
 
     ' Clicks a button as a user does: focus moves to it first.
-    Private Sub Click(ByVal b As Button)
-        b.Select()
-        b.PerformClick()
-        Pump()
-    End Sub
 
     <Fact>
     Public Sub AddPatientBelowTheDemoCap()

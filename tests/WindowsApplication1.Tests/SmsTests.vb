@@ -12,12 +12,7 @@ Public Class SmsTests
         StartCloser()
         folder = NewDataFolder()
         Environment.SetEnvironmentVariable("SMSGATEWAY_DIR", Path.Combine(folder, "gateway"))
-        Dim f As dpopen = Global.WindowsApplication1.My.MyProject.Forms.dpopen
-        f.FolderBrowserDialog1.SelectedPath = folder
-        Answer = DialogResult.Cancel
-        f.Show()
-        Pump()
-        Answer = DialogResult.None
+        Dim f As dpopen = MainMenu(folder)
         Return f
     End Function
 
@@ -26,11 +21,6 @@ Public Class SmsTests
     End Sub
 
     ' Types into a box and leaves it, as a user does: leaving it is what writes a bound value.
-    Private Sub Type(ByVal box As TextBox, ByVal text As String)
-        box.Focus()
-        box.Text = text
-        box.FindForm().SelectNextControl(box, True, True, True, True)
-    End Sub
 
     Private Function Outbox(ByVal folder As String) As String()
         Dim file As String = Path.Combine(folder, "gateway", "outbox.txt")
@@ -49,7 +39,7 @@ Public Class SmsTests
         Dim s As SMSinfo = Global.WindowsApplication1.My.MyProject.Forms.SMSinfo
         Type(s.UsernameTextBox, "clinic")
         Type(s.PasswordTextBox, "secret")
-        s.Button2.PerformClick()
+        Click(s.Button2)
 
         menu.Button40.PerformClick()
         Dim g As greeting = Global.WindowsApplication1.My.MyProject.Forms.greeting
@@ -134,7 +124,7 @@ Public Class SmsTests
         Type(s.SmtpserverTextBox, "smtp.example.org")
         s.Button3.PerformClick()
         Assert.Equal("100", s.Button4.Text)
-        s.Button2.PerformClick()
+        Click(s.Button2)
         Assert.Equal("SMS Data has been updated", Messages.Last())
         Assert.True(s.IsDisposed)
         Assert.Equal("clinic|secret|smtp.example.org", Sql(folder, "dentalrecords2012.mdb", "SELECT Username || '|' || [Password] || '|' || smtpserver FROM SMSdata"))
@@ -152,14 +142,14 @@ Public Class SmsTests
         Type(f.CaddressTextBox, "12 MG ROAD")
         Type(f.IseriesTextBox, "SC")
         Type(f.ItopmarginTextBox, "40")
-        f.Button2.PerformClick()
+        Click(f.Button2)
         Assert.Equal("General Data has been updated", Messages.Last())
         Assert.Equal("SMILE CLINIC|12 MG ROAD|SC|40", Sql(folder, "dentalrecords2012.mdb", "SELECT clinicname || '|' || caddress || '|' || iseries || '|' || itopmargin FROM SMSdata"))
 
         menu.Button41.PerformClick()
         Dim s As SMSinfo = Global.WindowsApplication1.My.MyProject.Forms.SMSinfo
         Type(s.UsernameTextBox, "clinic")
-        s.Button2.PerformClick()
+        Click(s.Button2)
         Assert.Equal("1|clinic|SMILE CLINIC", Sql(folder, "dentalrecords2012.mdb", "SELECT count(*) || '|' || max(Username) || '|' || max(clinicname) FROM SMSdata"))
         menu.Close()
     End Sub

@@ -74,6 +74,37 @@ Public Module TestDb
         Next
     End Sub
 
+    ' Opens the main menu on the folder, answering its folder dialog as the user who picks it.
+    Public Function MainMenu(ByVal folder As String) As Global.WindowsApplication1.dpopen
+        Dim f As Global.WindowsApplication1.dpopen = Global.WindowsApplication1.My.MyProject.Forms.dpopen
+        f.FolderBrowserDialog1.SelectedPath = folder
+        Answer = DialogResult.Cancel
+        f.Show()
+        Pump()
+        Answer = DialogResult.None
+        Return f
+    End Function
+
+    ' Types into a box as a user does: the box takes the focus, so moving on from it later writes
+    ' the bound value (Mono's Validate does nothing).
+    Public Sub Type(ByVal box As Control, ByVal text As String)
+        box.Focus()
+        box.Text = text
+    End Sub
+
+    ' Clicks a button as a user does: the button takes the focus first.
+    Public Sub Click(ByVal b As Button)
+        b.Select()
+        b.PerformClick()
+        Pump()
+    End Sub
+
+    ' Raises a control's event through its protected On<Event> method, e.g. "OnDoubleClick".
+    Public Sub Raise(ByVal c As Control, ByVal name As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {e})
+        Pump()
+    End Sub
+
     ' Lets the form's queued events run.
     Public Sub Pump()
         For i As Integer = 1 To 5
