@@ -61,4 +61,10 @@ Public Class dwdone
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         printrx.Show()
     End Sub
+
+    Private Sub dwdone_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Mono refuses to close while an empty number box (a work row's due, paid, production, periods or units): it can't parse "" into the Integer column, so its
+        ' validation on closing fails.
+        e.Cancel = False
+    End Sub
 End Class

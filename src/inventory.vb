@@ -167,4 +167,10 @@ Public Class inventory
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
         labwork.Show()
     End Sub
+
+    Private Sub inventory_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Mono refuses to close while the units box of an entry saved without units is empty: it can't parse "" into the Integer column, so its
+        ' validation on closing fails.
+        e.Cancel = False
+    End Sub
 End Class

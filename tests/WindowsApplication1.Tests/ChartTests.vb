@@ -83,6 +83,12 @@ Public Class ChartTests
         p.Button6.PerformClick()
         Assert.Equal(" 300", p.TextBox1.Text)
         p.Close()
+        f.Close()
+        Assert.True(f.IsDisposed, "Work Done closes with a work row shown")
+        f = Global.WindowsApplication1.My.MyProject.Forms.dwdone
+        f.Show()
+        Pump()
+        f.ListBox1.SelectedIndex = 0
         f.Button3.PerformClick()
         Assert.Equal(CLng(0), Sql(folder, Db, "SELECT COUNT(*) FROM dwork"))
         f.Close()
