@@ -1,4 +1,4 @@
-' Stand-in for the Jet SQL functions Day, Month, DateValue and Nz that queries run through System.Data.OleDb use (the Jet OLE DB
+' Stand-in for the Jet SQL functions Day, Month and DateValue that queries run through System.Data.OleDb use (the Jet OLE DB
 ' provider is not served on this platform): SQLite functions, which Mono.Data.Sqlite binds to every connection it opens
 ' (it registers the SqliteFunction classes of the assemblies that reference it). Dates arrive as the stored text.
 Namespace Global.System.Data.OleDb
@@ -31,16 +31,6 @@ Namespace Global.System.Data.OleDb
         Public Overrides Function Invoke(args As Object()) As Object
             If TypeOf args(0) Is Global.System.DBNull Then Return Global.System.DBNull.Value
             Return Global.System.Convert.ToDateTime(args(0), Global.System.Globalization.CultureInfo.InvariantCulture).Date.ToString("yyyy-MM-dd HH:mm:ss", Global.System.Globalization.CultureInfo.InvariantCulture)
-        End Function
-    End Class
-
-    <Global.Mono.Data.Sqlite.SqliteFunction(Name:="Nz", Arguments:=2, FuncType:=Global.Mono.Data.Sqlite.FunctionType.Scalar)>
-    Friend NotInheritable Class JetNzFunction
-        Inherits Global.Mono.Data.Sqlite.SqliteFunction
-
-        Public Overrides Function Invoke(args As Object()) As Object
-            If TypeOf args(0) Is Global.System.DBNull Then Return args(1)
-            Return args(0)
         End Function
     End Class
 
