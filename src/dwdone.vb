@@ -33,6 +33,7 @@ Public Class dwdone
         Dentalrecords2012DataSet.dwork.pnumberColumn.DefaultValue = CInt(IDTextBox.Text)
         Dentalrecords2012DataSet.dwork.wdateColumn.DefaultValue = Today.Date
         Me.DworkBindingSource.AddNew()
+        Me.DworkBindingSource.MoveLast()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
