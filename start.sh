@@ -1,10 +1,11 @@
 #!/bin/bash
 # Starts the program under Mono (inside Xvfb where there is no display). The data folder
-# (first argument, default ~/dentaldata) is made when missing: the two databases from the
-# schema files in src/, and the folders the screens read, with blank chart symbols.
+# (first argument, default /DENTALDATA: a path all in capitals, see the README) is made when
+# missing: the two databases from the schema files in src/, and the folders the screens read,
+# with blank chart symbols.
 set -euo pipefail
 cd "$(dirname "$0")"
-data="${1:-$HOME/dentaldata}"
+data="${1:-/DENTALDATA}"
 if [ ! -d "$data" ]; then
   mkdir -p "$data/face" "$data/dch"
   sqlite3 "$data/dentalrecords2012.mdb" < src/dentalrecords2012.sql

@@ -212,8 +212,8 @@ Public Class addfiles
         Next
         ' A non-empty TextBox3 switches from listing the folder to a keyword search of the
         ' ddigital records.
+        msubfolder = Trim(msubfolder) ' The blank subfolder callers pass here is no folder under Mono (Windows drops the blanks).
         If Trim(TextBox3.Text) <> "" Then
-            msubfolder = Trim(msubfolder) ' The blank subfolder callers pass here is no folder under Mono.
             ' The bound patient ID is converted implicitly, so an empty box with no patient
             ' selected raises an error here, even when searching all patients.
             Dim mid As Integer = PnumberTextBox.Text

@@ -1,5 +1,6 @@
 -- Schema of denappt.mdb (a SQLite file opened through the stubs/OleDb stand-in):
--- tables and columns as in the typed denapptDataSet, in its column order.
+-- tables and columns as in the typed denapptDataSet, in its column order. As in Jet, a Yes/No column holds No when no
+-- value is given.
 CREATE TABLE dappoint (
     ID INTEGER PRIMARY KEY AUTOINCREMENT,
     adate DATETIME,
@@ -22,8 +23,8 @@ CREATE TABLE opname (
     opname VARCHAR(30),
     mobile VARCHAR(15),
     oemail VARCHAR(100),
-    sendemail BIT,
-    sendtomaster BIT
+    sendemail BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+    sendtomaster BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0
 );
 
 CREATE TABLE slotmaster (

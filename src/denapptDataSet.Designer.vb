@@ -1223,6 +1223,8 @@ Partial Public Class denapptDataSet
             Me.columnopname.MaxLength = 30
             Me.columnmobile.MaxLength = 15
             Me.columnoemail.MaxLength = 100
+            Me.columnsendemail.DefaultValue = CType(false,Boolean)
+            Me.columnsendtomaster.DefaultValue = CType(false,Boolean)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

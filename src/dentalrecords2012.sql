@@ -1,10 +1,11 @@
 -- Schema of dentalrecords2012.mdb (a SQLite file opened through the stubs/OleDb stand-in):
--- tables and columns as in the typed dentalrecords2012DataSet, in its column order.
+-- tables and columns as in the typed dentalrecords2012DataSet, in its column order. As in Jet, a Yes/No column holds No
+-- when no value is given, and text that queries compare with = compares without regard to case (COLLATE NOCASE).
 CREATE TABLE ddigital (
     ID INTEGER PRIMARY KEY AUTOINCREMENT,
     pnumber INTEGER,
     dtype VARCHAR(5),
-    ddname VARCHAR(255),
+    ddname VARCHAR(255) COLLATE NOCASE,
     keyword VARCHAR(255)
 );
 
@@ -21,7 +22,7 @@ CREATE TABLE dfamily (
     phone2 VARCHAR(15),
     familydue INTEGER,
     familiypaid INTEGER,
-    mail BIT,
+    mail BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
     lvisit DATETIME,
     fdetails LONGTEXT
 );
@@ -29,7 +30,7 @@ CREATE TABLE dfamily (
 CREATE TABLE dmaster (
     ID INTEGER PRIMARY KEY AUTOINCREMENT,
     mname VARCHAR(30),
-    mtype VARCHAR(5),
+    mtype VARCHAR(5) COLLATE NOCASE,
     mdesc VARCHAR(255)
 );
 
@@ -65,7 +66,7 @@ CREATE TABLE dwork (
     paid INTEGER,
     product INTEGER,
     wtype VARCHAR(30),
-    [operator] VARCHAR(30),
+    [operator] VARCHAR(30) COLLATE NOCASE,
     periods INTEGER,
     CB VARCHAR(1),
     units INTEGER,
@@ -77,7 +78,7 @@ CREATE TABLE Labwork (
     ID INTEGER PRIMARY KEY AUTOINCREMENT,
     wdate DATETIME,
     lname VARCHAR(30),
-    status VARCHAR(10) COLLATE NOCASE, -- Jet compares text without regard to case: labpending's <> 'DELIVERED'
+    status VARCHAR(10) COLLATE NOCASE,
     wdesc LONGTEXT,
     [operator] VARCHAR(30),
     cdate DATETIME,
@@ -143,6 +144,13 @@ CREATE TABLE SMSdata (
     tptopmargin INTEGER,
     tpleftmargin INTEGER
 );
+
+-- The one settings row that Billing, Treatment Plan, the SMS screens and the settings screens read: the blank texts that
+-- geninfo and SMSinfo give a row they make, and zero numbers.
+INSERT INTO SMSdata (Username, [Password], ginfo, balance, clinicname, caddress, ccity, cpin, iseries, inumber, rnumber, itopmargin,
+    ileftmargin, rtopmargin, rleftmargin, reptopmargin, repleftmargin, rxtopmargin, rxleftmargin, lntopmargin, lnleftmargin,
+    tptopmargin, tpleftmargin)
+    VALUES ('   ', '   ', '    ', 0, '    ', '    ', '    ', '   ', '   ', 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0);
 
 CREATE TABLE Invoice (
     ID INTEGER PRIMARY KEY AUTOINCREMENT,

@@ -7,7 +7,7 @@ Public Class BillingTests
     Private Function BillFolder() As String
         Dim folder As String = NewDataFolder()
         Sql(folder, "dentalrecords2012.mdb", "INSERT INTO dpatient (pname) VALUES ('ASHA RAO')")
-        Sql(folder, "dentalrecords2012.mdb", "INSERT INTO SMSdata (clinicname, iseries, inumber, itopmargin, ileftmargin, rtopmargin, rleftmargin, tptopmargin, tpleftmargin) VALUES ('SMILE CLINIC', 'A', 41, 0, 0, 0, 0, 0, 0)")
+        Sql(folder, "dentalrecords2012.mdb", "UPDATE SMSdata SET clinicname = 'SMILE CLINIC', iseries = 'A', inumber = 41")
         Return folder
     End Function
 
@@ -172,6 +172,10 @@ Public Class BillingTests
         f.TextBox3.Text = "CARIES"
         f.Button3.PerformClick()
         Assert.NotNull(f.PictureBox1.Image)
+        ' With the filter box empty SEARCH lists the top of the files folder.
+        f.TextBox3.Text = ""
+        f.Button3.PerformClick()
+        Assert.Null(f.PictureBox1.Image)
         f.Close()
     End Sub
 End Class

@@ -35,11 +35,12 @@ Public Class GridTests
         f.Close()
     End Sub
 
-    ' On a fresh folder geninfo makes the settings row itself, with its tp margins left empty.
+    ' On a folder without the settings row geninfo makes it itself, with its tp margins left empty.
     <Fact>
-    Public Sub GeneralInformationClosesAfterSavingOnAFreshFolder()
+    Public Sub GeneralInformationClosesAfterSavingOnAFolderWithoutSettings()
         StartCloser()
         Dim folder As String = NewDataFolder()
+        Sql(folder, "dentalrecords2012.mdb", "DELETE FROM SMSdata")
         Dim f As geninfo = Global.WindowsApplication1.My.MyProject.Forms.geninfo
         f.Show()
         Pump()

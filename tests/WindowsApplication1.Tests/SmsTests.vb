@@ -62,7 +62,7 @@ Public Class SmsTests
         menu.Close()
     End Sub
 
-    ' No settings row: the login stays blank and each send is refused. A patient with no mobile
+    ' No SMS login saved: the login stays blank and each send is refused. A patient with no mobile
     ' number does not stop the run: each listed patient gets a reported answer.
     <Fact>
     Public Sub GreetingsReportRefusedSendsAndGoOnPastAMissingMobile()
@@ -131,7 +131,7 @@ Public Class SmsTests
         menu.Close()
     End Sub
 
-    ' geninfo makes the settings row; SMSinfo then adds its login to that same row.
+    ' geninfo and SMSinfo both edit the one settings row that a new data folder ships with.
     <Fact>
     Public Sub GeneralInformationIsSavedOnTheSettingsRow()
         Dim folder As String = Nothing
