@@ -19,11 +19,12 @@ Public Class Form4
         Me.DmasterTableAdapter.FillByoccup(Me.Dentalrecords2012DataSet.dmaster)
         Me.DfamilyTableAdapter.Fill(Me.Dentalrecords2012DataSet.dfamily)
         Me.DpatientTableAdapter.Fill(Me.Dentalrecords2012DataSet.dpatient)
-        ' The count is taken once, from the full unfiltered fill. With 10 or more rows, adding is
-        ' switched off.
+        ' The count is taken from the full unfiltered fill, and a save adds the new patients to it.
+        ' With 10 or more, adding is switched off.
         mtotpat = DpatientBindingSource.Count
         If mtotpat > 9 Then
             Button3.Enabled = False
+            DpatientBindingSource.AllowNew = False ' and the navigator's "+" with it
             MsgBox("This is a demo version and can have only 10 patients")
         End If
         popfammem()
@@ -212,6 +213,7 @@ Public Class Form4
         ' Validate and EndEdit push pending control edits into the row. Without them UpdateAll
         ' would miss the last change.
         Me.Validate()
+        HealthTextBox.DataBindings("Text").WriteValue() ' The Health buttons set it in code, which Mono's EndEdit leaves unwritten.
         Me.DpatientBindingSource.EndEdit()
         Try
             If Trim(PnameTextBox.Text) = "" Then
@@ -220,13 +222,16 @@ Public Class Form4
             Else
                 ' The manager has adapters only for dpatient and dfamily, so only those tables are
                 ' saved.
+                mtotpat += Me.Dentalrecords2012DataSet.dpatient.Select("", "", DataViewRowState.Added).Length
                 Me.TableAdapterManager.UpdateAll(Me.Dentalrecords2012DataSet)
+                Me.DpatientBindingSource.ResetBindings(False) ' Mono's bound boxes don't show the ID a new patient was given.
                 fsetfalse()
                 Button2.Text = "EDIT PATIENT"
                 Me.BackColor = Color.Thistle
                 Button3.Enabled = True
                 If mtotpat > 9 Then
                     Button3.Enabled = False
+                    DpatientBindingSource.AllowNew = False
                     MsgBox("This is a demo version and can have only 10 patients")
                 End If
                 Button3.Text = "ADD NEW PATIENT"

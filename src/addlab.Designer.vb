@@ -331,7 +331,7 @@ Partial Class addlab
         'LnameTextBox
         '
         Me.LnameTextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-        Me.LnameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LabmasterBindingSource, "lname", True))
+        Me.LnameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LabmasterBindingSource, "lname", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.LnameTextBox.Enabled = False
         Me.LnameTextBox.Location = New System.Drawing.Point(58, 91)
         Me.LnameTextBox.MaxLength = 100
@@ -341,7 +341,7 @@ Partial Class addlab
         '
         'LaddressTextBox
         '
-        Me.LaddressTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LabmasterBindingSource, "laddress", True))
+        Me.LaddressTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LabmasterBindingSource, "laddress", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.LaddressTextBox.Enabled = False
         Me.LaddressTextBox.Location = New System.Drawing.Point(58, 117)
         Me.LaddressTextBox.MaxLength = 255
@@ -351,7 +351,7 @@ Partial Class addlab
         '
         'LcityTextBox
         '
-        Me.LcityTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LabmasterBindingSource, "lcity", True))
+        Me.LcityTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LabmasterBindingSource, "lcity", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.LcityTextBox.Enabled = False
         Me.LcityTextBox.Location = New System.Drawing.Point(58, 143)
         Me.LcityTextBox.MaxLength = 50
@@ -361,7 +361,7 @@ Partial Class addlab
         '
         'LpinTextBox
         '
-        Me.LpinTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LabmasterBindingSource, "lpin", True))
+        Me.LpinTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LabmasterBindingSource, "lpin", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.LpinTextBox.Enabled = False
         Me.LpinTextBox.Location = New System.Drawing.Point(375, 143)
         Me.LpinTextBox.MaxLength = 10
@@ -371,7 +371,7 @@ Partial Class addlab
         '
         'LemailTextBox
         '
-        Me.LemailTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LabmasterBindingSource, "lemail", True))
+        Me.LemailTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LabmasterBindingSource, "lemail", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.LemailTextBox.Enabled = False
         Me.LemailTextBox.Location = New System.Drawing.Point(58, 169)
         Me.LemailTextBox.MaxLength = 100
@@ -381,7 +381,7 @@ Partial Class addlab
         '
         'Lphone1TextBox
         '
-        Me.Lphone1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LabmasterBindingSource, "lphone1", True))
+        Me.Lphone1TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LabmasterBindingSource, "lphone1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Lphone1TextBox.Enabled = False
         Me.Lphone1TextBox.Location = New System.Drawing.Point(58, 195)
         Me.Lphone1TextBox.MaxLength = 15
@@ -391,7 +391,7 @@ Partial Class addlab
         '
         'Lphone2TextBox
         '
-        Me.Lphone2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LabmasterBindingSource, "lphone2", True))
+        Me.Lphone2TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LabmasterBindingSource, "lphone2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Lphone2TextBox.Location = New System.Drawing.Point(375, 198)
         Me.Lphone2TextBox.MaxLength = 15
         Me.Lphone2TextBox.Name = "Lphone2TextBox"
@@ -400,7 +400,7 @@ Partial Class addlab
         '
         'LmobileTextBox
         '
-        Me.LmobileTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LabmasterBindingSource, "lmobile", True))
+        Me.LmobileTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LabmasterBindingSource, "lmobile", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.LmobileTextBox.Location = New System.Drawing.Point(375, 224)
         Me.LmobileTextBox.MaxLength = 15
         Me.LmobileTextBox.Name = "LmobileTextBox"
@@ -410,7 +410,7 @@ Partial Class addlab
         'LcontactTextBox
         '
         Me.LcontactTextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-        Me.LcontactTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LabmasterBindingSource, "lcontact", True))
+        Me.LcontactTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.LabmasterBindingSource, "lcontact", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.LcontactTextBox.Location = New System.Drawing.Point(58, 227)
         Me.LcontactTextBox.MaxLength = 100
         Me.LcontactTextBox.Name = "LcontactTextBox"

@@ -202,7 +202,7 @@ Partial Class aslots
         '
         'TimeslotTextBox
         '
-        Me.TimeslotTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SlotmasterBindingSource, "timeslot", True))
+        Me.TimeslotTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SlotmasterBindingSource, "timeslot", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.TimeslotTextBox.Location = New System.Drawing.Point(290, 107)
         Me.TimeslotTextBox.MaxLength = 50
         Me.TimeslotTextBox.Name = "TimeslotTextBox"

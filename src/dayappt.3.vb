@@ -334,9 +334,12 @@ Partial Public Class dayappt
 
     End Sub
 
+    ' The slot box the user last chose (entered), for Button54: by its click the button has the focus.
+    Private w_slot As Control
+
     ''' <summary>
-    ''' Texts the patient in the focused slot cell a confirmation with the clinic name, date and
-    ''' slot time. The chair and slot come from the focused control's name. The mobile number comes
+    ''' Texts the patient in the last chosen slot cell a confirmation with the clinic name, date and
+    ''' slot time. The chair and slot come from that control's name. The mobile number comes
     ''' from the appointment rows reloaded for the picked date.
     ''' </summary>
     Private Sub Button54_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button54.Click
@@ -381,9 +384,9 @@ Partial Public Class dayappt
         w_str_chair = "  "
         w_mobile = "  "
         w_bal = " "
-        ' ActiveControl must be one of the slot text boxes named TextBoxNN. Its name is the only
-        ' link to the chair and slot.
-        w_obj = Me.ActiveControl
+        ' The slot text boxes are named TextBoxNN. The name is the only link to the chair and slot.
+        If w_slot Is Nothing Then Exit Sub
+        w_obj = w_slot
         w_varname = w_obj.Name.ToString
         ' Empty cells and cells showing "DITTO" get no message.
         If w_obj.Text = "DITTO" Or Trim(w_obj.Text) = "" Then

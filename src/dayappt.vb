@@ -85,6 +85,12 @@
         ' Assigning Value raises ValueChanged when the new date differs from the current one, so
         ' popaptable can run here before the chair and slot buttons below get their text.
         DateTimePicker1.Value = Today
+        ' Each slot box, as it is entered, becomes the one SMS Patient (Button54) texts.
+        For Each w_chair As GroupBox In {Chair1, Chair2, Chair3}
+            For Each w_box As Control In w_chair.Controls
+                AddHandler w_box.Enter, Sub(s, a) w_slot = s
+            Next
+        Next
 
         ' Weekday with vbSunday numbers Sunday as 1 through Saturday as 7, so a Wednesday gives 4.
         ' WeekdayName then reads that number against the system's first day of the week.

@@ -38,6 +38,12 @@ Public Class daysumform
         Label11.Text = Str(totaldue)
         Label12.Text = Str(totalpaid)
         Label14.Text = Str(count)
+        ' New patients: those registered (rdate) on the summary's day.
+        Dim registered As Integer = 0
+        For Each patient As DataRowView In DpatientBindingSource
+            If Not IsDBNull(patient("rdate")) AndAlso CDate(patient("rdate")).Date = reports.DateTimePicker2.Value.Date Then registered += 1
+        Next
+        Label9.Text = Str(registered)
         refresh()
 
     End Sub

@@ -256,7 +256,7 @@ Partial Class docmaster
         'OpnameTextBox
         '
         Me.OpnameTextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-        Me.OpnameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OpnameBindingSource, "opname", True))
+        Me.OpnameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OpnameBindingSource, "opname", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.OpnameTextBox.Location = New System.Drawing.Point(58, 86)
         Me.OpnameTextBox.MaxLength = 30
         Me.OpnameTextBox.Name = "OpnameTextBox"
@@ -265,7 +265,7 @@ Partial Class docmaster
         '
         'MobileTextBox
         '
-        Me.MobileTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OpnameBindingSource, "mobile", True))
+        Me.MobileTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OpnameBindingSource, "mobile", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.MobileTextBox.Location = New System.Drawing.Point(58, 113)
         Me.MobileTextBox.MaxLength = 15
         Me.MobileTextBox.Name = "MobileTextBox"
@@ -274,7 +274,7 @@ Partial Class docmaster
         '
         'OemailTextBox
         '
-        Me.OemailTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OpnameBindingSource, "oemail", True))
+        Me.OemailTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.OpnameBindingSource, "oemail", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.OemailTextBox.Location = New System.Drawing.Point(58, 137)
         Me.OemailTextBox.MaxLength = 100
         Me.OemailTextBox.Name = "OemailTextBox"
@@ -283,7 +283,7 @@ Partial Class docmaster
         '
         'SendemailCheckBox
         '
-        Me.SendemailCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.OpnameBindingSource, "sendemail", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Indeterminate))
+        Me.SendemailCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.OpnameBindingSource, "sendemail", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.SendemailCheckBox.Location = New System.Drawing.Point(121, 162)
         Me.SendemailCheckBox.Name = "SendemailCheckBox"
         Me.SendemailCheckBox.Size = New System.Drawing.Size(104, 24)
@@ -293,7 +293,7 @@ Partial Class docmaster
         '
         'SendtomasterCheckBox
         '
-        Me.SendtomasterCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.OpnameBindingSource, "sendtomaster", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, System.Windows.Forms.CheckState.Indeterminate))
+        Me.SendtomasterCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.OpnameBindingSource, "sendtomaster", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, False))
         Me.SendtomasterCheckBox.Location = New System.Drawing.Point(121, 192)
         Me.SendtomasterCheckBox.Name = "SendtomasterCheckBox"
         Me.SendtomasterCheckBox.Size = New System.Drawing.Size(104, 24)

@@ -38,6 +38,7 @@ Partial Class importdatagok
         Me.DepatTableAdapter = New WindowsApplication1.DentalRecordsDataSetTableAdapters.depatTableAdapter()
         Me.TableAdapterManager1 = New WindowsApplication1.DentalRecordsDataSetTableAdapters.TableAdapterManager()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.FolderBrowserDialog1 = New System.Windows.Forms.FolderBrowserDialog()
         Me.SRNOTextBox = New System.Windows.Forms.TextBox()
         Me.IdTextBox = New System.Windows.Forms.TextBox()
         Me.TextBox2 = New System.Windows.Forms.TextBox()
@@ -286,6 +287,7 @@ Partial Class importdatagok
     Friend WithEvents DepatTableAdapter As WindowsApplication1.DentalRecordsDataSetTableAdapters.depatTableAdapter
     Friend WithEvents TableAdapterManager1 As WindowsApplication1.DentalRecordsDataSetTableAdapters.TableAdapterManager
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
     Friend WithEvents SRNOTextBox As System.Windows.Forms.TextBox
     Friend WithEvents IdTextBox As System.Windows.Forms.TextBox
     Friend WithEvents TextBox2 As System.Windows.Forms.TextBox

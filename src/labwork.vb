@@ -32,6 +32,7 @@ Public Class labwork
         Dentalrecords2012DataSet.Labwork.pnumberColumn.DefaultValue = CInt(IDTextBox.Text)
         Dentalrecords2012DataSet.Labwork.wdateColumn.DefaultValue = Today.Date
         Dentalrecords2012DataSet.Labwork.cdateColumn.DefaultValue = Today.Date
+        Dentalrecords2012DataSet.Labwork.statusColumn.DefaultValue = "PENDING" ' a new job is pending until delivered
         Me.LabworkBindingSource.AddNew()
         Me.LabworkBindingSource.MoveLast()
     End Sub

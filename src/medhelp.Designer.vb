@@ -198,7 +198,7 @@ Partial Class medhelp
         '
         'DetailsTextBox
         '
-        Me.DetailsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MedicalhelpBindingSource, "details", True))
+        Me.DetailsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MedicalhelpBindingSource, "details", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.DetailsTextBox.Enabled = False
         Me.DetailsTextBox.Location = New System.Drawing.Point(0, 98)
         Me.DetailsTextBox.Multiline = True

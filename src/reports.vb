@@ -24,6 +24,10 @@ Public Class reports
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        If Trim(TextBox9.Text) = "" Then
+            MsgBox("Pick a patient first")
+            Exit Sub
+        End If
         Form13.Show()
     End Sub
 

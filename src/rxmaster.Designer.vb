@@ -198,7 +198,7 @@ Partial Class rxmaster
         '
         'RxnameTextBox
         '
-        Me.RxnameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RxtypesBindingSource, "rxname", True))
+        Me.RxnameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RxtypesBindingSource, "rxname", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.RxnameTextBox.Location = New System.Drawing.Point(86, 81)
         Me.RxnameTextBox.Name = "RxnameTextBox"
         Me.RxnameTextBox.Size = New System.Drawing.Size(588, 20)
@@ -206,7 +206,7 @@ Partial Class rxmaster
         '
         'RichTextBox1
         '
-        Me.RichTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RxtypesBindingSource, "rxdescription", True))
+        Me.RichTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.RxtypesBindingSource, "rxdescription", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.RichTextBox1.Location = New System.Drawing.Point(86, 114)
         Me.RichTextBox1.Name = "RichTextBox1"
         Me.RichTextBox1.Size = New System.Drawing.Size(588, 271)

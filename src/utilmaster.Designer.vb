@@ -274,7 +274,7 @@ Partial Class utilmaster
         'MnameTextBox
         '
         Me.MnameTextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-        Me.MnameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DmasterBindingSource, "mname", True))
+        Me.MnameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DmasterBindingSource, "mname", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.MnameTextBox.Location = New System.Drawing.Point(81, 92)
         Me.MnameTextBox.MaxLength = 30
         Me.MnameTextBox.Name = "MnameTextBox"
@@ -285,7 +285,7 @@ Partial Class utilmaster
         '
         Me.MtypeTextBox.AllowDrop = True
         Me.MtypeTextBox.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-        Me.MtypeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DmasterBindingSource, "mtype", True))
+        Me.MtypeTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DmasterBindingSource, "mtype", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.MtypeTextBox.Location = New System.Drawing.Point(81, 118)
         Me.MtypeTextBox.MaxLength = 5
         Me.MtypeTextBox.Name = "MtypeTextBox"
@@ -294,7 +294,7 @@ Partial Class utilmaster
         '
         'MdescTextBox
         '
-        Me.MdescTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DmasterBindingSource, "mdesc", True))
+        Me.MdescTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DmasterBindingSource, "mdesc", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.MdescTextBox.Location = New System.Drawing.Point(81, 144)
         Me.MdescTextBox.MaxLength = 255
         Me.MdescTextBox.Multiline = True

@@ -44,7 +44,7 @@ Public Class ApptTests
     Public Sub BookingASlotSavesTheRowAndTextsThePatient()
         Dim folder As String = Nothing
         Dim menu As dpopen = OpenMenu(folder)
-        Sql(folder, "dentalrecords2012.mdb", "INSERT INTO SMSdata (Username, [Password], clinicname) VALUES ('clinic', 'secret', 'SMILE CARE')")
+        Sql(folder, "dentalrecords2012.mdb", "UPDATE SMSdata SET Username = 'clinic', [Password] = 'secret', clinicname = 'SMILE CARE'")
         Sql(folder, "dentalrecords2012.mdb", "INSERT INTO dpatient (pname, mobile, emailid) VALUES ('ASHA RAO', '9876543210', 'asha@x.in')")
         Dim d As dayappt = OpenDay(menu)
         d.TextBox85.Text = "RAO"
@@ -155,6 +155,68 @@ Public Class ApptTests
         Assert.True(f.IsDisposed)
         Assert.Equal(12L, Sql(folder, Db, "SELECT COUNT(*) FROM opname"))
         menu.Close()
+    End Sub
+
+    ' Two doctors added one after the other keep their mobiles and flags (an untouched box is
+    ' No), are edited in the same visit, and show as stored when the screen opens again; the
+    ' diary's "SMS Doctors Schedule" then texts only the flagged doctor.
+    <Fact>
+    Public Sub DoctorsAddedInOneVisitKeepTheirMobilesAndFlags()
+        Dim folder As String = Nothing
+        Dim menu As dpopen = OpenMenu(folder)
+        Sql(folder, Db, "DELETE FROM opname")
+        Sql(folder, "dentalrecords2012.mdb", "UPDATE SMSdata SET Username = 'clinic', [Password] = 'secret'")
+        menu.Button38.PerformClick()
+        Dim f As docmaster = Global.WindowsApplication1.My.MyProject.Forms.docmaster
+        f.BindingNavigatorAddNewItem.PerformClick()
+        Type(f.OpnameTextBox, "DR ASHA")
+        Type(f.MobileTextBox, "9000000001")
+        f.SendemailCheckBox.Checked = True
+        f.BindingNavigatorAddNewItem.PerformClick()
+        Type(f.OpnameTextBox, "DR BALA")
+        Type(f.MobileTextBox, "9000000002")
+        f.OpnameBindingNavigatorSaveItem.PerformClick()
+        Type(f.MobileTextBox, "9000000003")
+        f.OpnameBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal("DR ASHA/9000000001/1/0,DR BALA/9000000003/0/0", Sql(folder, Db, "SELECT group_concat(opname || '/' || mobile || '/' || sendemail || '/' || sendtomaster) FROM opname"))
+        f.Close()
+        menu.Button38.PerformClick()
+        f = Global.WindowsApplication1.My.MyProject.Forms.docmaster
+        Assert.True(f.SendemailCheckBox.Checked)
+        f.BindingNavigatorMoveNextItem.PerformClick()
+        Assert.Equal("DR BALA", f.OpnameTextBox.Text)
+        Assert.False(f.SendemailCheckBox.Checked)
+        f.Close()
+        Sql(folder, Db, "INSERT INTO dappoint (adate, chair, timeslot, pdetails, opname) VALUES (?, 'C1', 'TS01', 'RAVI', 'DR ASHA'), (?, 'C2', 'TS01', 'MEENA', 'DR BALA')", Today, Today)
+        Dim d As dayappt = OpenDay(menu)
+        Click(d.Button9)
+        Dim sent As String() = IO.File.ReadAllLines(Path.Combine(folder, "gateway", "outbox.txt"))
+        Assert.Single(sent)
+        Assert.Contains(vbTab & "919000000001" & vbTab, sent(0))
+        Close(d, menu)
+    End Sub
+
+    ' With two slots booked, "SMS Patient" texts the patient of the slot last chosen.
+    <Fact>
+    Public Sub SmsPatientTextsThePatientOfTheChosenSlot()
+        Dim folder As String = Nothing
+        Dim menu As dpopen = OpenMenu(folder)
+        Sql(folder, "dentalrecords2012.mdb", "UPDATE SMSdata SET Username = 'clinic', [Password] = 'secret', clinicname = 'SMILE CARE'")
+        Sql(folder, "dentalrecords2012.mdb", "INSERT INTO dpatient (pname, mobile) VALUES ('ASHA RAO', '9876543210'), ('VIJAY K', '9123456789')")
+        Dim d As dayappt = OpenDay(menu)
+        For Each booking In {New Object() {"RAO", d.TextBox44}, New Object() {"VIJAY", d.TextBox43}}
+            d.TextBox85.Text = CStr(booking(0))
+            d.nameListBox1.SelectedIndex = 0
+            Raise(d.nameListBox1, "OnDoubleClick", EventArgs.Empty)
+            Raise(CType(booking(1), TextBox), "OnDoubleClick", EventArgs.Empty)
+        Next
+        d.TextBox44.Focus()
+        Click(d.Button54)
+        Dim sent As String() = IO.File.ReadAllLines(Path.Combine(folder, "gateway", "outbox.txt"))
+        Assert.Equal(3, sent.Length)
+        Assert.EndsWith(vbTab & "919876543210" & vbTab & "DNTSMS" & vbTab & "Your dental appointment at SMILE CARE has been scheduled on " & CStr(Today) & " at 09:00", sent(2))
+        Assert.Equal({"SMS to 9876543210 sent successfully"}, Messages.ToArray())
+        Close(d, menu)
     End Sub
 
     ' "+", type the time, save: the slot is stored after the others and dayappt shows it.

@@ -104,9 +104,10 @@ Public Class ImportTests
         For Each srno As Integer In {103, 101, 999}
             Sql(folder, "dentalrecords2012.mdb", "INSERT INTO dwork (pnumber, workdone) VALUES (?, 'X')", srno)
         Next
-        ' importdata's Load points the old database at the folder; the repair screen reads it from there.
-        Global.WindowsApplication1.My.MySettings.Default.runtimeconnectionstring2 = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & folder & "\dentalrecords.mdb"
+        ' A visit where importdata wasn't opened: the repair screen asks for the old folder itself.
+        Global.WindowsApplication1.My.MySettings.Default.runtimeconnectionstring2 = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=E:\dentaldata\DentalRecords.mdb"
         Dim g As importdatagok = Global.WindowsApplication1.My.MyProject.Forms.importdatagok
+        g.FolderBrowserDialog1.SelectedPath = folder
         ClickTile(folder, Function(m) m.Button1)
         g.Button1.PerformClick()
         Assert.Equal("Job done and validated", g.TextBox1.Text)

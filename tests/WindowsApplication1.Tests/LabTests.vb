@@ -27,12 +27,18 @@ Public Class LabTests
         f.ComboBox2.Text = "CROWN"
         f.WdescTextBox.Select()
         f.WdescTextBox.Text = "PFM crown 36"
+        Assert.Equal("PENDING", f.StatusTextBox.Text)
         f.StatusTextBox.Select()
         f.StatusTextBox.Text = "SENT"
         f.Button2.Select()
         f.Button2.PerformClick()
         Assert.Equal("CERA LAB|CROWN|PFM crown 36|SENT", Sql(folder, "dentalrecords2012.mdb", "SELECT lname||'|'||lwtype||'|'||wdesc||'|'||status FROM Labwork WHERE status = 'SENT'"))
         Assert.Equal(2, f.LabworkBindingSource.Count)
+        ' A job saved without touching its status is pending.
+        f.Button1.PerformClick()
+        Type(f.WdescTextBox, "Bridge 14-16")
+        Click(f.Button2)
+        Assert.Equal("Bridge 14-16", Sql(folder, "dentalrecords2012.mdb", "SELECT wdesc FROM Labwork WHERE status = 'PENDING'"))
         f.LabworkBindingSource.Position = f.LabworkBindingSource.Find("status", "SENT")
         f.StatusTextBox.Select()
         f.StatusTextBox.Text = "DELIVERED"

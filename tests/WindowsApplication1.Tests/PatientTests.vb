@@ -46,19 +46,32 @@ Public Class PatientTests
         f.Close()
     End Sub
 
+    ' From nine patients, saving the tenth switches adding off in the same visit (the button and
+    ' the navigator's "+"), and so does opening the screen again.
     <Fact>
-    Public Sub TenPatientsSwitchAddingOff()
+    Public Sub TheTenthPatientSwitchesAddingOff()
         StartCloser()
         Dim folder As String = PatientFolder()
-        For i As Integer = 1 To 10
+        For i As Integer = 1 To 9
             Sql(folder, Db, "INSERT INTO dpatient (pname) VALUES (?)", "P" & i)
         Next
         Dim f As Form4 = Patients()
+        f.Button3.PerformClick()
+        Type(f.PnameTextBox, "P10")
+        Click(f.Button1)
         Assert.False(f.Button3.Enabled)
+        Assert.False(f.BindingNavigatorAddNewItem.Enabled)
+        Assert.Contains("This is a demo version and can have only 10 patients", Messages)
+        f.Close()
+        Messages.Clear()
+        f = Patients()
+        Assert.False(f.Button3.Enabled)
+        Assert.False(f.BindingNavigatorAddNewItem.Enabled)
         Assert.Contains("This is a demo version and can have only 10 patients", Messages)
         f.Button2.PerformClick()
         f.Button2.PerformClick()
         Assert.False(f.Button3.Enabled)
+        Assert.Equal(10L, Sql(folder, Db, "SELECT COUNT(*) FROM dpatient"))
         f.Close()
     End Sub
 
@@ -70,8 +83,11 @@ Public Class PatientTests
         f.Button2.PerformClick()
         Assert.True(f.MobileTextBox.Enabled)
         Type(f.MobileTextBox, "9811111111")
+        Type(f.HealthTextBox, "BP")
+        f.RadioButton2.Select()
+        f.RadioButton2.Checked = True
         Click(f.Button1)
-        Assert.Equal("9811111111", Sql(folder, Db, "SELECT mobile FROM dpatient"))
+        Assert.Equal("9811111111|BPHypertension ", Sql(folder, Db, "SELECT mobile || '|' || health FROM dpatient"))
         f.Close()
     End Sub
 
@@ -189,6 +205,11 @@ Public Class PatientTests
         Type(f.CityTextBox, "PUNE")
         Click(f.Button1)
         Assert.Equal("PUNE", Sql(folder, Db, "SELECT city FROM dfamily WHERE fname = 'SHARMA'"))
+        ' The saved row takes the database's ID, so it can be edited again in the same visit.
+        f.Button2.PerformClick()
+        Type(f.CityTextBox, "GOA")
+        Click(f.Button1)
+        Assert.Equal("GOA", Sql(folder, Db, "SELECT city FROM dfamily WHERE fname = 'SHARMA'"))
         Assert.Equal("RAO", Sql(folder, Db, "SELECT fname FROM dfamily WHERE ID = 1"))
         f.TextBox1.Text = "rao"
         Assert.Equal(1, f.DfamilyBindingSource.Count)
@@ -220,6 +241,32 @@ Public Class PatientTests
         Dim p As Form4 = Patients()
         Assert.Equal(folder, p.TextBox4.Text)
         p.Close()
+    End Sub
+
+    ' Entries added one after another with "+" and saved once keep their values, can be edited
+    ' and left for another row in the same visit, and the type filter ignores case.
+    <Fact>
+    Public Sub UtilitiesEntriesAddedTogetherKeepTheirValues()
+        StartCloser()
+        Dim folder As String = NewDataFolder()
+        Dim f As utilmaster = Global.WindowsApplication1.My.MyProject.Forms.utilmaster
+        f.Show()
+        Pump()
+        For Each entry In {New Object() {f.Button1, "TEACHER"}, New Object() {f.Button2, "PAIN"}, New Object() {f.Button1, "DRIVER"}}
+            f.BindingNavigatorAddNewItem.PerformClick()
+            Click(CType(entry(0), Button))
+            Type(f.MnameTextBox, CStr(entry(1)))
+        Next
+        f.DmasterBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal("TEACHER/OCCUP,PAIN/COMPL,DRIVER/OCCUP", Sql(folder, Db, "SELECT group_concat(mname || '/' || mtype) FROM dmaster"))
+        f.DmasterBindingSource.Position = 0
+        Type(f.MnameTextBox, "PROFESSOR")
+        f.BindingNavigatorMoveNextItem.PerformClick()
+        f.DmasterBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal("PROFESSOR,PAIN,DRIVER", Sql(folder, Db, "SELECT group_concat(mname) FROM dmaster"))
+        f.TextBox2.Text = "occup"
+        Assert.Equal(2, f.DmasterBindingSource.Count)
+        f.Close()
     End Sub
 
     <Fact>

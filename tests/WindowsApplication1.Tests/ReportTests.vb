@@ -74,6 +74,13 @@ Public Class ReportTests
     Public Sub PickedPatientsWorkReport()
         StartCloser()
         Dim folder As String = NewDataFolder()
+        ' With no patient to pick, the report is refused.
+        Dim unpicked As reports = Global.WindowsApplication1.My.MyProject.Forms.reports
+        unpicked.Show()
+        unpicked.Button3.PerformClick()
+        Assert.Equal({"Pick a patient first"}, Messages.ToArray())
+        Assert.Empty(Application.OpenForms.OfType(Of Form13)())
+        unpicked.Close()
         Sql(folder, Db, "INSERT INTO dpatient (pname) VALUES ('ASHA RAO')")
         Sql(folder, Db, "INSERT INTO dpatient (pname) VALUES ('VIJAY K')")
         Work(folder, D1, 2, "DR A", 100, 0, "SCALING")
@@ -108,8 +115,9 @@ Public Class ReportTests
         Work(folder, D2, 3, "DR A", 200, DBNull.Value, "X")
         Work(folder, D2, 5, "DR A", 300, 300, "X")
         Work(folder, D1, 5, "DR A", 900, 900, "X")
+        Sql(folder, Db, "INSERT INTO dpatient (pname, rdate) VALUES ('NEW', ?), ('NEW TOO', ?), ('OLD', ?)", D2.AddHours(10), D2, D1)
         Dim s As daysumform = Open(Of daysumform)(Nothing, Function(r) r.Button5)
-        Assert.Equal({" 3", " 2", " 3", " 600", " 350"}, {s.Label14.Text, s.Label8.Text, s.Label10.Text, s.Label11.Text, s.Label12.Text})
+        Assert.Equal({" 3", " 2", " 3", " 600", " 350", " 2"}, {s.Label14.Text, s.Label8.Text, s.Label10.Text, s.Label11.Text, s.Label12.Text, s.Label9.Text})
         s.Close()
         Global.WindowsApplication1.My.MyProject.Forms.reports.Close()
     End Sub
