@@ -6,8 +6,6 @@ Public Class aslots
         Me.ValidateChildren()
         Me.SlotmasterBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.DenapptDataSet)
-        ' Reloads so that rows added here carry the IDs the database gave them.
-        Me.SlotmasterTableAdapter.Fill(Me.DenapptDataSet.slotmaster)
         MsgBox("Time Slots Saved")
     End Sub
 

@@ -40,8 +40,6 @@ Public Class dwdone
         Me.Validate()
         Me.DworkBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Dentalrecords2012DataSet)
-        ' Reloaded so that new rows carry the IDs the database gave them, for a later delete.
-        Me.DworkTableAdapter.FillBypatient(Me.Dentalrecords2012DataSet.dwork, CInt(IDTextBox.Text))
         MsgBox("Work done saved")
     End Sub
 

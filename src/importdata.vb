@@ -126,10 +126,9 @@ Public Class importdata
 
         Try
             ' The new rows reach the database only here. On failure the message is shown, and the
-            ' rows stay in the dataset unsaved. The refill gives the saved rows their stored IDs, which
-            ' the clean-up buttons (Button7, Button8) delete by; Button3 does the same.
+            ' rows stay in the dataset unsaved. Saved rows take their stored IDs, which the clean-up
+            ' buttons (Button7, Button8) delete by.
             Me.TableAdapterManager.UpdateAll(Me.Dentalrecords2012DataSet)
-            Me.DfamilyTableAdapter.Fill(Dentalrecords2012DataSet.dfamily)
             TextBox1.Text = "Import of Family Records Successfull"
             ' counter is one more than the number of rows added, because it starts at 1.
             TextBox2.Text = "Total Records Imported " & Str(counter)
@@ -231,7 +230,6 @@ Public Class importdata
 
         Try
             Me.TableAdapterManager.UpdateAll(Me.Dentalrecords2012DataSet)
-            Me.DpatientTableAdapter.Fill(Me.Dentalrecords2012DataSet.dpatient)
             TextBox1.Text = "Import of Patient Records Successfull"
             TextBox2.Text = "Total Record Count " & Str(counter)
         Catch ex As Exception

@@ -41,7 +41,7 @@ Public Class labwork
         Me.Validate()
         Me.LabworkBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Dentalrecords2012DataSet)
-        ' Reloaded so a job just added carries its database ID when it is saved again.
+        ' Reloaded: without it Mono's grid loses step with the filtered jobs, and picking one throws.
         Me.LabworkTableAdapter.Fill(Me.Dentalrecords2012DataSet.Labwork)
         MsgBox("Lab work saved")
     End Sub
