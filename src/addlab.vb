@@ -12,6 +12,7 @@ Public Class addlab
         Validate()
         LabmasterBindingSource.EndEdit()
         TableAdapterManager.UpdateAll(Dentalrecords2012DataSet)
+        LabmasterBindingSource.ResetBindings(False) ' Mono's bound boxes don't show the ID a new lab was given.
         fsetfalse()
         Button2.Text = "EDIT LAB"
         Button2.Enabled = True

@@ -6,6 +6,7 @@ Public Class aslots
         Me.ValidateChildren()
         Me.SlotmasterBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.DenapptDataSet)
+        Me.SlotmasterBindingSource.ResetBindings(False) ' Mono's bound boxes don't show the ID a new slot was given.
         MsgBox("Time Slots Saved")
     End Sub
 

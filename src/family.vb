@@ -16,6 +16,7 @@ Public Class family
             ' send the last change.
             Me.DfamilyBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Dentalrecords2012DataSet)
+            Me.DfamilyBindingSource.ResetBindings(False) ' Mono's bound boxes don't show the ID a new family was given.
             fsetfalse()
 
 

@@ -24,6 +24,12 @@ Public Class labwork
         Me.LabworkBindingSource.Filter = "pnumber = " & CInt(IDTextBox.Text)
     End Sub
 
+    ' Mono keeps a list's selection when the bound text is emptied (as on a new job), so picking
+    ' that entry again left the box empty; clearing the selection lets the pick take.
+    Private Sub ComboBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.TextChanged, ComboBox2.TextChanged, ComboBox3.TextChanged
+        If sender.Text = "" Then sender.SelectedIndex = -1
+    End Sub
+
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If Trim(IDTextBox.Text) = "" Then
             MsgBox("Select a patient first")

@@ -231,6 +231,7 @@ Public Class ApptTests
         f.TimeslotTextBox.Text = "11:00"
         f.SlotmasterBindingNavigatorSaveItem.PerformClick()
         Assert.Equal("09:00,09:30,10:00,10:30,11:00", Sql(folder, Db, "SELECT group_concat(timeslot) FROM (SELECT timeslot FROM slotmaster ORDER BY ID)"))
+        Assert.Equal("5", f.IDTextBox.Text)
         f.Close()
         Dim d As dayappt = OpenDay(menu)
         Assert.Equal("11:00", d.Button44.Text)

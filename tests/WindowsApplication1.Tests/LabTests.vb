@@ -9,6 +9,7 @@ Public Class LabTests
         Sql(folder, "dentalrecords2012.mdb", "INSERT INTO labmaster (lname) VALUES ('CERA LAB')")
         Sql(folder, "dentalrecords2012.mdb", "INSERT INTO dmaster (mname, mtype) VALUES ('CROWN', 'LWORK')")
         Sql(folder, "dentalrecords2012.mdb", "INSERT INTO Labwork (lname, status, pnumber) VALUES ('CERA LAB', 'DELIVERED', 1)")
+        Sql(folder, "denappt.mdb", "INSERT INTO opname (opname) VALUES ('DR MEHTA')")
         Return folder
     End Function
 
@@ -21,10 +22,13 @@ Public Class LabTests
         Pump()
         f.ListBox1.SelectedIndex = 0
         f.Button1.PerformClick()
+        ' Each list holds one entry, which the user picks.
         f.ComboBox1.Select()
-        f.ComboBox1.Text = "CERA LAB"
+        f.ComboBox1.SelectedIndex = 0
         f.ComboBox2.Select()
-        f.ComboBox2.Text = "CROWN"
+        f.ComboBox2.SelectedIndex = 0
+        f.ComboBox3.Select()
+        f.ComboBox3.SelectedIndex = 0
         f.WdescTextBox.Select()
         f.WdescTextBox.Text = "PFM crown 36"
         Assert.Equal("PENDING", f.StatusTextBox.Text)
@@ -32,7 +36,7 @@ Public Class LabTests
         f.StatusTextBox.Text = "SENT"
         f.Button2.Select()
         f.Button2.PerformClick()
-        Assert.Equal("CERA LAB|CROWN|PFM crown 36|SENT", Sql(folder, "dentalrecords2012.mdb", "SELECT lname||'|'||lwtype||'|'||wdesc||'|'||status FROM Labwork WHERE status = 'SENT'"))
+        Assert.Equal("CERA LAB|CROWN|DR MEHTA|PFM crown 36|SENT", Sql(folder, "dentalrecords2012.mdb", "SELECT lname||'|'||lwtype||'|'||operator||'|'||wdesc||'|'||status FROM Labwork WHERE status = 'SENT'"))
         Assert.Equal(2, f.LabworkBindingSource.Count)
         ' A job saved without touching its status is pending.
         f.Button1.PerformClick()
@@ -64,6 +68,7 @@ Public Class LabTests
         a.Button1.Select()
         a.Button1.PerformClick()
         Assert.Equal("CERA LAB,SMILE DENTAL LAB", Sql(folder, "dentalrecords2012.mdb", "SELECT group_concat(lname) FROM labmaster"))
+        Assert.Equal("2", a.IDTextBox.Text)
         Assert.Contains("The Lab Master entry has been saved", Messages)
         f.Button4.PerformClick()
         Dim p As labpending = Global.WindowsApplication1.My.MyProject.Forms.labpending

@@ -211,12 +211,15 @@ Public Class PatientTests
         Click(f.Button1)
         Assert.Equal("GOA", Sql(folder, Db, "SELECT city FROM dfamily WHERE fname = 'SHARMA'"))
         Assert.Equal("RAO", Sql(folder, Db, "SELECT fname FROM dfamily WHERE ID = 1"))
-        f.TextBox1.Text = "rao"
-        Assert.Equal(1, f.DfamilyBindingSource.Count)
+        Assert.Equal("2", f.IDTextBox.Text)
+        ' Patient Data moves the patient into the new family: deleting it is then refused.
+        Sql(folder, Db, "UPDATE dpatient SET familyno = 2")
         f.Button2.PerformClick()
         f.BindingNavigatorDeleteItem.PerformClick()
         Assert.Contains("Cannot delete a family with existing patient members", Messages)
         Assert.Equal(2L, Sql(folder, Db, "SELECT COUNT(*) FROM dfamily"))
+        f.TextBox1.Text = "rao"
+        Assert.Equal(1, f.DfamilyBindingSource.Count)
         f.Close()
     End Sub
 
