@@ -151,7 +151,7 @@ Public Class Analysis
             ' The date range is inclusive at both ends. Records with a blank work type are
             ' skipped, which also keeps a real name from matching the three-space free-slot
             ' marker.
-            If (dv.Item("wdate") >= DateTimePicker1.Value) And (dv.Item("wdate") <= DateTimePicker2.Value) And (Trim(wtype) <> "") Then
+            If (dv.Item("wdate") >= DateTimePicker1.Value.Date) And (dv.Item("wdate") <= DateTimePicker2.Value) And (Trim(wtype) <> "") Then
                 wtypeexists = False
                 ' Slots fill from the front, so the scan stops at the type's own slot or at the
                 ' first free one. If all slots hold other types, wtypeexists stays False and the
@@ -245,7 +245,7 @@ Public Class Analysis
             Else
                 wtype = dv.Item("operator")
             End If
-            If (dv.Item("wdate") >= DateTimePicker1.Value) And (dv.Item("wdate") <= DateTimePicker2.Value) And (Trim(wtype) <> "") Then
+            If (dv.Item("wdate") >= DateTimePicker1.Value.Date) And (dv.Item("wdate") <= DateTimePicker2.Value) And (Trim(wtype) <> "") Then
                 wtypeexists = False
                 ' Only ten operators fit, so records for an eleventh distinct operator are left
                 ' out of the chart.
@@ -327,7 +327,7 @@ Public Class Analysis
             Else
                 wtype = dv.Item("iname")
             End If
-            If (dv.Item("pdate") >= DateTimePicker1.Value) And (dv.Item("pdate") <= DateTimePicker2.Value) And (Trim(wtype) <> "") Then
+            If (dv.Item("pdate") >= DateTimePicker1.Value.Date) And (dv.Item("pdate") <= DateTimePicker2.Value) And (Trim(wtype) <> "") Then
                 wtypeexists = False
                 For i = 0 To 99 Step 1
                     ' Up to 100 distinct item names fit, and further names are dropped.
