@@ -421,10 +421,14 @@ Public Class Form4
         ' The photo path is <mdpath>/face/face<ID>.jpg, so ID 7 gives ".../face/face7.jpg". This
         ' runs whenever the bound name changes, including on navigation.
         Dim dirname As String = mdpath + "/face/face" + Trim(pidtextbox.Text) + ".jpg"
+        Dim oldimg As Image = PictureBox1.Image
         If My.Computer.FileSystem.FileExists(dirname) Then
             PictureBox1.Image = Image.FromFile(dirname)
         Else
             PictureBox1.Image = Nothing
+        End If
+        If oldimg IsNot Nothing Then
+            oldimg.Dispose()
         End If
         popfammem()
 
