@@ -39,7 +39,7 @@ Public Class acquirefile
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         FolderBrowserDialog1.ShowNewFolderButton = False
-        FolderBrowserDialog1.ShowDialog()
+        If FolderBrowserDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         mspath = FolderBrowserDialog1.SelectedPath
         Button1.Text = "Selected Data Source : " + mspath
 
@@ -69,7 +69,7 @@ Public Class acquirefile
         End If
 
         'put up file 1 in the Picture Box to allow browsing of the files
-        PictureBox1.Image = Image.FromFile(filenames(0))
+        ShowPicture(filenames(0))
         Button57.Visible = True
         Button58.Visible = True
         ' Browsing restarts at the first file after every reload.
@@ -89,7 +89,7 @@ Public Class acquirefile
         ' Strip the source folder from the full path and keep the leading backslash. For example,
         ' mspath "C:\scans" (8 chars) and file "C:\scans\a.jpg" (14 chars) give Mid(…, 9, 6) =
         ' "\a.jpg".
-        Dim mfilename = Mid(filenames(mcounter), Len(Trim(mspath)) + 1, Len(Trim(filenames(mcounter))) - Len(Trim(mspath)))
+        Dim mfilename = Mid(filenames(mcounter), Len(Trim(mspath).TrimEnd("\"c)) + 1, Len(Trim(filenames(mcounter))) - Len(Trim(mspath).TrimEnd("\"c)))
         Button3.Text = filenames(mcounter)
         ' msubfolder is already trimmed on load, so this check and the copy below build the same
         ' path.
@@ -110,7 +110,7 @@ Public Class acquirefile
             MsgBox("Please Select a file prior to inclusion")
             Exit Sub
         End If
-        Dim mfilename = Mid(filenames(mcounter), Len(Trim(mspath)) + 1, Len(Trim(filenames(mcounter))) - Len(Trim(mspath)))
+        Dim mfilename = Mid(filenames(mcounter), Len(Trim(mspath).TrimEnd("\"c)) + 1, Len(Trim(filenames(mcounter))) - Len(Trim(mspath).TrimEnd("\"c)))
         Button4.Text = filenames(mcounter)
         If My.Computer.FileSystem.FileExists(Trim(mdpath) + Trim(mfolder) + Trim(msubfolder) + mfilename) = True Then
             MsgBox("File already exists in the patients subfolder")
@@ -125,7 +125,7 @@ Public Class acquirefile
     Private Sub Button57_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button57.Click
         If mcounter > 0 Then
             mcounter = mcounter - 1
-            PictureBox1.Image = Image.FromFile(filenames(mcounter))
+            ShowPicture(filenames(mcounter))
             Button2.Text = filenames(mcounter)
         End If
     End Sub
@@ -133,8 +133,18 @@ Public Class acquirefile
     Private Sub Button58_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button58.Click
         If mcounter < (ListBox1.Items.Count - 1) Then
             mcounter = mcounter + 1
-            PictureBox1.Image = Image.FromFile(filenames(mcounter))
+            ShowPicture(filenames(mcounter))
             Button2.Text = filenames(mcounter)
         End If
+    End Sub
+
+    Private Sub ShowPicture(ByVal mpath As String)
+        Dim mold As Image = PictureBox1.Image
+        Using fs As New System.IO.FileStream(mpath, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+            Using img As Image = Image.FromStream(fs)
+                PictureBox1.Image = New Bitmap(img)
+            End Using
+        End Using
+        If mold IsNot Nothing Then mold.Dispose()
     End Sub
 End Class

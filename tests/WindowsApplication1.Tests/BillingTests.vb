@@ -148,11 +148,11 @@ Public Class BillingTests
         f.Show()
         Pump()
         ' acquirefile is a dialog of addfiles' Button4; here it is shown plainly so the closer
-        ' leaves it open; the folder dialog is answered with Cancel and keeps the path set.
+        ' leaves it open; the folder dialog is answered with OK on the path set.
         Dim a As acquirefile = Global.WindowsApplication1.My.MyProject.Forms.acquirefile
         a.Show()
         a.FolderBrowserDialog1.SelectedPath = source
-        Answer = DialogResult.Cancel
+        Answer = DialogResult.OK
         a.Button1.PerformClick()
         a.Button2.PerformClick()
         Assert.NotNull(a.PictureBox1.Image)
