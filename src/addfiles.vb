@@ -205,40 +205,41 @@ Public Class addfiles
         ' Late binding: every control in GroupBox1 must have an Image property, so only picture
         ' boxes may be placed in it.
         For Each pic As Object In GroupBox1.Controls
-            ' Only the references are dropped here. Image.FromFile keeps its file open while the
-            ' image lives, so callers that need the files released dispose the images before
-            ' calling picload.
+            ' Image.FromFile keeps its file open while the image lives, so each image is disposed
+            ' here before its reference is dropped.
+            If Not IsNothing(pic.Image) Then pic.Image.Dispose()
             pic.Image = Nothing
         Next
         ' A non-empty TextBox3 switches from listing the folder to a keyword search of the
         ' ddigital records.
         msubfolder = Trim(msubfolder) ' The blank subfolder callers pass here is no folder under Mono (Windows drops the blanks).
         If Trim(TextBox3.Text) <> "" Then
-            ' The bound patient ID is converted implicitly, so an empty box with no patient
-            ' selected raises an error here, even when searching all patients.
-            Dim mid As Integer = PnumberTextBox.Text
+            ' The bound patient ID is converted implicitly, and only when searching the selected
+            ' patient's records.
+            Dim mid As Integer
             Dim mfname As String = Trim(TextBox3.Text)
             Dim mfname2 As String
             ' Each blank keyword box falls back to TextBox3, so none of the four LIKE patterns is
             ' built from an empty box.
-            If TextBox4.Text = "" Then
+            If Trim(TextBox4.Text) = "" Then
                 mfname2 = Trim(TextBox3.Text)
             Else
                 mfname2 = Trim(TextBox4.Text)
             End If
             Dim lfname As String
-            If TextBox2.Text = "" Then
+            If Trim(TextBox2.Text) = "" Then
                 lfname = Trim(TextBox3.Text)
             Else
                 lfname = Trim(TextBox2.Text)
             End If
             Dim mnname As String
-            If TextBox5.Text = "" Then
+            If Trim(TextBox5.Text) = "" Then
                 mnname = Trim(TextBox3.Text)
             Else
                 mnname = Trim(TextBox5.Text)
             End If
             If RadioButton4.Checked Then
+                mid = PnumberTextBox.Text
                 ' Keywords are wrapped in % so they match anywhere in the field.
                 Me.DdigitalTableAdapter.FillBypatkey(Me.Dentalrecords2012DataSet.ddigital, mid, "%" & mfname & "%", "%" & mfname2 & "%", "%" & lfname & "%", "%" & mnname & "%")
                 Label4.Visible = False
@@ -256,8 +257,8 @@ Public Class addfiles
                 If reccount > ((mpage - 1) * 24) Then
                     fnames(fileid) = row("ddname")
                     ' Only a file that exists on disk takes a slot. A missing one still advances
-                    ' reccount, so it counts toward the page offset, and the next row overwrites
-                    ' its name in fnames.
+                    ' reccount, so it counts toward the page offset, and its slot in fnames is
+                    ' reset to blank for the next row.
                     If My.Computer.FileSystem.FileExists(directory & msubfolder & "/" & fnames(fileid)) Then
                         If fileid = 1 Then PictureBox1.Image = Image.FromFile(directory & msubfolder & "/" & fnames(fileid))
                         If fileid = 2 Then PictureBox2.Image = Image.FromFile(directory & msubfolder & "/" & fnames(fileid))
@@ -286,6 +287,8 @@ Public Class addfiles
                         fileid += 1
                         ' A page holds 24 thumbnails, so the loop stops once slot 24 is filled.
                         If fileid > 24 Then Exit For
+                    Else
+                        fnames(fileid) = Space(10)
                     End If
 
                 End If
