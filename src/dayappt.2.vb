@@ -41,9 +41,9 @@ Partial Class dayappt
             mdate = CDate(mrds("adate"))
             mchair = CStr(mrds("chair"))
             mtimeslot = CStr(mrds("timeslot"))
-            ' The match uses the full Date value, time of day included, which maddaprec stores
+            ' The match uses only the calendar date, not the time of day that maddaprec stores
             ' from the same picker. Rows whose chair is not C1, C2 or C3 are not drawn.
-            If mdate = DateTimePicker1.Value And mchair = "C1" Then
+            If mdate.Date = DateTimePicker1.Value.Date And mchair = "C1" Then
                 ' Slot boxes run downward in number: TS01 is TextBox44 and TS20 is TextBox25. A
                 ' slot code outside TS01 to TS20 falls back to the TS01 box.
                 insideobject = TextBox44
@@ -109,7 +109,7 @@ Partial Class dayappt
                 End If
                 adddataappt(insideobject, mopname, mpdetails)
             End If
-            If mdate = DateTimePicker1.Value And mchair = "C2" Then
+            If mdate.Date = DateTimePicker1.Value.Date And mchair = "C2" Then
                 ' Chair 2 runs from TextBox64 for TS01 down to TextBox45 for TS20.
                 insideobject = TextBox64
                 If mtimeslot = "TS01" Then
@@ -174,7 +174,7 @@ Partial Class dayappt
                 End If
                 adddataappt(insideobject, mopname, mpdetails)
             End If
-            If mdate = DateTimePicker1.Value And mchair = "C3" Then
+            If mdate.Date = DateTimePicker1.Value.Date And mchair = "C3" Then
                 ' Chair 3 runs from TextBox84 for TS01 down to TextBox66 for TS19, and its TS20
                 ' box is TextBox5.
                 insideobject = TextBox84
@@ -333,7 +333,7 @@ Partial Class dayappt
             ' Label6 carries the chosen doctor. Its caption is saved as opname, and on reload
             ' adddataappt picks the colour of the doctor button with that caption.
             sender.BackColor = Label6.BackColor
-            ' Stores the picker's full value, which popaptable later compares against exactly.
+            ' Stores the picker's full value, which popaptable later compares by date only.
             mrow("adate") = DateTimePicker1.Value
             mrow("chair") = mchair
             mrow("timeslot") = mtimeslot
@@ -397,7 +397,7 @@ Partial Class dayappt
             ' follows the machine's settings.
             msmstext = "Your dental appointment at " & mclinicname & " has been scheduled on " & CStr(Me.DateTimePicker1.Value.Date) & " at " & mtime
 
-            If musername = "" Then
+            If Trim(musername) = "" Then
                 Exit Sub
             End If
             If TextBox1.Text = "DITTO" Then
