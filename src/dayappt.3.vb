@@ -197,7 +197,7 @@ Partial Public Class dayappt
         Next
 
         ' An empty username ends the method before any gateway object is created.
-        If w_txt_Sms = "" Then
+        If Trim(w_txt_Sms) = "" Then
             MsgBox("SMS setup is not configured")
             Exit Sub
         End If
@@ -371,7 +371,7 @@ Partial Public Class dayappt
             Exit For
         Next
 
-        If w_txt_Sms = "" Then
+        If Trim(w_txt_Sms) = "" Then
             MsgBox("There is no SMS set up available")
             Exit Sub
         End If
