@@ -93,8 +93,8 @@
         Next
 
         ' Weekday with vbSunday numbers Sunday as 1 through Saturday as 7, so a Wednesday gives 4.
-        ' WeekdayName then reads that number against the system's first day of the week.
-        Label1.Text = WeekdayName((Weekday(DateTimePicker1.Value, vbSunday)), False, FirstDayOfWeek.System)
+        ' WeekdayName then reads that number with Sunday as the first day of the week.
+        Label1.Text = WeekdayName((Weekday(DateTimePicker1.Value, vbSunday)), False, FirstDayOfWeek.Sunday)
         TextBox64.BackColor = Color.Black
 
         Dim rows As DataRowView
@@ -316,7 +316,7 @@
 
         ' Keeps the weekday label in step with every date change, including changes made by the
         ' day buttons and the load.
-        Label1.Text = WeekdayName((Weekday(DateTimePicker1.Value, vbSunday)), False, FirstDayOfWeek.System)
+        Label1.Text = WeekdayName((Weekday(DateTimePicker1.Value, vbSunday)), False, FirstDayOfWeek.Sunday)
         popaptable()
 
     End Sub
