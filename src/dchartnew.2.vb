@@ -34,7 +34,7 @@ Partial Public Class dchartnew
         TextBox5.Text = Str(ChartBindingSource.Count)
 
         ' Passing False to WeekdayName gives the full day name rather than the abbreviation.
-        Label1.Text = WeekdayName(Weekday(DateTimePicker1.Value, FirstDayOfWeek.Sunday), False, FirstDayOfWeek.System)
+        Label1.Text = WeekdayName(Weekday(DateTimePicker1.Value, FirstDayOfWeek.Sunday), False, FirstDayOfWeek.Sunday)
         ' The Date converts to text in the current culture's date format. Value.Date sets the time
         ' to midnight, so no time part is shown.
         TextBox4.Text = DateTimePicker1.Value.Date
@@ -177,13 +177,12 @@ Partial Public Class dchartnew
 
     '11
     Private Sub Button11_DragEnter(sender As Object, e As DragEventArgs) Handles Button11.DragEnter
-        ' Copy is accepted for any dragged data, whatever its format. Setting an effect outside
+        ' Copy is accepted only when the dragged data has a text format. Setting an effect outside
         ' the allowed Copy would show the no-drop cursor and block the drop.
-        e.Effect = DragDropEffects.Copy
+        If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
     End Sub
     Private Sub Button11_DragDrop(sender As Object, e As DragEventArgs) Handles Button11.DragDrop
-        ' If the dropped data has no text format, GetData returns Nothing and ToString throws
-        ' NullReferenceException.
+        ' DragEnter lets only text through, so GetData finds the code.
         Dim mfound As String = e.Data.GetData(DataFormats.Text).ToString()
         ' The drop lands on Button11, but the last argument is the separate control Button011.
         ' Each tooth pairs ButtonNN with Button0NN, and every handler below passes "A".
@@ -191,7 +190,7 @@ Partial Public Class dchartnew
     End Sub
     '12
     Private Sub Button12_DragEnter(sender As Object, e As DragEventArgs) Handles Button12.DragEnter
-        e.Effect = DragDropEffects.Copy
+        If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
     End Sub
     Private Sub Button12_DragDrop(sender As Object, e As DragEventArgs) Handles Button12.DragDrop
         Dim mfound As String = e.Data.GetData(DataFormats.Text).ToString()
@@ -200,7 +199,7 @@ Partial Public Class dchartnew
     End Sub
     '13
     Private Sub Button13_DragEnter(sender As Object, e As DragEventArgs) Handles Button13.DragEnter
-        e.Effect = DragDropEffects.Copy
+        If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
     End Sub
     Private Sub Button13_DragDrop(sender As Object, e As DragEventArgs) Handles Button13.DragDrop
         Dim mfound As String = e.Data.GetData(DataFormats.Text).ToString()
@@ -208,7 +207,7 @@ Partial Public Class dchartnew
     End Sub
     '14
     Private Sub Button14_DragEnter(sender As Object, e As DragEventArgs) Handles Button14.DragEnter
-        e.Effect = DragDropEffects.Copy
+        If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
     End Sub
     Private Sub Button14_DragDrop(sender As Object, e As DragEventArgs) Handles Button14.DragDrop
         Dim mfound As String = e.Data.GetData(DataFormats.Text).ToString()
@@ -216,7 +215,7 @@ Partial Public Class dchartnew
     End Sub
     '15
     Private Sub Button15_DragEnter(sender As Object, e As DragEventArgs) Handles Button15.DragEnter
-        e.Effect = DragDropEffects.Copy
+        If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
     End Sub
     Private Sub Button15_DragDrop(sender As Object, e As DragEventArgs) Handles Button15.DragDrop
         Dim mfound As String = e.Data.GetData(DataFormats.Text).ToString()
@@ -224,7 +223,7 @@ Partial Public Class dchartnew
     End Sub
     '16
     Private Sub Button16_DragEnter(sender As Object, e As DragEventArgs) Handles Button16.DragEnter
-        e.Effect = DragDropEffects.Copy
+        If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
     End Sub
     Private Sub Button16_DragDrop(sender As Object, e As DragEventArgs) Handles Button16.DragDrop
         Dim mfound As String = e.Data.GetData(DataFormats.Text).ToString()
@@ -232,7 +231,7 @@ Partial Public Class dchartnew
     End Sub
     '17
     Private Sub Button17_DragEnter(sender As Object, e As DragEventArgs) Handles Button17.DragEnter
-        e.Effect = DragDropEffects.Copy
+        If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
     End Sub
     Private Sub Button17_DragDrop(sender As Object, e As DragEventArgs) Handles Button17.DragDrop
         Dim mfound As String = e.Data.GetData(DataFormats.Text).ToString()
@@ -240,7 +239,7 @@ Partial Public Class dchartnew
     End Sub
     '18
     Private Sub Button18_DragEnter(sender As Object, e As DragEventArgs) Handles Button18.DragEnter
-        e.Effect = DragDropEffects.Copy
+        If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
     End Sub
     Private Sub Button18_DragDrop(sender As Object, e As DragEventArgs) Handles Button18.DragDrop
         Dim mfound As String = e.Data.GetData(DataFormats.Text).ToString()
@@ -249,7 +248,7 @@ Partial Public Class dchartnew
 
     '21
     Private Sub Button21_DragEnter(sender As Object, e As DragEventArgs) Handles Button21.DragEnter
-        e.Effect = DragDropEffects.Copy
+        If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
     End Sub
     ''' <summary>
     ''' The upper-left teeth follow the same rule: Button21 receives the drop and Button021 is
@@ -261,7 +260,7 @@ Partial Public Class dchartnew
     End Sub
     '22
     Private Sub Button22_DragEnter(sender As Object, e As DragEventArgs) Handles Button22.DragEnter
-        e.Effect = DragDropEffects.Copy
+        If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
     End Sub
     Private Sub Button22_DragDrop(sender As Object, e As DragEventArgs) Handles Button22.DragDrop
         Dim mfound As String = e.Data.GetData(DataFormats.Text).ToString()
@@ -269,7 +268,7 @@ Partial Public Class dchartnew
     End Sub
     '23
     Private Sub Button23_DragEnter(sender As Object, e As DragEventArgs) Handles Button23.DragEnter
-        e.Effect = DragDropEffects.Copy
+        If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
     End Sub
     Private Sub Button23_DragDrop(sender As Object, e As DragEventArgs) Handles Button23.DragDrop
         Dim mfound As String = e.Data.GetData(DataFormats.Text).ToString()
@@ -277,7 +276,7 @@ Partial Public Class dchartnew
     End Sub
     '24
     Private Sub Button24_DragEnter(sender As Object, e As DragEventArgs) Handles Button24.DragEnter
-        e.Effect = DragDropEffects.Copy
+        If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
     End Sub
     Private Sub Button24_DragDrop(sender As Object, e As DragEventArgs) Handles Button24.DragDrop
         Dim mfound As String = e.Data.GetData(DataFormats.Text).ToString()
@@ -285,7 +284,7 @@ Partial Public Class dchartnew
     End Sub
     '25
     Private Sub Button25_DragEnter(sender As Object, e As DragEventArgs) Handles Button25.DragEnter
-        e.Effect = DragDropEffects.Copy
+        If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
     End Sub
     Private Sub Button25_DragDrop(sender As Object, e As DragEventArgs) Handles Button25.DragDrop
         Dim mfound As String = e.Data.GetData(DataFormats.Text).ToString()
@@ -293,7 +292,7 @@ Partial Public Class dchartnew
     End Sub
     '26
     Private Sub Button26_DragEnter(sender As Object, e As DragEventArgs) Handles Button26.DragEnter
-        e.Effect = DragDropEffects.Copy
+        If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
     End Sub
     Private Sub Button26_DragDrop(sender As Object, e As DragEventArgs) Handles Button26.DragDrop
         Dim mfound As String = e.Data.GetData(DataFormats.Text).ToString()
@@ -301,7 +300,7 @@ Partial Public Class dchartnew
     End Sub
     '27
     Private Sub Button27_DragEnter(sender As Object, e As DragEventArgs) Handles Button27.DragEnter
-        e.Effect = DragDropEffects.Copy
+        If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
     End Sub
     Private Sub Button27_DragDrop(sender As Object, e As DragEventArgs) Handles Button27.DragDrop
         Dim mfound As String = e.Data.GetData(DataFormats.Text).ToString()
@@ -309,7 +308,7 @@ Partial Public Class dchartnew
     End Sub
     '28
     Private Sub Button28_DragEnter(sender As Object, e As DragEventArgs) Handles Button28.DragEnter
-        e.Effect = DragDropEffects.Copy
+        If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
     End Sub
     Private Sub Button28_DragDrop(sender As Object, e As DragEventArgs) Handles Button28.DragDrop
         Dim mfound As String = e.Data.GetData(DataFormats.Text).ToString()
@@ -318,7 +317,7 @@ Partial Public Class dchartnew
 
     '31
     Private Sub Button31_DragEnter(sender As Object, e As DragEventArgs) Handles Button31.DragEnter
-        e.Effect = DragDropEffects.Copy
+        If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
     End Sub
     ''' <summary>
     ''' For the 30s the pairing is the same: Button31 receives the drop and Button031 is passed on.
@@ -329,7 +328,7 @@ Partial Public Class dchartnew
     End Sub
     '32
     Private Sub Button32_DragEnter(sender As Object, e As DragEventArgs) Handles Button32.DragEnter
-        e.Effect = DragDropEffects.Copy
+        If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
     End Sub
     Private Sub Button32_DragDrop(sender As Object, e As DragEventArgs) Handles Button32.DragDrop
         Dim mfound As String = e.Data.GetData(DataFormats.Text).ToString()
@@ -337,7 +336,7 @@ Partial Public Class dchartnew
     End Sub
     '33
     Private Sub Button33_DragEnter(sender As Object, e As DragEventArgs) Handles Button33.DragEnter
-        e.Effect = DragDropEffects.Copy
+        If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
     End Sub
     Private Sub Button33_DragDrop(sender As Object, e As DragEventArgs) Handles Button33.DragDrop
         Dim mfound As String = e.Data.GetData(DataFormats.Text).ToString()
@@ -345,7 +344,7 @@ Partial Public Class dchartnew
     End Sub
     '34
     Private Sub Button34_DragEnter(sender As Object, e As DragEventArgs) Handles Button34.DragEnter
-        e.Effect = DragDropEffects.Copy
+        If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
     End Sub
     Private Sub Button34_DragDrop(sender As Object, e As DragEventArgs) Handles Button34.DragDrop
         Dim mfound As String = e.Data.GetData(DataFormats.Text).ToString()
@@ -353,7 +352,7 @@ Partial Public Class dchartnew
     End Sub
     '35
     Private Sub Button35_DragEnter(sender As Object, e As DragEventArgs) Handles Button35.DragEnter
-        e.Effect = DragDropEffects.Copy
+        If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
     End Sub
     Private Sub Button35_DragDrop(sender As Object, e As DragEventArgs) Handles Button35.DragDrop
         Dim mfound As String = e.Data.GetData(DataFormats.Text).ToString()
@@ -361,7 +360,7 @@ Partial Public Class dchartnew
     End Sub
     '36
     Private Sub Button36_DragEnter(sender As Object, e As DragEventArgs) Handles Button36.DragEnter
-        e.Effect = DragDropEffects.Copy
+        If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
     End Sub
     Private Sub Button36_DragDrop(sender As Object, e As DragEventArgs) Handles Button36.DragDrop
         Dim mfound As String = e.Data.GetData(DataFormats.Text).ToString()
@@ -369,7 +368,7 @@ Partial Public Class dchartnew
     End Sub
     '37
     Private Sub Button37_DragEnter(sender As Object, e As DragEventArgs) Handles Button37.DragEnter
-        e.Effect = DragDropEffects.Copy
+        If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
     End Sub
     Private Sub Button37_DragDrop(sender As Object, e As DragEventArgs) Handles Button37.DragDrop
         Dim mfound As String = e.Data.GetData(DataFormats.Text).ToString()
@@ -377,7 +376,7 @@ Partial Public Class dchartnew
     End Sub
     '38
     Private Sub Button38_DragEnter(sender As Object, e As DragEventArgs) Handles Button38.DragEnter
-        e.Effect = DragDropEffects.Copy
+        If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
     End Sub
     Private Sub Button38_DragDrop(sender As Object, e As DragEventArgs) Handles Button38.DragDrop
         Dim mfound As String = e.Data.GetData(DataFormats.Text).ToString()
@@ -385,7 +384,7 @@ Partial Public Class dchartnew
     End Sub
     '41
     Private Sub Button41_DragEnter(sender As Object, e As DragEventArgs) Handles Button41.DragEnter
-        e.Effect = DragDropEffects.Copy
+        If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
     End Sub
     ''' <summary>
     ''' The 40s follow the same rule: Button41 receives the drop and Button041 is passed on.
@@ -396,7 +395,7 @@ Partial Public Class dchartnew
     End Sub
     '42
     Private Sub Button42_DragEnter(sender As Object, e As DragEventArgs) Handles Button42.DragEnter
-        e.Effect = DragDropEffects.Copy
+        If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
     End Sub
 
 End Class
