@@ -4,15 +4,15 @@ Partial Public Class dchartnew
 #Region "tooth"
 
     ''' <summary>
-    ''' Each tooth takes text dropped on it as a condition code. The matching DragEnter sets Copy so
-    ''' the drop is allowed.
+    ''' Each tooth takes text dropped on it as a condition code. The matching DragEnter sets Copy
+    ''' only for text, so no other data is dropped.
     ''' </summary>
     Private Sub Button42_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Button42.DragDrop
         Dim mcode As String = e.Data.GetData(DataFormats.Text).ToString
         Call psetimage(sender, mcode, "A", Button042)
     End Sub
     Private Sub Button43_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Button43.DragEnter
-        e.Effect = DragDropEffects.Copy
+        If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
     End Sub
     Private Sub Button43_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Button43.DragDrop
         Dim mcode As String = e.Data.GetData(DataFormats.Text).ToString
@@ -20,14 +20,14 @@ Partial Public Class dchartnew
     End Sub
 
     Private Sub Button44_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Button44.DragEnter
-        e.Effect = DragDropEffects.Copy
+        If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
     End Sub
     Private Sub Button44_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Button44.DragDrop
         Dim mcode As String = e.Data.GetData(DataFormats.Text).ToString
         Call psetimage(sender, mcode, "A", Button044)
     End Sub
     Private Sub Button45_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Button45.DragEnter
-        e.Effect = DragDropEffects.Copy
+        If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
     End Sub
     Private Sub Button45_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Button45.DragDrop
         Dim mcode As String = e.Data.GetData(DataFormats.Text).ToString
@@ -35,7 +35,7 @@ Partial Public Class dchartnew
     End Sub
 
     Private Sub Button46_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Button46.DragEnter
-        e.Effect = DragDropEffects.Copy
+        If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
     End Sub
     Private Sub Button46_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Button46.DragDrop
         Dim mcode As String = e.Data.GetData(DataFormats.Text).ToString
@@ -43,7 +43,7 @@ Partial Public Class dchartnew
     End Sub
 
     Private Sub Button47_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Button47.DragEnter
-        e.Effect = DragDropEffects.Copy
+        If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
     End Sub
     Private Sub Button47_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Button47.DragDrop
         Dim mcode As String = e.Data.GetData(DataFormats.Text).ToString
@@ -51,7 +51,7 @@ Partial Public Class dchartnew
     End Sub
 
     Private Sub Button48_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Button48.DragEnter
-        e.Effect = DragDropEffects.Copy
+        If e.Data.GetDataPresent(DataFormats.Text) Then e.Effect = DragDropEffects.Copy
     End Sub
     Private Sub Button48_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Button48.DragDrop
         Dim mcode As String = e.Data.GetData(DataFormats.Text).ToString
@@ -92,8 +92,12 @@ Partial Public Class dchartnew
         ' Only the tooth image's file is checked. When it is missing neither button changes, and
         ' the partner image is loaded on the strength of this check alone.
         If My.Computer.FileSystem.FileExists(myImage) Then
+            Dim oldImage As Drawing.Image = sender.BackgroundImage
+            Dim oldOImage As Drawing.Image = obutton.BackgroundImage
             sender.BackgroundImage = Drawing.Image.FromFile(myImage)
             obutton.BackgroundImage = Drawing.Image.FromFile(m1Image)
+            If oldImage IsNot Nothing Then oldImage.Dispose()
+            If oldOImage IsNot Nothing Then oldOImage.Dispose()
         End If
         If mtype = "A" Then
             ' "NO" on a drop removes every stored row for this patient and tooth on any date, not
@@ -258,7 +262,7 @@ Partial Public Class dchartnew
         psetimage(Button48, "NO", "Z", Button048)
     End Sub
     Private Sub DateTimePicker1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
-        Label1.Text = WeekdayName(Weekday(DateTimePicker1.Value, vbSunday))
+        Label1.Text = WeekdayName(Weekday(DateTimePicker1.Value, vbSunday), False, FirstDayOfWeek.Sunday)
         TextBox4.Text = DateTimePicker1.Value.Date
         Call upchartfromdata()
     End Sub
@@ -289,18 +293,20 @@ Partial Public Class dchartnew
             Dim capture As New Bitmap(742, 375, Imaging.PixelFormat.Format32bppArgb)
             Dim g As Graphics = Graphics.FromImage(capture)
             ' This copies screen pixels, so the window must be visible and uncovered. The source
-            ' point is the picture box position offset by the form's position on screen.
-            g.CopyFromScreen(Me.PictureBox1.Bounds.X + Me.Bounds.X + 8, Me.PictureBox1.Bounds.Y + Me.Bounds.Y + 30, 0, 0, Me.PictureBox1.Bounds.Size, CopyPixelOperation.SourceCopy)
+            ' point is the picture box position, which its parent converts to screen coordinates.
+            Dim mscreenpt As Point = Me.PictureBox1.Parent.PointToScreen(Me.PictureBox1.Location)
+            g.CopyFromScreen(mscreenpt.X, mscreenpt.Y, 0, 0, Me.PictureBox1.Bounds.Size, CopyPixelOperation.SourceCopy)
+            g.Dispose()
+            Dim moldpicture As Image = Me.PictureBox1.Image
             Me.PictureBox1.Image = capture
+            If moldpicture IsNot Nothing Then moldpicture.Dispose()
             FolderBrowserDialog1.ShowNewFolderButton = False
             FolderBrowserDialog1.Description = "Select Folder for the Graphic Image File"
-            ' The result isn't checked. A cancelled dialog still leads to the save below with
-            ' whatever SelectedPath holds.
-            FolderBrowserDialog1.ShowDialog()
+            ' A cancelled dialog ends here without saving.
+            If FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             Dim savefolder As String = FolderBrowserDialog1.SelectedPath
-            ' Save with a file name alone picks the encoder from the bitmap's own format, not from
-            ' the ".jpg" extension.
-            Me.PictureBox1.Image.Save(Trim(savefolder) & "\" & Trim(TextBox6.Text) & ".jpg")
+            ' The JPEG encoder is named so the file matches its ".jpg" extension.
+            Me.PictureBox1.Image.Save(Trim(savefolder) & "\" & Trim(TextBox6.Text) & ".jpg", Imaging.ImageFormat.Jpeg)
             MsgBox("A Graphic image file named " & Trim(TextBox6.Text) & ".jpg has been created and saved")
 
         End If
@@ -336,7 +342,7 @@ Partial Public Class dchartnew
     Private Sub Label3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label3.Click
         Dim mdate, mdate1 As Date
         Dim x As Object
-        mdate1 = DateTimePicker1.Value.ToString
+        mdate1 = DateTimePicker1.Value.Date
         ' Lower bound: rows dated on or before this are ignored.
         mdate = Today.Date.AddDays(-3650)
         For Each dr As DataRowView In Me.ChartBindingSource.List
