@@ -190,6 +190,14 @@ Partial Public Class dentalrecords2012DataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanged(e)
+            If (Not (Me.dfamilyRowChangedEvent) Is Nothing) Then
+                RaiseEvent dfamilyRowChanged(Me, New dfamilyRowChangeEvent(CType(e.Row,dfamilyRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
             If (Not (Me.dfamilyRowChangingEvent) Is Nothing) Then
                 RaiseEvent dfamilyRowChanging(Me, New dfamilyRowChangeEvent(CType(e.Row,dfamilyRow), e.Action))
             End If
