@@ -34,7 +34,11 @@ Public Class dispchart
         End If
         ' If no file matches, the button keeps whatever image it already shows.
         If My.Computer.FileSystem.FileExists(mfilenm) Then
-            sender.BackgroundImage = Image.FromFile(mfilenm)
+            Dim moldimage As Image = sender.BackgroundImage
+            Using mloaded As Image = Image.FromFile(mfilenm)
+                sender.BackgroundImage = New Drawing.Bitmap(mloaded)
+            End Using
+            If moldimage IsNot Nothing Then moldimage.Dispose()
         End If
     End Sub
     Private Sub upchartfromdata()
@@ -159,12 +163,16 @@ Public Class dispchart
             Exit Sub
         End If
         Dim bitMapRegion As Drawing.Bitmap = New Drawing.Bitmap(742, 375, Drawing.Imaging.PixelFormat.Format32bppArgb)
-        Dim imageGraphic As Drawing.Graphics = Drawing.Graphics.FromImage(bitMapRegion)
-        ' PictureBox1.Bounds is relative to the client area while Me.Bounds is the outer window,
-        ' so 8 and 30 shift past the frame and title bar to reach screen coordinates.
-        imageGraphic.CopyFromScreen(PictureBox1.Bounds.X + Me.Bounds.X + 8, PictureBox1.Bounds.Y + Me.Bounds.Y + 30, 0, 0, PictureBox1.Bounds.Size, CopyPixelOperation.SourceCopy)
+        Dim moldpicture As Image = PictureBox1.Image
+        Using imageGraphic As Drawing.Graphics = Drawing.Graphics.FromImage(bitMapRegion)
+            ' PictureBox1.Location is relative to its parent's client area, so the parent converts
+            ' it to screen coordinates.
+            Dim mscreenpt As Drawing.Point = PictureBox1.Parent.PointToScreen(PictureBox1.Location)
+            imageGraphic.CopyFromScreen(mscreenpt.X, mscreenpt.Y, 0, 0, PictureBox1.Bounds.Size, CopyPixelOperation.SourceCopy)
+        End Using
         ' The capture is taken before the folder dialog opens so the dialog is not in the picture.
         PictureBox1.Image = bitMapRegion
+        If moldpicture IsNot Nothing Then moldpicture.Dispose()
         FolderBrowserDialog1.ShowNewFolderButton = False
         FolderBrowserDialog1.Description = "Select Folder for the Graphic Image File"
         If FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then
@@ -173,7 +181,7 @@ Public Class dispchart
         Dim mdir As String
         mdir = FolderBrowserDialog1.SelectedPath
         ' The file is overwritten without asking if the name already exists in the chosen folder.
-        PictureBox1.Image.Save(Trim(mdir) + "\" + Trim(TextBox6.Text) + ".jpg")
+        PictureBox1.Image.Save(Trim(mdir) + "\" + Trim(TextBox6.Text) + ".jpg", ImageFormat.Jpeg)
         MsgBox("A Graphic image file named " & Trim(TextBox6.Text) & ".jpg has been created and saved")
     End Sub
 
