@@ -91,7 +91,7 @@ Public Class doctordiary
     End Sub
 
     Private Sub DateTimePicker1_ValueChanged(sender As Object, e As EventArgs) Handles DateTimePicker1.ValueChanged
-        Label1.Text = WeekdayName(Weekday(DateTimePicker1.Value), False, FirstDayOfWeek.System)
+        Label1.Text = WeekdayName(Weekday(DateTimePicker1.Value), False, FirstDayOfWeek.Sunday)
         Call popdocd()
     End Sub
 
@@ -164,6 +164,11 @@ Public Class doctordiary
                 End If
             Next
         Else
+            For Each rowc As DataRowView In Me.DappointBindingSource
+                If rowc.Item("opname") = Trim(Label6.Text) And rowc.Item("timeslot") = mts Then
+                    Exit Sub
+                End If
+            Next
             Dim nnrowA = DenapptDataSet.dappoint.NewRow
             nnrowA("pdetails") = mdets
             nnrowA("adate") = DateTimePicker1.Value
