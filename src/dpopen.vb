@@ -2,7 +2,9 @@ Public Class dpopen
 
     Private Sub dpopen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         FolderBrowserDialog1.ShowNewFolderButton = False
-        FolderBrowserDialog1.ShowDialog()
+        If FolderBrowserDialog1.ShowDialog() <> DialogResult.OK OrElse FolderBrowserDialog1.SelectedPath = "" Then
+            Exit Sub
+        End If
         Dim dpath As String = FolderBrowserDialog1.SelectedPath
         Label1.Text = "Selected Data Path is " & dpath.ToString
 
@@ -30,7 +32,7 @@ Public Class dpopen
 
     ''' <summary>
     ''' Moves the first character to the end, so "abc" becomes "bca". An empty string would throw,
-    ''' but Label2 always holds at least the " ---  " tail added on load.
+    ''' but Label2 starts as " " and load only adds to it.
     ''' </summary>
     Function MarqueeLeft(ByVal Text As String)
         Return Text.Remove(0, 1) + Text(0)

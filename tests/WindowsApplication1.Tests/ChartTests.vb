@@ -20,7 +20,7 @@ Public Class ChartTests
         Next
     End Sub
 
-    ' dpopen started on the folder (its dialog answered Cancel keeps the path set beforehand).
+    ' dpopen started on the folder (its dialog answered OK on the path set beforehand).
 
     ' dpopen's "Charting" tile, with the symbols in the folder dpopen is started on.
     Private Shared Function Charting(ByVal folder As String) As dchartnew

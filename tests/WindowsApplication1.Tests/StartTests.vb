@@ -13,7 +13,7 @@ Public Class StartTests
         Dim f As dpopen = Global.WindowsApplication1.My.MyProject.Forms.dpopen
         f.FolderBrowserDialog1.SelectedPath = folder
         StartCloser()
-        Answer = DialogResult.Cancel
+        Answer = DialogResult.OK
         f.Show()
         Pump()
         Assert.Contains("ASHA RAO,", f.Label2.Text)

@@ -78,7 +78,7 @@ Public Module TestDb
     Public Function MainMenu(ByVal folder As String) As Global.WindowsApplication1.dpopen
         Dim f As Global.WindowsApplication1.dpopen = Global.WindowsApplication1.My.MyProject.Forms.dpopen
         f.FolderBrowserDialog1.SelectedPath = folder
-        Answer = DialogResult.Cancel
+        Answer = DialogResult.OK
         f.Show()
         Pump()
         Answer = DialogResult.None
