@@ -149,6 +149,7 @@ Public Class family
         Dim fam As Integer
         ' IDTextBox is bound to the current row's ID. The navigator's DeleteItem is set to
         ' Nothing, so this handler does all deleting itself.
+        If Trim(IDTextBox.Text) = "" Then Exit Sub
         fam = CInt(IDTextBox.Text)
 
         ' FillByfamily loads this family's patients into dpatient, and DpatientBindingSource is
