@@ -9,7 +9,9 @@ Public Class importdata
 
     Private Sub importdata_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         FolderBrowserDialog1.ShowNewFolderButton = False
-        FolderBrowserDialog1.ShowDialog()
+        If FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then
+            Exit Sub
+        End If
         Dim TempStorage As String = FolderBrowserDialog1.SelectedPath
         ' The source file must be named dentalrecords.mdb and sit directly in the chosen folder.
         My.Settings.runtimeconnectionstring2 = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Trim(TempStorage) & "\dentalrecords.mdb"
@@ -131,7 +133,7 @@ Public Class importdata
             Me.TableAdapterManager.UpdateAll(Me.Dentalrecords2012DataSet)
             TextBox1.Text = "Import of Family Records Successfull"
             ' counter is one more than the number of rows added, because it starts at 1.
-            TextBox2.Text = "Total Records Imported " & Str(counter)
+            TextBox2.Text = "Total Records Imported " & Str(counter - 1)
         Catch ex As Exception
             TextBox1.Text = ex.Message
         End Try
@@ -231,7 +233,7 @@ Public Class importdata
         Try
             Me.TableAdapterManager.UpdateAll(Me.Dentalrecords2012DataSet)
             TextBox1.Text = "Import of Patient Records Successfull"
-            TextBox2.Text = "Total Record Count " & Str(counter)
+            TextBox2.Text = "Total Record Count " & Str(counter - 1)
         Catch ex As Exception
             TextBox1.Text = ex.Message
         End Try
@@ -278,10 +280,10 @@ Public Class importdata
 
         Try
             Me.TableAdapterManager.UpdateAll(Me.Dentalrecords2012DataSet)
-            TextBox2.Text = "Total Records Count is " & Str(counter)
+            TextBox2.Text = "Total Records Count is " & Str(counter - 1)
             TextBox1.Text = "Work Done Records Successfully Imported"
         Catch ex As Exception
-            TextBox2.Text = "Total Records Count is " & Str(counter)
+            TextBox2.Text = "Total Records Count is " & Str(counter - 1)
             TextBox1.Text = ex.Message
         End Try
         Me.Refresh()
@@ -339,13 +341,17 @@ Public Class importdata
         Next
         Me.Validate()
         Me.DmasterBindingSource.EndEdit()
-        Me.TableAdapterManager.UpdateAll(Me.Dentalrecords2012DataSet)
+        Try
+            Me.TableAdapterManager.UpdateAll(Me.Dentalrecords2012DataSet)
+        Catch ex As Exception
+            TextBox1.Text = ex.Message
+        End Try
         BackColor = tempcolor
     End Sub
 
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
-        ' count starts at 1, so the shown figure is one more than the rows deleted.
-        Dim count As Integer = 1
+        ' count starts at 0, so the shown figure is the number of rows deleted.
+        Dim count As Integer = 0
         ' Only rows whose fname exactly equals the placeholder text are marked for deletion.
         For Each rowview As DataRowView In Me.DfamilyBindingSource.List
             If rowview("fname") = "BLANK BLANK" Then
@@ -366,7 +372,7 @@ Public Class importdata
     End Sub
 
     Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
-        Dim count As Integer = 1
+        Dim count As Integer = 0
         For Each rowview As DataRowView In Me.DpatientBindingSource.List
             ' Patient placeholders are matched on pname, using the same text that Button3 writes.
             If rowview("pname") = "BLANK BLANK" Then

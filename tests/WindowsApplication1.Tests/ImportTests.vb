@@ -26,9 +26,9 @@ Public Class ImportTests
     End Function
 
     ' Opens the main menu on the folder and clicks one of its logo tiles; the folder dialogs are
-    ' answered with Cancel, which keeps the preset path.
+    ' answered with OK on the preset path.
     Private Sub ClickTile(ByVal folder As String, ByVal tile As Func(Of dpopen, Button))
-        Answer = DialogResult.Cancel
+        Answer = DialogResult.OK
         Dim menu As dpopen = Global.WindowsApplication1.My.MyProject.Forms.dpopen
         menu.FolderBrowserDialog1.SelectedPath = folder
         menu.Show()
