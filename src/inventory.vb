@@ -29,9 +29,9 @@ Public Class inventory
         Me.InventoryBindingSource.EndEdit()
         Me.InventoryTableAdapter.Update(Me.Dentalrecords2012DataSet.inventory)
         InventoryTableAdapter.Dispose()
-        ' This reloads through Fill, not FillByfilter, so the rows shown no longer follow the
-        ' filter boxes until one of them changes.
-        Me.InventoryTableAdapter.Fill(Me.Dentalrecords2012DataSet.inventory)
+        ' This reloads through FillByfilter, so the rows shown keep following the
+        ' filter boxes.
+        Me.InventoryTableAdapter.FillByfilter(Me.Dentalrecords2012DataSet.inventory, "%" & Trim(TextBox1.Text) & "%", "%" & Trim(TextBox2.Text) & "%", "%" & Trim(TextBox4.Text) & "%", DateTimePicker1.Value, DateTimePicker2.Value)
         InventoryBindingSource.MoveLast()
         fsetfalse()
         Button2.Text = "EDIT ENTRY"
