@@ -31,7 +31,9 @@ Public Class paintf
             End If
             ' Draws straight onto the control's surface and keeps no bitmap, so a repaint of the
             ' box wipes the drawing. Dots are 5×5 with their top left at the cursor.
-            PictureBox1.CreateGraphics.FillEllipse(k, e.X, e.Y, 5, 5)
+            Using g As Graphics = PictureBox1.CreateGraphics
+                g.FillEllipse(k, e.X, e.Y, 5, 5)
+            End Using
         End If
     End Sub
 
