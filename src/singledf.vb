@@ -103,7 +103,7 @@ Public Class singledf
         lenx = Len(Trim(ListBox3.SelectedItem))
         leng = Len(TextBox1.Text)
 
-        pos = InStr(TextBox1.Text, Trim(ListBox3.SelectedItem))
+        pos = InStr("," & TextBox1.Text & ",", "," & Trim(ListBox3.SelectedItem) & ",")
 
         ' Removes the keyword and one adjacent comma. E.g. "a,bb,c" minus "bb": pos 3, lenx 2,
         ' leng 6 gives "a" + ",c" = "a,c"; minus "a": pos 1 gives "bb,c".
