@@ -17,6 +17,7 @@ Public Class trplan
     End Sub
     Private mtopmargin As Integer
     Private mleftmargin As Integer
+    Private mprintpos As Integer
     Private Sub trplan_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.DpatientTableAdapter.Fill(Me.Dentalrecords2012DataSet.dpatient)
         Me.SMSdataTableAdapter.Fill(Me.Dentalrecords2012DataSet.SMSdata)
@@ -62,6 +63,7 @@ Public Class trplan
         PrintDocument1.OriginAtMargins = True
         PrintDocument1.DefaultPageSettings.Margins.Top = mtopmargin
         PrintDocument1.DefaultPageSettings.Margins.Left = mleftmargin
+        mprintpos = 0
         PrintDocument1.Print()
 
     End Sub
@@ -77,7 +79,19 @@ Public Class trplan
         e.Graphics.DrawString(DateTimePicker1.Value.Date, printFont, Brushes.Black, 45, 50)
         e.Graphics.DrawString(PnameTextBox.Text, printFont, Brushes.Black, 10, 80)
 
-        e.Graphics.DrawString(RichTextBox1.Text, printFont, Brushes.Black, 10, 110)
+        Dim remaining As String = RichTextBox1.Text.Substring(mprintpos)
+        Dim area As New SizeF(e.MarginBounds.Width - 10, e.MarginBounds.Height - 110)
+        Dim fmt As New StringFormat()
+        Dim charsFitted, linesFilled As Integer
+        e.Graphics.MeasureString(remaining, printFont, area, fmt, charsFitted, linesFilled)
+        e.Graphics.DrawString(remaining, printFont, Brushes.Black, New RectangleF(10, 110, area.Width, area.Height), fmt)
+        mprintpos += charsFitted
+        e.HasMorePages = charsFitted > 0 And mprintpos < RichTextBox1.Text.Length
+        fmt.Dispose()
+        printFont.Dispose()
+        boldFont.Dispose()
+        titleFont.Dispose()
+        headerFont.Dispose()
 
     End Sub
 End Class
