@@ -143,45 +143,45 @@ Public Class utilmaster
     ''' These strings must match the codes in mastertype and fit the five characters of
     ''' MtypeTextBox.
     ''' </summary>
-    Private Sub Button1_mousedown(sender As Object, e As EventArgs) Handles Button1.MouseDown
-        Button1.DoDragDrop("OCCUP", DragDropEffects.Copy)
+    Private Sub Button1_mousedown(sender As Object, e As EventArgs) Handles Button1.MouseMove
+        If Control.MouseButtons = MouseButtons.Left Then Button1.DoDragDrop("OCCUP", DragDropEffects.Copy)
     End Sub
 
-    Private Sub Button2_mousedown(sender As Object, e As EventArgs) Handles Button2.MouseDown
-        Button2.DoDragDrop("COMPL", DragDropEffects.Copy)
+    Private Sub Button2_mousedown(sender As Object, e As EventArgs) Handles Button2.MouseMove
+        If Control.MouseButtons = MouseButtons.Left Then Button2.DoDragDrop("COMPL", DragDropEffects.Copy)
     End Sub
 
-    Private Sub Button3_mousedown(sender As Object, e As EventArgs) Handles Button3.MouseDown
-        Button3.DoDragDrop("CATEG", DragDropEffects.Copy)
+    Private Sub Button3_mousedown(sender As Object, e As EventArgs) Handles Button3.MouseMove
+        If Control.MouseButtons = MouseButtons.Left Then Button3.DoDragDrop("CATEG", DragDropEffects.Copy)
     End Sub
 
-    Private Sub Button4_mousedown(sender As Object, e As EventArgs) Handles Button4.MouseDown
-        Button4.DoDragDrop("WTYPE", DragDropEffects.Copy)
+    Private Sub Button4_mousedown(sender As Object, e As EventArgs) Handles Button4.MouseMove
+        If Control.MouseButtons = MouseButtons.Left Then Button4.DoDragDrop("WTYPE", DragDropEffects.Copy)
     End Sub
 
-    Private Sub Button6_mousedown(sender As Object, e As EventArgs) Handles Button6.MouseDown
-        Button6.DoDragDrop("WDESC", DragDropEffects.Copy)
+    Private Sub Button6_mousedown(sender As Object, e As EventArgs) Handles Button6.MouseMove
+        If Control.MouseButtons = MouseButtons.Left Then Button6.DoDragDrop("WDESC", DragDropEffects.Copy)
     End Sub
 
-    Private Sub Button7_mousedown(sender As Object, e As EventArgs) Handles Button7.MouseDown
-        Button7.DoDragDrop("HEALT", DragDropEffects.Copy)
+    Private Sub Button7_mousedown(sender As Object, e As EventArgs) Handles Button7.MouseMove
+        If Control.MouseButtons = MouseButtons.Left Then Button7.DoDragDrop("HEALT", DragDropEffects.Copy)
     End Sub
 
-    Private Sub Button9_mousedown(sender As Object, e As EventArgs) Handles Button9.MouseDown
-        Button9.DoDragDrop("LWORK", DragDropEffects.Copy)
+    Private Sub Button9_mousedown(sender As Object, e As EventArgs) Handles Button9.MouseMove
+        If Control.MouseButtons = MouseButtons.Left Then Button9.DoDragDrop("LWORK", DragDropEffects.Copy)
     End Sub
 
-    Private Sub Button10_mousedown(sender As Object, e As EventArgs) Handles Button10.MouseDown
-        Button10.DoDragDrop("DPATH", DragDropEffects.Copy)
+    Private Sub Button10_mousedown(sender As Object, e As EventArgs) Handles Button10.MouseMove
+        If Control.MouseButtons = MouseButtons.Left Then Button10.DoDragDrop("DPATH", DragDropEffects.Copy)
     End Sub
 
 
-    Private Sub Button11_mousedown(sender As Object, e As EventArgs) Handles Button11.MouseDown
-        Button11.DoDragDrop("INAME", DragDropEffects.Copy)
+    Private Sub Button11_mousedown(sender As Object, e As EventArgs) Handles Button11.MouseMove
+        If Control.MouseButtons = MouseButtons.Left Then Button11.DoDragDrop("INAME", DragDropEffects.Copy)
     End Sub
 
-    Private Sub Button13_mousedown(sender As Object, e As EventArgs) Handles Button13.MouseDown
-        Button13.DoDragDrop("KEYWO", DragDropEffects.Copy)
+    Private Sub Button13_mousedown(sender As Object, e As EventArgs) Handles Button13.MouseMove
+        If Control.MouseButtons = MouseButtons.Left Then Button13.DoDragDrop("KEYWO", DragDropEffects.Copy)
     End Sub
 
     Private Sub TextBox2_DragDrop(sender As Object, e As DragEventArgs) Handles TextBox2.DragDrop
