@@ -5,7 +5,7 @@ Partial Public Class weekappt
 
         Dim d As Integer = 1
 
-        dlabel.Text = WeekdayName(Weekday(DateTimePicker1.Value))
+        dlabel.Text = WeekdayName(Weekday(DateTimePicker1.Value), False, FirstDayOfWeek.Sunday)
         '/////////////////populate time slot////////////////////////////////
 
         d = 1
@@ -63,13 +63,13 @@ Partial Public Class weekappt
         wdate7 = DateTimePicker1.Value.AddDays(6)
         ' Date & String joins the culture's short date directly to the weekday name, with no
         ' separator.
-        Button1.Text = DateTimePicker1.Value.Date & WeekdayName(Weekday(DateTimePicker1.Value))
-        Button2.Text = wdate2.Date & WeekdayName(Weekday(wdate2))
-        Button17.Text = wdate3.Date & WeekdayName(Weekday(wdate3))
-        Button18.Text = wdate4.Date & WeekdayName(Weekday(wdate4))
-        Button19.Text = wdate5.Date & WeekdayName(Weekday(wdate5))
-        Button20.Text = wdate6.Date & WeekdayName(Weekday(wdate6))
-        Button21.Text = wdate7.Date & WeekdayName(Weekday(wdate7))
+        Button1.Text = DateTimePicker1.Value.Date & WeekdayName(Weekday(DateTimePicker1.Value), False, FirstDayOfWeek.Sunday)
+        Button2.Text = wdate2.Date & WeekdayName(Weekday(wdate2), False, FirstDayOfWeek.Sunday)
+        Button17.Text = wdate3.Date & WeekdayName(Weekday(wdate3), False, FirstDayOfWeek.Sunday)
+        Button18.Text = wdate4.Date & WeekdayName(Weekday(wdate4), False, FirstDayOfWeek.Sunday)
+        Button19.Text = wdate5.Date & WeekdayName(Weekday(wdate5), False, FirstDayOfWeek.Sunday)
+        Button20.Text = wdate6.Date & WeekdayName(Weekday(wdate6), False, FirstDayOfWeek.Sunday)
+        Button21.Text = wdate7.Date & WeekdayName(Weekday(wdate7), False, FirstDayOfWeek.Sunday)
 
     End Sub
     Private Sub wpoplabel()
@@ -125,9 +125,8 @@ Partial Public Class weekappt
             adate = R("adate")
             chair2 = R("chair")
             timeslot = R("timeslot")
-            ' This compares the full Date value, including any time of day, so a booking shows
-            ' only if adate carries the same time part as the picker value.
-            If adate = DateTimePicker1.Value Then
+            ' This compares only the date part, ignoring any time of day on either value.
+            If adate.Date = DateTimePicker1.Value.Date Then
                 For Each labelc In Day1.Controls
                     ' A cell matches when characters 5–6 of its name equal characters 3–4 of the
                     ' booking's timeslot, and characters 3–4 of its name equal the trimmed chair
@@ -141,7 +140,7 @@ Partial Public Class weekappt
                 Next
             End If
 
-            If adate = DateTimePicker1.Value.AddDays(1) Then
+            If adate.Date = DateTimePicker1.Value.Date.AddDays(1) Then
                 For Each labelc In Day2.Controls
                     If Mid(labelc.name, 5, 2) = Mid(timeslot, 3, 2) And Mid(labelc.name, 3, 2) = Trim(chair2) Then
                         adddataappt(labelc, opname, pdetails)
@@ -151,7 +150,7 @@ Partial Public Class weekappt
                 Next
             End If
 
-            If adate = DateTimePicker1.Value.AddDays(2) Then
+            If adate.Date = DateTimePicker1.Value.Date.AddDays(2) Then
                 For Each labelc In Day3.Controls
                     If Mid(labelc.name, 5, 2) = Mid(timeslot, 3, 2) And Mid(labelc.name, 3, 2) = Trim(chair2) Then
                         adddataappt(labelc, opname, pdetails)
@@ -161,7 +160,7 @@ Partial Public Class weekappt
                 Next
             End If
 
-            If adate = DateTimePicker1.Value.AddDays(3) Then
+            If adate.Date = DateTimePicker1.Value.Date.AddDays(3) Then
                 For Each labelc In Day4.Controls
                     If Mid(labelc.name, 5, 2) = Mid(timeslot, 3, 2) And Mid(labelc.name, 3, 2) = Trim(chair2) Then
                         adddataappt(labelc, opname, pdetails)
@@ -170,7 +169,7 @@ Partial Public Class weekappt
                     End If
                 Next
             End If
-            If adate = DateTimePicker1.Value.AddDays(4) Then
+            If adate.Date = DateTimePicker1.Value.Date.AddDays(4) Then
                 For Each labelc In Day5.Controls
                     If Mid(labelc.name, 5, 2) = Mid(timeslot, 3, 2) And Mid(labelc.name, 3, 2) = Trim(chair2) Then
                         adddataappt(labelc, opname, pdetails)
@@ -179,7 +178,7 @@ Partial Public Class weekappt
                     End If
                 Next
             End If
-            If adate = DateTimePicker1.Value.AddDays(5) Then
+            If adate.Date = DateTimePicker1.Value.Date.AddDays(5) Then
                 For Each labelc In Day6.Controls
                     If Mid(labelc.name, 5, 2) = Mid(timeslot, 3, 2) And Mid(labelc.name, 3, 2) = Trim(chair2) Then
                         adddataappt(labelc, opname, pdetails)
@@ -188,7 +187,7 @@ Partial Public Class weekappt
                     End If
                 Next
             End If
-            If adate = DateTimePicker1.Value.AddDays(6) Then
+            If adate.Date = DateTimePicker1.Value.Date.AddDays(6) Then
                 For Each labelc In Day7.Controls
                     If Mid(labelc.name, 5, 2) = Mid(timeslot, 3, 2) And Mid(labelc.name, 3, 2) = Trim(chair2) Then
                         adddataappt(labelc, opname, pdetails)
