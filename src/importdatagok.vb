@@ -3,7 +3,9 @@ Public Class importdatagok
     Private Sub importdatagok_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' The previous version's dentalrecords.mdb is read from the folder picked here, as importdata does.
         FolderBrowserDialog1.ShowNewFolderButton = False
-        FolderBrowserDialog1.ShowDialog()
+        If FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then
+            Exit Sub
+        End If
         My.Settings.runtimeconnectionstring2 = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Trim(FolderBrowserDialog1.SelectedPath) & "\dentalrecords.mdb"
         Me.DepatTableAdapter.Fill(Me.DentalRecordsDataSet.depat)
         Me.DworkTableAdapter.Fill(Me.Dentalrecords2012DataSet.dwork)
