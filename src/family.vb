@@ -148,8 +148,9 @@ Public Class family
 
         Dim fam As Integer
         ' IDTextBox is bound to the current row's ID. The navigator's DeleteItem is set to
-        ' Nothing, so this handler does all deleting itself.
-        If Trim(IDTextBox.Text) = "" Then Exit Sub
+        ' Nothing, so this handler does all deleting itself. With no family listed (Mono's box then
+        ' keeps the last ID) or a row without an ID there is nothing to delete.
+        If DfamilyBindingSource.Current Is Nothing OrElse Trim(IDTextBox.Text) = "" Then Exit Sub
         fam = CInt(IDTextBox.Text)
 
         ' FillByfamily loads this family's patients into dpatient, and DpatientBindingSource is
