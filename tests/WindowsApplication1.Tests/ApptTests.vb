@@ -127,6 +127,8 @@ Public Class ApptTests
         Raise(dd.TextBox41, "OnDoubleClick", EventArgs.Empty)
         Assert.Equal("MEETING|DR ASHA|" & Today.ToString("yyyy-MM-dd HH:mm:ss"), Sql(folder, Db, "SELECT pdetails || '|' || opname || '|' || adate FROM dappoint WHERE chair = 'NA' AND timeslot = 'TS04'"))
         Assert.Equal(System.Drawing.Color.LightGray, dd.TextBox41.BackColor)
+        Raise(dd.TextBox41, "OnDoubleClick", EventArgs.Empty)
+        Assert.Equal(1L, Sql(folder, Db, "SELECT COUNT(*) FROM dappoint"))
         dd.TextBox41.Text = ""
         Raise(dd.TextBox41, "OnDoubleClick", EventArgs.Empty)
         Assert.Equal(0L, Sql(folder, Db, "SELECT COUNT(*) FROM dappoint"))

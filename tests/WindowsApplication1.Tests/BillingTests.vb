@@ -151,6 +151,11 @@ Public Class BillingTests
         ' leaves it open; the folder dialog is answered with OK on the path set.
         Dim a As acquirefile = Global.WindowsApplication1.My.MyProject.Forms.acquirefile
         a.Show()
+        ' A cancelled folder dialog leaves no source chosen, so loading asks for one.
+        Answer = DialogResult.Cancel
+        a.Button1.PerformClick()
+        a.Button2.PerformClick()
+        Assert.Contains("Please select a Data path before selecting a file", Messages)
         a.FolderBrowserDialog1.SelectedPath = source
         Answer = DialogResult.OK
         a.Button1.PerformClick()
@@ -170,6 +175,10 @@ Public Class BillingTests
         Assert.Contains(CObj("CARIES"), s.ListBox1.Items.Cast(Of Object)())
         s.Close()
         f.TextBox3.Text = "CARIES"
+        f.Button3.PerformClick()
+        Assert.NotNull(f.PictureBox1.Image)
+        ' Searching all patients needs no patient picked.
+        f.TextBox1.Text = "NOBODY"
         f.Button3.PerformClick()
         Assert.NotNull(f.PictureBox1.Image)
         ' With the filter box empty SEARCH lists the top of the files folder.

@@ -52,10 +52,12 @@ Public Class ImportTests
         Dim f As importdata = OpenImport(folder)
         f.Button2.PerformClick()
         Assert.Equal("Import of Family Records Successfull", f.TextBox1.Text)
+        Assert.Equal("Total Records Imported  3", f.TextBox2.Text)
         Assert.Equal("1:RAO;2:BLANK BLANK;3:SHAH", Rows(folder, "dfamily", "fname"))
         Assert.Equal("1:12 MG ROAD CAMP/PUNE/020-12345678901/50", Rows(folder, "dfamily WHERE ID = 1", "address || '/' || city || '/' || phone1 || '/' || familiypaid"))
         f.Button7.PerformClick()
         Assert.Equal("Family Data Blank Records Deleted Successfully", f.TextBox1.Text)
+        Assert.Equal("Deleted Records are  1", f.TextBox2.Text)
         Assert.Equal("1:RAO;3:SHAH", Rows(folder, "dfamily", "fname"))
         ' A second import into a table that has rows is refused.
         f.Button2.PerformClick()
@@ -71,10 +73,12 @@ Public Class ImportTests
         Dim f As importdata = OpenImport(folder)
         f.Button3.PerformClick()
         Assert.Equal("Import of Patient Records Successfull", f.TextBox1.Text)
+        Assert.Equal("Total Record Count  2", f.TextBox2.Text)
         Assert.Equal("1:BLANK BLANK/0;2:ASHA RAO/4", Rows(folder, "dpatient", "pname || '/' || familyno"))
         Assert.Equal("2:98765 43210 / 0/a@b.in/1980-03-04", Rows(folder, "dpatient WHERE ID = 2", "mobile || '/' || emailid || '/' || substr(birthdate, 1, 10)"))
         f.Button8.PerformClick()
         Assert.Equal("Patient Blank Records Successfully Deleted", f.TextBox1.Text)
+        Assert.Equal("Deleted Records are  1", f.TextBox2.Text)
         Assert.Equal("2:ASHA RAO/4", Rows(folder, "dpatient", "pname || '/' || familyno"))
         f.Close()
     End Sub
@@ -88,6 +92,7 @@ Public Class ImportTests
         Dim f As importdata = OpenImport(folder)
         f.Button4.PerformClick()
         Assert.Equal("Work Done Records Successfully Imported", f.TextBox1.Text)
+        Assert.Equal("Total Records Count is  1", f.TextBox2.Text)
         Assert.Equal("1:103/2012-02-02/500/200/FILLING/DR A/C/GIC 36", Rows(folder, "dwork", "pnumber || '/' || substr(wdate, 1, 10) || '/' || due || '/' || paid || '/' || wtype || '/' || operator || '/' || CB || '/' || workdone"))
         f.Button6.PerformClick()
         ' One master per filled column; the work text goes to mdesc.

@@ -220,6 +220,11 @@ Public Class PatientTests
         Assert.Equal(2L, Sql(folder, Db, "SELECT COUNT(*) FROM dfamily"))
         f.TextBox1.Text = "rao"
         Assert.Equal(1, f.DfamilyBindingSource.Count)
+        ' With no family listed there is nothing to delete.
+        f.TextBox1.Text = "nobody"
+        f.Button2.PerformClick()
+        f.BindingNavigatorDeleteItem.PerformClick()
+        Assert.Equal(2L, Sql(folder, Db, "SELECT COUNT(*) FROM dfamily"))
         f.Close()
     End Sub
 

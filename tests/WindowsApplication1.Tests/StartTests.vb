@@ -21,4 +21,17 @@ Public Class StartTests
         Assert.Contains(folder, f.Text)
         f.Close()
     End Sub
+
+    ' Without a folder picked the menu opens on the settings' own data path.
+    <Fact>
+    Public Sub MainMenuOpensWhenTheFolderDialogIsCancelled()
+        Dim f As dpopen = Global.WindowsApplication1.My.MyProject.Forms.dpopen
+        StartCloser()
+        Answer = DialogResult.Cancel
+        f.Show()
+        Pump()
+        Assert.True(f.Visible)
+        Assert.DoesNotContain("Data Path", f.Text)
+        f.Close()
+    End Sub
 End Class
