@@ -306,7 +306,7 @@ Partial Public Class dchartnew
             If FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
             Dim savefolder As String = FolderBrowserDialog1.SelectedPath
             ' The JPEG encoder is named so the file matches its ".jpg" extension.
-            Me.PictureBox1.Image.Save(Trim(savefolder) & "\" & Trim(TextBox6.Text) & ".jpg", Imaging.ImageFormat.Jpeg)
+            Me.PictureBox1.Image.Save(Trim(savefolder) & "/" & Trim(TextBox6.Text) & ".jpg", Imaging.ImageFormat.Jpeg)
             MsgBox("A Graphic image file named " & Trim(TextBox6.Text) & ".jpg has been created and saved")
 
         End If

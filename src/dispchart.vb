@@ -181,7 +181,7 @@ Public Class dispchart
         Dim mdir As String
         mdir = FolderBrowserDialog1.SelectedPath
         ' The file is overwritten without asking if the name already exists in the chosen folder.
-        PictureBox1.Image.Save(Trim(mdir) + "\" + Trim(TextBox6.Text) + ".jpg", ImageFormat.Jpeg)
+        PictureBox1.Image.Save(Trim(mdir) + "/" + Trim(TextBox6.Text) + ".jpg", ImageFormat.Jpeg)
         MsgBox("A Graphic image file named " & Trim(TextBox6.Text) & ".jpg has been created and saved")
     End Sub
 
