@@ -143,44 +143,44 @@ Public Class utilmaster
     ''' These strings must match the codes in mastertype and fit the five characters of
     ''' MtypeTextBox.
     ''' </summary>
-    Private Sub Button1_mousedown(sender As Object, e As EventArgs) Handles Button1.MouseMove
+    Private Sub Button1_mousemove(sender As Object, e As EventArgs) Handles Button1.MouseMove
         If Control.MouseButtons = MouseButtons.Left Then Button1.DoDragDrop("OCCUP", DragDropEffects.Copy)
     End Sub
 
-    Private Sub Button2_mousedown(sender As Object, e As EventArgs) Handles Button2.MouseMove
+    Private Sub Button2_mousemove(sender As Object, e As EventArgs) Handles Button2.MouseMove
         If Control.MouseButtons = MouseButtons.Left Then Button2.DoDragDrop("COMPL", DragDropEffects.Copy)
     End Sub
 
-    Private Sub Button3_mousedown(sender As Object, e As EventArgs) Handles Button3.MouseMove
+    Private Sub Button3_mousemove(sender As Object, e As EventArgs) Handles Button3.MouseMove
         If Control.MouseButtons = MouseButtons.Left Then Button3.DoDragDrop("CATEG", DragDropEffects.Copy)
     End Sub
 
-    Private Sub Button4_mousedown(sender As Object, e As EventArgs) Handles Button4.MouseMove
+    Private Sub Button4_mousemove(sender As Object, e As EventArgs) Handles Button4.MouseMove
         If Control.MouseButtons = MouseButtons.Left Then Button4.DoDragDrop("WTYPE", DragDropEffects.Copy)
     End Sub
 
-    Private Sub Button6_mousedown(sender As Object, e As EventArgs) Handles Button6.MouseMove
+    Private Sub Button6_mousemove(sender As Object, e As EventArgs) Handles Button6.MouseMove
         If Control.MouseButtons = MouseButtons.Left Then Button6.DoDragDrop("WDESC", DragDropEffects.Copy)
     End Sub
 
-    Private Sub Button7_mousedown(sender As Object, e As EventArgs) Handles Button7.MouseMove
+    Private Sub Button7_mousemove(sender As Object, e As EventArgs) Handles Button7.MouseMove
         If Control.MouseButtons = MouseButtons.Left Then Button7.DoDragDrop("HEALT", DragDropEffects.Copy)
     End Sub
 
-    Private Sub Button9_mousedown(sender As Object, e As EventArgs) Handles Button9.MouseMove
+    Private Sub Button9_mousemove(sender As Object, e As EventArgs) Handles Button9.MouseMove
         If Control.MouseButtons = MouseButtons.Left Then Button9.DoDragDrop("LWORK", DragDropEffects.Copy)
     End Sub
 
-    Private Sub Button10_mousedown(sender As Object, e As EventArgs) Handles Button10.MouseMove
+    Private Sub Button10_mousemove(sender As Object, e As EventArgs) Handles Button10.MouseMove
         If Control.MouseButtons = MouseButtons.Left Then Button10.DoDragDrop("DPATH", DragDropEffects.Copy)
     End Sub
 
 
-    Private Sub Button11_mousedown(sender As Object, e As EventArgs) Handles Button11.MouseMove
+    Private Sub Button11_mousemove(sender As Object, e As EventArgs) Handles Button11.MouseMove
         If Control.MouseButtons = MouseButtons.Left Then Button11.DoDragDrop("INAME", DragDropEffects.Copy)
     End Sub
 
-    Private Sub Button13_mousedown(sender As Object, e As EventArgs) Handles Button13.MouseMove
+    Private Sub Button13_mousemove(sender As Object, e As EventArgs) Handles Button13.MouseMove
         If Control.MouseButtons = MouseButtons.Left Then Button13.DoDragDrop("KEYWO", DragDropEffects.Copy)
     End Sub
 
