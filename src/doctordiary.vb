@@ -188,80 +188,80 @@ Public Class doctordiary
     ''' Double-click handlers map boxes to slots as 45 minus the box number, so TextBox44 is TS01
     ''' and TextBox25 is TS20.
     ''' </summary>
-    Private Sub TextBox44_TextChanged(sender As Object, e As EventArgs) Handles TextBox44.DoubleClick
+    Private Sub TextBox44_DoubleClick(sender As Object, e As EventArgs) Handles TextBox44.DoubleClick
         Call maddna(sender.text, "TS01")
     End Sub
 
-    Private Sub TextBox43_TextChanged(sender As Object, e As EventArgs) Handles TextBox43.DoubleClick
+    Private Sub TextBox43_DoubleClick(sender As Object, e As EventArgs) Handles TextBox43.DoubleClick
         Call maddna(sender.text, "TS02")
     End Sub
 
-    Private Sub TextBox42_TextChanged(sender As Object, e As EventArgs) Handles TextBox42.DoubleClick
+    Private Sub TextBox42_DoubleClick(sender As Object, e As EventArgs) Handles TextBox42.DoubleClick
         Call maddna(sender.text, "TS03")
     End Sub
 
-    Private Sub TextBox41_TextChanged(sender As Object, e As EventArgs) Handles TextBox41.DoubleClick
+    Private Sub TextBox41_DoubleClick(sender As Object, e As EventArgs) Handles TextBox41.DoubleClick
         Call maddna(sender.text, "TS04")
     End Sub
 
-    Private Sub TextBox40_TextChanged(sender As Object, e As EventArgs) Handles TextBox40.DoubleClick
+    Private Sub TextBox40_DoubleClick(sender As Object, e As EventArgs) Handles TextBox40.DoubleClick
         Call maddna(sender.text, "TS05")
     End Sub
 
-    Private Sub TextBox39_TextChanged(sender As Object, e As EventArgs) Handles TextBox39.DoubleClick
+    Private Sub TextBox39_DoubleClick(sender As Object, e As EventArgs) Handles TextBox39.DoubleClick
         Call maddna(sender.text, "TS06")
     End Sub
 
-    Private Sub TextBox38_TextChanged(sender As Object, e As EventArgs) Handles TextBox38.DoubleClick
+    Private Sub TextBox38_DoubleClick(sender As Object, e As EventArgs) Handles TextBox38.DoubleClick
         Call maddna(sender.text, "TS07")
     End Sub
 
-    Private Sub TextBox37_TextChanged(sender As Object, e As EventArgs) Handles TextBox37.DoubleClick
+    Private Sub TextBox37_DoubleClick(sender As Object, e As EventArgs) Handles TextBox37.DoubleClick
         Call maddna(sender.text, "TS08")
     End Sub
 
-    Private Sub TextBox36_TextChanged(sender As Object, e As EventArgs) Handles TextBox36.DoubleClick
+    Private Sub TextBox36_DoubleClick(sender As Object, e As EventArgs) Handles TextBox36.DoubleClick
         Call maddna(sender.text, "TS09")
     End Sub
 
-    Private Sub TextBox35_TextChanged(sender As Object, e As EventArgs) Handles TextBox35.DoubleClick
+    Private Sub TextBox35_DoubleClick(sender As Object, e As EventArgs) Handles TextBox35.DoubleClick
         Call maddna(sender.text, "TS10")
     End Sub
 
-    Private Sub TextBox34_TextChanged(sender As Object, e As EventArgs) Handles TextBox34.DoubleClick
+    Private Sub TextBox34_DoubleClick(sender As Object, e As EventArgs) Handles TextBox34.DoubleClick
         Call maddna(sender.text, "TS11")
     End Sub
 
-    Private Sub TextBox33_TextChanged(sender As Object, e As EventArgs) Handles TextBox33.DoubleClick
+    Private Sub TextBox33_DoubleClick(sender As Object, e As EventArgs) Handles TextBox33.DoubleClick
         Call maddna(sender.text, "TS12")
     End Sub
 
-    Private Sub TextBox32_TextChanged(sender As Object, e As EventArgs) Handles TextBox32.DoubleClick
+    Private Sub TextBox32_DoubleClick(sender As Object, e As EventArgs) Handles TextBox32.DoubleClick
         Call maddna(sender.text, "TS13")
     End Sub
 
-    Private Sub TextBox31_TextChanged(sender As Object, e As EventArgs) Handles TextBox31.DoubleClick
+    Private Sub TextBox31_DoubleClick(sender As Object, e As EventArgs) Handles TextBox31.DoubleClick
         Call maddna(sender.text, "TS14")
     End Sub
 
-    Private Sub TextBox30_TextChanged(sender As Object, e As EventArgs) Handles TextBox30.DoubleClick
+    Private Sub TextBox30_DoubleClick(sender As Object, e As EventArgs) Handles TextBox30.DoubleClick
         Call maddna(sender.text, "TS15")
     End Sub
 
-    Private Sub TextBox29_TextChanged(sender As Object, e As EventArgs) Handles TextBox29.DoubleClick
+    Private Sub TextBox29_DoubleClick(sender As Object, e As EventArgs) Handles TextBox29.DoubleClick
         Call maddna(sender.text, "TS16")
     End Sub
 
-    Private Sub TextBox28_TextChanged(sender As Object, e As EventArgs) Handles TextBox28.DoubleClick
+    Private Sub TextBox28_DoubleClick(sender As Object, e As EventArgs) Handles TextBox28.DoubleClick
         Call maddna(sender.text, "TS17")
     End Sub
-    Private Sub TextBox27_TextChanged(sender As Object, e As EventArgs) Handles TextBox27.DoubleClick
+    Private Sub TextBox27_DoubleClick(sender As Object, e As EventArgs) Handles TextBox27.DoubleClick
         Call maddna(sender.text, "TS18")
     End Sub
-    Private Sub TextBox26_TextChanged(sender As Object, e As EventArgs) Handles TextBox26.DoubleClick
+    Private Sub TextBox26_DoubleClick(sender As Object, e As EventArgs) Handles TextBox26.DoubleClick
         Call maddna(sender.text, "TS19")
     End Sub
-    Private Sub TextBox25_TextChanged(sender As Object, e As EventArgs) Handles TextBox25.DoubleClick
+    Private Sub TextBox25_DoubleClick(sender As Object, e As EventArgs) Handles TextBox25.DoubleClick
         Call maddna(sender.text, "TS20")
     End Sub
 
