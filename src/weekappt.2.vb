@@ -14,8 +14,8 @@ Partial Public Class weekappt
         ' Today carries no time part, so the picker starts at midnight, and each AddDays step
         ' keeps it at midnight.
         DateTimePicker1.Value = Today
-        ' Weekday counts from 1 for Sunday to 7 for Saturday. The label is set only here, so the
-        ' day buttons leave it unchanged.
+        ' Weekday counts from 1 for Sunday to 7 for Saturday. wpopappt sets the label again, also
+        ' after each day button.
         dlabel.Text = (WeekdayName(Weekday(DateTimePicker1.Value)))
         ' Grid first, then labels. Both button handlers keep this same order.
         Call wpopappt()
