@@ -374,11 +374,6 @@ Public Class addfiles
         Label2.Text = "Page No " & Trim(Str(mpage))
 
 
-        ' Disposes the previous page's images so their files are no longer held open before the
-        ' new set loads.
-        For Each pic As Object In GroupBox1.Controls
-            If Not IsNothing(pic.Image) Then pic.Image.Dispose()
-        Next
         ' With search text present, the keyword search runs instead of the folder listing.
         If TextBox3.Text = "" Then
             picload(mdpath & mfolder, pfolder, "*.*")
@@ -451,9 +446,6 @@ Public Class addfiles
     Private Sub Button58_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button58.Click
         mpage = mpage + 1
         Label2.Text = "Page No " & Trim(Str(mpage))
-        For Each pic As Object In GroupBox1.Controls
-            If Not IsNothing(pic.image) Then pic.image.dispose()
-        Next
         If TextBox3.Text = "" Then
             picload(mdpath & mfolder, Trim(Me.Label1.Text), "*.jpg")
         Else
@@ -466,9 +458,6 @@ Public Class addfiles
         ' drops below 1.
         mpage = mpage - 1
         Label2.Text = "Page No " & Trim(Str(mpage))
-        For Each pic As Object In GroupBox1.Controls
-            If Not IsNothing(pic.image) Then pic.image.dispose()
-        Next
 
         If TextBox3.Text = "" Then
             picload(mdpath & mfolder, Trim(Me.Label1.Text), "*.jpg")
