@@ -46,6 +46,12 @@ Public Class dispchart
         Dim mcounter As Integer = 0
         Dim mctooth, mccode As String
         Dim mvdate As Date = Today.Date
+        ' Every tooth starts from its normal image, so a tooth charted only after mxdate is shown
+        ' normal again when an earlier date is picked.
+        For Each mtooth As Control In Me.Controls
+            If mtooth.Name Like "Button##" Then Call psetimage(mtooth, "NO", "Z")
+            If mtooth.Name Like "Button0##" Then Call psetimage(mtooth, "NO", "Y")
+        Next
         ' Rows are applied in list order, so when a tooth has several rows dated up to mxdate, the
         ' last one wins.
         For Each RowView As DataRowView In ChartBindingSource.List
