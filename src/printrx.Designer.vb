@@ -33,6 +33,7 @@ Partial Class printrx
         Me.Label5 = New System.Windows.Forms.Label()
         Me.SMSdataTableAdapter = New WindowsApplication1.dentalrecords2012DataSetTableAdapters.SMSdataTableAdapter()
         Me.Label6 = New System.Windows.Forms.Label()
+        Me.PrintDocument1 = New System.Drawing.Printing.PrintDocument()
         CType(Me.Dentalrecords2012DataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SMSdataBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -155,4 +156,5 @@ Partial Class printrx
     Friend WithEvents SMSdataBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents SMSdataTableAdapter As WindowsApplication1.dentalrecords2012DataSetTableAdapters.SMSdataTableAdapter
     Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
 End Class

@@ -105,6 +105,25 @@ Public Module TestDb
         Pump()
     End Sub
 
+    ' The text of the first PDF that the CUPS PDF printer writes to ~/PDF after started, or "" if
+    ' none comes within 30 seconds.
+    Public Function PrintedText(ByVal started As Date) As String
+        Dim pdfs As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim text As String = ""
+        For i As Integer = 1 To 60
+            Dim found = If(Directory.Exists(pdfs), New DirectoryInfo(pdfs).GetFiles("*.pdf").Where(Function(x) x.LastWriteTime >= started).ToList(), New List(Of FileInfo))
+            If found.Count > 0 Then
+                Threading.Thread.Sleep(500)
+                Dim p As Process = Process.Start(New ProcessStartInfo("pdftotext", """" & found(0).FullName & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                text = p.StandardOutput.ReadToEnd()
+                p.WaitForExit()
+                Exit For
+            End If
+            Threading.Thread.Sleep(500)
+        Next
+        Return text
+    End Function
+
     ' Lets the form's queued events run.
     Public Sub Pump()
         For i As Integer = 1 To 5
