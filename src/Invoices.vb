@@ -5,8 +5,8 @@ Option Strict Off
 ''' </summary>
 Public Class Invoices
     ''' <summary>
-    ''' cfocus is set only by Button7, which is also the only place that shows ListBox2, so the list
-    ''' handlers find it set.
+    ''' cfocus is set by Button7, which is also the only place that shows ListBox2, so the list
+    ''' handlers find it set, and by the bill head boxes as they are entered.
     ''' </summary>
     Dim cfocus As Control
     Dim minno As Integer
@@ -144,6 +144,7 @@ Public Class Invoices
         Exit Sub
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim madded As Boolean = (Button3.Text = "CANCEL ADDITION")
         ' pnumber is taken from the patient selected in ListBox1 at save time, not when the
         ' invoice was started.
         PnumberTextBox.Text = ListBox1.SelectedValue
@@ -160,10 +161,11 @@ Public Class Invoices
         Button3.Enabled = True
         Button3.Text = "ADD INVOICE"
         MsgBox("The new invoice has been saved")
-        MsgBox("Will Now Update Bill Counter")
-        ' This runs on every save, whether the row was added or edited, and stores the number
-        ' computed at load.
-        Me.Dentalrecords2012DataSet.SMSdata(0).inumber = minno
+        ' Only an added invoice takes the number computed at load; saving an edit leaves it free.
+        If madded Then
+            MsgBox("Will Now Update Bill Counter")
+            Me.Dentalrecords2012DataSet.SMSdata(0).inumber = minno
+        End If
         Me.Validate()
         Me.SMSdataBindingSource.EndEdit()
         Me.SMSdataTableAdapter.Update(Me.Dentalrecords2012DataSet.SMSdata)
@@ -324,12 +326,17 @@ Public Class Invoices
         Exit Sub
     End Sub
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-        ' The chosen bill head is written into whatever control is active when this runs.
-        cfocus = Me.ActiveControl
+        ' The chosen bill head is written into whatever control is active when this runs (Alt B
+        ' leaves focus in the field). A mouse click makes Button7 active, so the head box last
+        ' entered is kept.
+        If Me.ActiveControl IsNot Button7 OrElse cfocus Is Nothing Then cfocus = Me.ActiveControl
         ListBox2.Visible = True
         ListBox2.Enabled = True
         ListBox2.Focus()
         Exit Sub
+    End Sub
+    Private Sub Ihead_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ihead01TextBox.Enter, Ihead02TextBox.Enter, Ihead03TextBox.Enter, Ihead04TextBox.Enter, Ihead05TextBox.Enter, Ihead06TextBox.Enter, Ihead07TextBox.Enter, Ihead08TextBox.Enter, Ihead09TextBox.Enter, Ihead10TextBox.Enter
+        cfocus = sender
     End Sub
     Private Sub ListBox2_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ListBox2.KeyPress
         ' Enter (13) copies the highlighted head into that control; Escape (27) closes the list
@@ -370,8 +377,9 @@ Public Class Invoices
 
         ' Strip the fractional part for now.
         num = Int(num)
-        ' A negative total skips the loop below and leaves result empty, so Substring throws.
         If num = 0 Then Return "Zero"
+        ' A negative total is worded from its size, as the loop below takes only positive numbers.
+        If num < 0 Then Return "Minus " & LCase(NumberToString(-num))
 
         ' Indexed by the number of three-digit groups taken so far; an Integer total reaches
         ' "billion" at most.

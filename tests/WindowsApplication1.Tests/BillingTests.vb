@@ -30,7 +30,7 @@ Public Class BillingTests
     ' Raises a control's protected On<Event> as a click or double-click by the user does.
 
     <Fact>
-    Public Sub InvoiceIsSavedWithTheNextNumberOfTheSeriesAndBumpsTheCounter()
+    Public Sub InvoiceIsSavedWithTheNextNumberOfTheSeriesAndOnlyAnAddBumpsTheCounter()
         StartCloser()
         Dim folder As String = BillFolder()
         Sql(folder, "dentalrecords2012.mdb", "INSERT INTO Invoice (pnumber, inumber, amt01) VALUES (1, 'A\00041', 900)")
@@ -44,6 +44,31 @@ Public Class BillingTests
         Assert.Equal(42L, Sql(folder, "dentalrecords2012.mdb", "SELECT inumber FROM SMSdata"))
         Assert.Contains("Will Now Update Bill Counter", Messages)
         Assert.True(f.IsDisposed) ' closed, so the next opening rereads the counter
+        f = Global.WindowsApplication1.My.MyProject.Forms.Invoices
+        f.Show()
+        Pump()
+        f.Button2.PerformClick()
+        Type(f.Amt01TextBox, "1600")
+        f.Button1.Select()
+        f.Button1.PerformClick()
+        Pump()
+        Assert.Equal(1600L, Sql(folder, "dentalrecords2012.mdb", "SELECT amt01 FROM Invoice WHERE inumber = 'A\00041'"))
+        Assert.Equal(42L, Sql(folder, "dentalrecords2012.mdb", "SELECT inumber FROM SMSdata")) ' an edit takes no number
+    End Sub
+
+    <Fact>
+    Public Sub BillHeadPickedWithTheMouseFillsTheHeadBox()
+        StartCloser()
+        Dim folder As String = BillFolder()
+        Sql(folder, "dentalrecords2012.mdb", "INSERT INTO dmaster (mname, mtype) VALUES ('SCALING', 'WTYPE')")
+        Dim f As Invoices = NewInvoice()
+        f.Ihead02TextBox.Focus()
+        Click(f.Button7)
+        Assert.True(f.ListBox2.Visible)
+        Raise(f.ListBox2, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0))
+        Assert.Equal("SCALING", f.Ihead02TextBox.Text)
+        Assert.Equal("Press Alt B for &Bill Heads", f.Button7.Text)
+        f.Close()
     End Sub
 
     <Fact>
@@ -56,6 +81,8 @@ Public Class BillingTests
         Assert.Equal("Rs. One thousand, seven hundred fifty only.", f.Label3.Text)
         Type(f.Amt01TextBox, "1000000")
         Assert.Equal("Rs. One million, two hundred fifty only.", f.Label3.Text)
+        Type(f.Amt01TextBox, "-2000")
+        Assert.Equal("Rs. Minus one thousand, seven hundred fifty only.", f.Label3.Text)
         f.Close()
     End Sub
 
@@ -63,23 +90,11 @@ Public Class BillingTests
     Public Sub PrintedInvoiceReachesThePdfPrinter()
         StartCloser()
         BillFolder()
-        Dim pdfs As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         Dim started As Date = Now.AddSeconds(-1)
         Dim f As Invoices = NewInvoice()
         f.Button6.Select()
         f.Button6.PerformClick()
-        Dim text As String = ""
-        For i As Integer = 1 To 60
-            Dim found = If(Directory.Exists(pdfs), New DirectoryInfo(pdfs).GetFiles("*.pdf").Where(Function(x) x.LastWriteTime >= started).ToList(), New List(Of FileInfo))
-            If found.Count > 0 Then
-                Threading.Thread.Sleep(500)
-                Dim p As Process = Process.Start(New ProcessStartInfo("pdftotext", """" & found(0).FullName & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-                text = p.StandardOutput.ReadToEnd()
-                p.WaitForExit()
-                Exit For
-            End If
-            Threading.Thread.Sleep(500)
-        Next
+        Dim text As String = PrintedText(started)
         f.Close()
         Assert.Contains("SMILE CLINIC", text)
         Assert.Contains("A\00042", text)

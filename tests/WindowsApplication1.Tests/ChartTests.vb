@@ -54,7 +54,7 @@ Public Class ChartTests
     ' Typed into a box as a user does: focus moves there, and leaving it later writes the value.
 
     <Fact>
-    Public Sub WorkDoneRecordsWorkForAPatientAndPatientDataTotalsIt()
+    Public Sub WorkDoneRecordsWorkForAPatientPrintsItsRxAndPatientDataTotalsIt()
         StartCloser()
         Dim folder As String = PatientsFolder("ASHA RAO")
         Sql(folder, Db, "INSERT INTO dmaster (mname, mtype) VALUES ('FILLING', 'WTYPE')")
@@ -76,6 +76,11 @@ Public Class ChartTests
         f.Button2.Focus()
         f.Button2.PerformClick()
         Assert.Equal("Tab. 500mg twice a day", f.Label10.Text)
+        Dim started As Date = Now.AddSeconds(-1)
+        f.Button6.PerformClick()
+        Dim rx As String = PrintedText(started)
+        Assert.Contains("ASHA RAO", rx)
+        Assert.Contains("Tab. 500mg twice a day", rx)
         Assert.Equal(CLng(1), Sql(folder, Db, "SELECT COUNT(*) FROM dwork WHERE pnumber = ? AND wtype = 'FILLING' AND [operator] = 'DR MEHTA' AND due = 500 AND paid = 200 AND rxname = 'PAIN' AND wdate = ?", CInt(f.IDTextBox.Text), Today))
         Dim p As Form4 = Global.WindowsApplication1.My.MyProject.Forms.Form4
         p.Show()
@@ -163,6 +168,10 @@ Public Class ChartTests
         Assert.Equal(2, d.Button14.BackgroundImage.Width)
         Assert.Equal(2, d.Button014.BackgroundImage.Width)
         Assert.NotEqual(2, If(d.Button15.BackgroundImage Is Nothing, 0, d.Button15.BackgroundImage.Width))
+        Raise(d.Label3, "OnClick", EventArgs.Empty) ' to the day tooth 14 was charted
+        Raise(d.Label3, "OnClick", EventArgs.Empty) ' to before it
+        Assert.Equal(1, d.Button14.BackgroundImage.Width)
+        Assert.Equal(1, d.Button014.BackgroundImage.Width)
         d.Close()
         f.Button5.PerformClick()
         Dim v As vtrplan = Global.WindowsApplication1.My.MyProject.Forms.vtrplan
