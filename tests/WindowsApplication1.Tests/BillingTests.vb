@@ -49,9 +49,7 @@ Public Class BillingTests
         Pump()
         f.Button2.PerformClick()
         Type(f.Amt01TextBox, "1600")
-        f.Button1.Select()
-        f.Button1.PerformClick()
-        Pump()
+        Click(f.Button1)
         Assert.Equal(1600L, Sql(folder, "dentalrecords2012.mdb", "SELECT amt01 FROM Invoice WHERE inumber = 'A\00041'"))
         Assert.Equal(42L, Sql(folder, "dentalrecords2012.mdb", "SELECT inumber FROM SMSdata")) ' an edit takes no number
     End Sub
